@@ -1,0 +1,222 @@
+Imports Microsoft.Office.Interop
+
+Partial Public Class Part_18
+    Inherits PartsBase
+
+#Region "Declarations"
+    Dim iRow As DataRow()
+    Private bolErr As Boolean = False
+    Private bFindDoc As Boolean = False
+#End Region
+
+    Public Overrides Sub StartPart(ByVal intPartID As Integer)
+        objWordApplication = New Word.Application
+        objWordDocument = New Word.Document
+
+        objWordApplication.Visible = True
+
+        Dim Que_FilesTableAdapter As New dsDataQueriesTableAdapters.Que_FilesTableAdapter
+        Dim dtFile As DataTable = Que_FilesTableAdapter.GetDataByPartID(intPartID)
+        iRow = dtFile.Select("file_part_id = " & intPartID)
+
+        objWordApplication.Activate()
+    End Sub
+
+    Public Overrides Sub CorrectPart(ByVal intPartID As Integer)
+        Try
+            Call MyBase.CorrectPart(intPartID)
+            ' The part total restarts at zero, collects every sub-question mark, then is divided
+            ' by EXAM_PARTS_NO and added to Can_Mark; 10 marks over 5 parts adds 2.
+            objGlobalCandidate.Can_Part_Mark = 0
+            ' ---------------
+            If Me.CheckOpen = True Then
+                ' Sub-question 115 is earned only when bFindDoc is set.
+                If bFindDoc Then objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(115))
+                Call Question1()
+                Call Question2()
+                Call Question3()
+                Call Question4()
+                Call Question5()
+            ElseIf bolErr Then
+                ' Reached only when the first CheckOpen failed and bolErr is set; CheckOpen is
+                ' tried once more before the same marking runs.
+                If Me.CheckOpen = True Then
+
+                    If bFindDoc Then objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(115))
+                    Call Question1()
+                    Call Question2()
+                    Call Question3()
+                    Call Question4()
+                    Call Question5()
+
+                End If
+            End If
+            ' --------------- 
+            objGlobalCandidate.Can_Mark = objGlobalCandidate.Can_Mark + (objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO)
+            ' After this arrParagraphs is Nothing, which every Question treats as a failed item.
+            Dispose()
+            ' ---------------
+
+        Catch ex As Exception
+
+            ' Only this exact COM message is handled here. All six sub-questions 115 to 120 are
+            ' reported, and nothing is added to Can_Mark for this part. Any other exception is
+            ' passed on to the caller.
+            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+                TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
+                ' ---------------
+                For n = 115 To 120
+                    Call ReportQuestion(n)
+                Next
+                ' ---------------
+                objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
+            Else
+                Throw ex
+            End If
+
+        End Try
+
+    End Sub
+
+    Private Sub Dispose()
+        If Not arrParagraphs Is Nothing Then
+            arrParagraphs.Clear()
+            arrParagraphs = Nothing
+        End If
+    End Sub
+
+    Private Sub Question1()
+        Try
+            If arrParagraphs Is Nothing Then 'Report an error
+                Call ReportQuestion(116)
+                Exit Sub
+            End If
+
+            If arrParagraphs.Count >= 2 Then
+                ' The title is checked only at index 1; the Count test keeps that index in range.
+                Dim objPara As Word.Paragraph = arrParagraphs(1)
+
+                ' The trimmed text must begin with the whole title, and StartsWith is
+                ' case-sensitive.
+                If objPara.Range.Text.Trim.StartsWith("Establishment of Afro Asian business committee and the board of governors from Africa and Asia") Then
+
+                    objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(116))
+
+                Else
+                    Call ReportQuestion(116)
+                End If
+            Else
+                Call ReportQuestion(116)
+            End If
+
+        Catch ex As Exception
+            Call ReportQuestion(116)
+        End Try
+    End Sub
+
+    Private Sub Question2()
+        Try
+            If arrParagraphs Is Nothing Then  'Report an error
+                Call ReportQuestion(117)
+                Exit Sub
+            End If
+
+            For Each objPara As Word.Paragraph In arrParagraphs
+                If Not objPara Is Nothing Then
+                    If objPara.Range.Text.Trim.StartsWith("CAIRO Under the patronage") Then
+                        ' Alignment 3 is justified in Word. A matching paragraph with another
+                        ' alignment does not stop the loop, so a later match can still score, and
+                        ' Exit Sub keeps it to one award.
+                        If objPara.Alignment = 3 Then
+
+                            objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(117))
+                            Exit Sub
+
+                        End If
+                    End If
+                End If
+            Next
+
+            Call ReportQuestion(117)
+
+        Catch ex As Exception
+            Call ReportQuestion(117)
+        End Try
+    End Sub
+
+    Private Sub Question3()
+        Try
+            If arrParagraphs Is Nothing Then 'Report an error
+                Call ReportQuestion(118)
+                Exit Sub
+            End If
+
+            For Each objPara As Word.Paragraph In arrParagraphs
+                If Not objPara Is Nothing Then
+                    ' This prefix is shorter than the one in Question1, so the same title
+                    ' paragraph can match both checks.
+                    If objPara.Range.Text.Trim.StartsWith("Establishment of Afro Asian business committee and the board") Then
+                        ' LeftIndent is in points and is rounded before comparing, so 28.35 and
+                        ' 27.6 both pass. Math.Round rounds halves to even, so 28.5 also gives 28.
+                        If Math.Round(objPara.LeftIndent) = 28 Then
+
+                            objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(118))
+                            Exit Sub
+
+                        End If
+                    End If
+                End If
+            Next
+
+            Call ReportQuestion(118)
+
+        Catch ex As Exception
+            Call ReportQuestion(118)
+        End Try
+    End Sub
+
+    Private Sub Question4()
+        Try
+            If arrParagraphs Is Nothing Then 'Report an error
+                Call ReportQuestion(119)
+                Exit Sub
+            End If
+
+            For Each objPara As Word.Paragraph In arrParagraphs
+                If Not objPara Is Nothing Then
+                    If objPara.Range.Text.Trim.StartsWith("In his opening remarks,") Then
+                        ' LineSpacingRule 2 is double spacing in Word.
+                        If objPara.LineSpacingRule = 2 Then
+
+                            objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(119))
+                            Exit Sub
+
+                        End If
+                    End If
+                End If
+            Next
+
+            Call ReportQuestion(119)
+
+        Catch ex As Exception
+            Call ReportQuestion(119)
+        End Try
+    End Sub
+
+    Private Sub Question5()
+        Try
+
+            ' Lower-casing makes the comparison ignore case, but the folder, name and .dotx
+            ' extension must match exactly.
+            If objWordDocument.FullName.ToLower = "c:\valtezo\knowledge society.dotx" Then
+                objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(120))
+            Else
+                Call ReportQuestion(120)
+            End If
+
+        Catch ex As Exception
+            Call ReportQuestion(120)
+        End Try
+    End Sub
+
+End Class

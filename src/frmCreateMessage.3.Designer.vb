@@ -1,0 +1,4 @@
+Partial Class frmCreateMessage
+    Inherits System.Windows.Forms.Form
+
+End Class

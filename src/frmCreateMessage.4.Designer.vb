@@ -1,0 +1,6 @@
+Partial Class frmCreateMessage
+    Inherits System.Windows.Forms.Form
+
+
+    Private WithEvents cmbFontSize As System.Windows.Forms.ToolStripComboBox
+End Class

@@ -1,0 +1,60 @@
+Partial Class frmOutlookExpress
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents RightToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents LeftToolStripPanel As System.Windows.Forms.ToolStripPanel
+    Friend WithEvents ContentPanel As System.Windows.Forms.ToolStripContentPanel
+    Friend WithEvents tlbMessagesExplorer As System.Windows.Forms.ToolStrip
+    Friend WithEvents btnInbox As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnOutBox As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnSentItems As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDeleteItems As System.Windows.Forms.ToolStripButton
+    Friend WithEvents btnDrafts As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tlTitle As System.Windows.Forms.ToolStrip
+    Friend WithEvents lblTitle As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents lblMainIdentity As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents pnlMailField As System.Windows.Forms.SplitContainer
+    Friend WithEvents lstViewMessages As System.Windows.Forms.ListView
+    Friend WithEvents colPriority As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colAttachment As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colFlag As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colFrom As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colSubject As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colRecevied As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colAccounts As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colSize As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colSent As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colTo As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colWatchIgnore As System.Windows.Forms.ColumnHeader
+    Friend WithEvents colMsgId As System.Windows.Forms.ColumnHeader
+    Friend WithEvents tmrNextDecrease As System.Windows.Forms.Timer
+    Friend WithEvents tmrPreviousDecrease As System.Windows.Forms.Timer
+    Friend WithEvents tmNextIncrease As System.Windows.Forms.Timer
+    Friend WithEvents tmrActivate As System.Windows.Forms.Timer
+    Friend WithEvents cmnuItemMessageProperties As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmnuItemOpenMessage As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuItemPrint As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnuItemReplyToSender As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuItemReplyToAll As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuItemForward As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuItemForwardAsAttachment As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnuItemMarkAsRead As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuItemMarkAsUnread As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnuItemMoveToFolder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuItemCopyToFolder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuItemDeleteMessage As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnuItemAddSenderToAddresses As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnuItemPropertiesMessage As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuFolderOptions As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents cmnuItemOpenFolder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuItemFindFolder As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuItemSp1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents cmnuItemRemoveAccount As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents cmnuItemSetAsDefaultAccount As System.Windows.Forms.ToolStripMenuItem
+
+End Class
