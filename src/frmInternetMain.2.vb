@@ -1,12 +1,12 @@
 Partial Public Class frmInternetMain
     Inherits System.Windows.Forms.Form
 
-    Private Sub tlbFavorites_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbFavorites_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbFavorites.Click
         DisplayPanel(Me.pnlFavorites)
         Me.tlbFavorites.CheckState = CheckState.Checked
     End Sub
 
-    Private Sub tlbSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbSearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbSearch.Click
         DisplayPanel(Me.pnlSearch)
         Me.tlbSearch.CheckState = CheckState.Checked
         ' Focus only when the panel actually became visible.
@@ -15,17 +15,17 @@ Partial Public Class frmInternetMain
         End If
     End Sub
 
-    Private Sub tlbMedia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbMedia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbMedia.Click
         DisplayPanel(Me.pnlMedia)
         Me.tlbMedia.CheckState = CheckState.Checked
     End Sub
 
-    Private Sub tlbHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbHistory_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbHistory.Click
         DisplayPanel(Me.pnlHistory)
         Me.tlbHistory.CheckState = CheckState.Checked
     End Sub
 
-    Private Sub tlbResearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbResearch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbResearch.Click
         DisplayPanel(Me.pnlResearch)
         Me.tlbResearch.CheckState = CheckState.Checked
     End Sub
@@ -115,7 +115,7 @@ Partial Public Class frmInternetMain
         NavigateWeb(strURL)
     End Sub
 
-    Private Sub mnSaveas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnSaveas_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnSaveAs.Click
         WebBrowser1.ShowSaveAsDialog()
     End Sub
 
@@ -138,10 +138,10 @@ Partial Public Class frmInternetMain
         End If
     End Sub
 
-    Private Sub mnPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnPrintPreview_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnPrintPreview.Click
     End Sub
 
-    Private Sub mnStatusBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnStatusBar_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnStatusBar.Click
         ' Reloads the saved options before changing this one flag, then saves them all.
         GetOptions()
         If mnStatusBar.Checked Then
@@ -225,19 +225,19 @@ Partial Public Class frmInternetMain
         End If
     End Sub
 
-    Private Sub mnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnOpen.Click
         If frmInternetOpen.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
             LastAction = eURLAction.NoAction
             NavigateWeb(frmInternetOpen.strTextName)
         End If
     End Sub
 
-    Private Sub mnPageSetup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnPageSetup_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnPageSetup.Click
         Dim frmInternetPageSetup As New frmInternetPageSetup()
         frmInternetPageSetup.ShowDialog()
     End Sub
 
-    Private Sub mnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub mnPrint_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnPrint.Click
         Dim dt As DataTable = GetHistory()
         For Each rec As DataRow In dt.Rows
             ' Keeps the id of the last history row whose URL equals the current page. intPageID is
@@ -314,7 +314,7 @@ Partial Public Class frmInternetMain
         mnOrgnizeFavorites_Click(sender, e)
     End Sub
 
-    Private Sub tlbBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbBack.Click
         ' Only steps back when an earlier entry exists. LastAction is set before navigating so the
         ' completed load is logged as Back.
         If intPointer > 0 Then
@@ -330,7 +330,7 @@ Partial Public Class frmInternetMain
         CheckEnable()
     End Sub
 
-    Private Sub tlbForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbForward.Click
 
         ' Only steps forward when a later entry exists.
         If intPointer < arrSites.Count - 1 Then
@@ -346,17 +346,17 @@ Partial Public Class frmInternetMain
         CheckEnable()
     End Sub
 
-    Private Sub tlbStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbStop_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbStop.Click
         WebBrowser1.Stop()
     End Sub
 
-    Private Sub tlbRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbRefresh_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbRefresh.Click
         ' Reloads the entry at the current pointer, not the text in the address box.
         NavigateWeb(InternetDB.GetURL(CType(arrSites(intPointer), SiteAddress).URL))
         LastAction = eURLAction.NoAction
     End Sub
 
-    Private Sub tlbMainPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tlbMainPage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tlbMainPage.Click
         NavigateWeb(objOptions.HomePage)
         LastAction = eURLAction.NoAction
     End Sub
@@ -376,6 +376,10 @@ Partial Public Class frmInternetMain
 
     Private Sub GoForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoForward.Click
         tlbForward_Click(sender, e)
+    End Sub
+
+    Private Sub GoBack_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GoBack.Click
+        tlbBack_Click(sender, e)
     End Sub
 
     Private Sub conMnuBack_Opening(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles conMnuBack.Opening

@@ -105,7 +105,7 @@ Partial Public Class frmInternetMain
     ''' arrSites is an untyped ArrayList, so every item read back is an Object and has to be cast to
     ''' its real type.
     ''' </summary>
-    Dim arrSites As ArrayList
+    Dim arrSites As New ArrayList
     ''' <summary>
     ''' This starts at 0, not -1, when the form is created.
     ''' </summary>

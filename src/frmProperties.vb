@@ -14,7 +14,7 @@ Imports JalriRix.Objects
 Imports System.Drawing.Printing
 Partial Public Class frmProperties
     Inherits System.Windows.Forms.Form
-    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnCancel.Click
 
         Me.Close()
 
@@ -27,7 +27,7 @@ Partial Public Class frmProperties
         intGroupID = 0
     End Sub
 
-    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
 
         ' In Visual Basic, comparing a string to Nothing with = is also true for an empty string,
         ' so an empty display name blocks saving.
@@ -46,15 +46,15 @@ Partial Public Class frmProperties
         If strEditCase = "Edit" Then objOutlookDB.UpdateContact(intContactID, objItem) Else objOutlookDB.Add(objItem)
         Me.Close()
     End Sub
-    Private Sub txtFirst_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtFirst_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtFirst.TextChanged
         comDisplay.Text = getDisplayName()
 
     End Sub
-    Private Sub txtMiddle_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtMiddle_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtMiddle.TextChanged
         comDisplay.Text = getDisplayName()
 
     End Sub
-    Private Sub txtLast_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtLast_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtLast.TextChanged
         comDisplay.Text = getDisplayName()
 
     End Sub
@@ -64,7 +64,7 @@ Partial Public Class frmProperties
         getDisplayName = txtFirst.Text.Trim & " " & txtMiddle.Text.Trim & " " & txtLast.Text.Trim
     End Function
 
-    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAdd.Click
 
         Dim boolValidaeted As Boolean = False
         If txtEmailAddress.Text <> Nothing Then
@@ -83,7 +83,7 @@ Partial Public Class frmProperties
 
     End Sub
 
-    Private Sub txtEmailAddress_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtEmailAddress_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEmailAddress.TextChanged
         ' While an address is typed, Enter triggers Add instead of OK. The Leave handler gives
         ' Enter back to OK.
         If txtEmailAddress.Text = Nothing Then btnAdd.Enabled = False Else btnAdd.Enabled = True : AcceptButton = btnAdd
@@ -92,7 +92,7 @@ Partial Public Class frmProperties
         ' The pattern has no anchors, so a match anywhere in the text is accepted.
         Return Regex.IsMatch(strEmail, "\w+([-+.]\w+)*@\w+([-.]\w+)*\.\w+([-.]\w+)*")
     End Function
-    Private Sub txtEmailAddress_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub txtEmailAddress_Leave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles txtEmailAddress.Leave
 
         AcceptButton = Me.btnOK
     End Sub
@@ -102,7 +102,7 @@ Partial Public Class frmProperties
 
     End Sub
 
-    Private Sub frmProperties_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmProperties_Activated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Activated
 
         txtS_Name.SelectAll()
         txtS_Name.Focus()
@@ -111,12 +111,12 @@ Partial Public Class frmProperties
 
     End Sub
 
-    Private Sub btnViewMap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnViewMap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnViewMap.Click
         showMap(txtStreet.Text, txtCity.Text)
 
     End Sub
 
-    Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
         If txtWebPage.Text <> "http://" Then
             If txtWebPage.Text.StartsWith("http://") = False Then Process.Start("http://" & txtWebPage.Text.Trim) Else Process.Start(txtWebPage.Text.Trim)
         End If
@@ -180,12 +180,12 @@ Partial Public Class frmProperties
         Process.Start("http://www.expedia.com/pub/agent.dll?qscr=mcst&strt1=" & strStreet & "&city1=" & strCity & "&stnm1=&zipc1=&cnty1=5")
     End Sub
 
-    Private Sub btnBGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBGo.Click
         If txtBWebPage.Text <> "http://" Then
             Process.Start(txtBWebPage.Text.Trim)
         End If
     End Sub
-    Private Sub btnBViewMap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnBViewMap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBViewMap.Click
         showMap(txtBStreet.Text, txtBCity.Text)
 
     End Sub
@@ -207,7 +207,7 @@ Partial Public Class frmProperties
         If lstChildren.SelectedItems.Count = 1 Then lstChildren.Items(lstChildren.SelectedIndices(0)).BeginEdit() Else lstChildren.Focus()
 
     End Sub
-    Private Sub frmProperties_Load(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub frmProperties_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
 
         If strEditCase = "Edit" Then
@@ -424,7 +424,7 @@ Partial Public Class frmProperties
         btnSetAsDefault.Enabled = True
 
     End Sub
-    Private Sub tabProperaties_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub tabProperaties_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tabProperaties.SelectedIndexChanged
         ' Pages are compared by reference, not by index, because the Summary page is removed when
         ' adding a contact, which shifts every later index.
         If tabProperaties.TabPages.Item(tabProperaties.SelectedIndex) Is pagSummanry Then
@@ -460,18 +460,18 @@ Partial Public Class frmProperties
 
         End If
     End Sub
-    Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRemove.Click
         For i As Integer = lstEmails.Items.Count - 1 To 0 Step -1
             If lstEmails.Items.Item(i).Selected = True Then lstEmails.Items.Remove(lstEmails.Items.Item(i))
         Next
 
     End Sub
-    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnEdit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnEdit.Click
         If lstEmails.SelectedIndices.Count = 1 Then lstEmails.Items(lstEmails.SelectedIndices(0)).BeginEdit()
 
     End Sub
 
-    Private Sub btnSetAsDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnSetAsDefault_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSetAsDefault.Click
 
         Dim StarTEmail As New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point)
         Dim NormalEmail As New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
@@ -548,7 +548,7 @@ Partial Public Class frmProperties
     ''' This resets the shared edit state however the form is closed, so a later opening does not
     ''' reuse this contact's IDs.
     ''' </summary>
-    Private Sub frmProperties_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub frmProperties_Closed(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Closed
         strEditCase = ""
         intContactID = 0
         intFolderID = 0

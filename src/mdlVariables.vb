@@ -60,6 +60,7 @@ Module mdlVariables
     Public strMessageTo As String
     Public strMessageBCC As String
     Public strMessageCC As String
+    Public Const chrSemicolon As Char = ";"c
     Public strFolderName As String
     Public intFolderID As Integer
     Public intGroupID As Integer

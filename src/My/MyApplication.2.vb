@@ -10,7 +10,7 @@ Namespace My
             Return
         End Sub
 
-        Private Sub WriteError(ByVal strMessage As String, ByVal strLocation As String)
+        Friend Sub WriteError(ByVal strMessage As String, ByVal strLocation As String)
             Try
                 Dim strFile As String = My.Application.Info.DirectoryPath & "\Bugs Report\" & GetDateString() & ".xml"
 
@@ -59,7 +59,7 @@ Namespace My
         End Function
 
         Private Sub WriteStyle()
-            Dim strFile As String = My.Application.Info.DirectoryPath & "\Bugs Report\Style.xsl"
+            Dim strFile As String = My.Application.Info.DirectoryPath & "\Bugs Report\style.xsl"
 
             ' Written only once, so an existing stylesheet is kept.
             If My.Computer.FileSystem.FileExists(strFile) = False Then
