@@ -23,6 +23,7 @@ Public Class frmInternetPrint
         lblPrinter.Text = "Printer: default printer" & vbCrLf & "Page range: All" & vbCrLf & "Number of copies: 1"
         lblPrinter.SetBounds(12, 12, 376, 50)
         lblSetup.SetBounds(12, 66, 376, 46)
+        lblSetup.UseMnemonic = False
         btnPrint.Text = "Print"
         btnPrint.SetBounds(232, 117, 75, 25)
         btnCancel.Text = "Cancel"

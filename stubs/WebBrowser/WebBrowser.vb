@@ -30,7 +30,6 @@ Namespace Global.System.Windows.Forms
 
         Public Property IsWebBrowserContextMenuEnabled As Boolean = True
         Public Property WebBrowserShortcutsEnabled As Boolean = True
-        Public Property ScriptErrorsSuppressed As Boolean
 
         Public Sub New()
             txtPage.Multiline = True
@@ -118,8 +117,11 @@ Namespace Global.System.Windows.Forms
             Return True
         End Function
 
-        ''' <summary>Reads the page shown again.</summary>
-        Public Overrides Sub Refresh()
+        ''' <summary>
+        ''' Reads the page shown again. Shadows, not Overrides: Windows Forms itself calls
+        ''' Control.Refresh (a repaint) when dialogs open and close, which must not reload the page.
+        ''' </summary>
+        Public Shadows Sub Refresh()
             If uriCurrent IsNot Nothing AndAlso LoadPage(uriCurrent) Then ShowPage(uriCurrent)
         End Sub
 

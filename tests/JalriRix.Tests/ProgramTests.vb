@@ -11,20 +11,37 @@ Public Class ProgramTests
         objGlobalKeys.GetKey(1)
     End Sub
 
+    Private strDisplay As String
+    Private strProgramID As String
+    Private Shared intServer As Integer = 150
+
+    ''' <summary>
+    ''' Starts the program from its folder on an X display of its own (a program on the tests' display
+    ''' can lose its connection to it). The process returned ends when the program ends.
+    ''' </summary>
     Private Function StartProgram() As Process
-        ' Started through sh with every descriptor of the test process closed: a child that
-        ' inherits the tests' own X connection loses its own ("Fatal IO error 11").
-        Dim psi As New ProcessStartInfo("sh", "-c ""for f in /proc/$$/fd/*; do f=${f##*/}; eval exec $f'>&-'; done; exec mono JalriRix.exe </dev/null >/dev/null 2>&1""")
+        Dim strInfo As String = Path.GetTempFileName()
+        Dim psi As New ProcessStartInfo("xvfb-run", "-a -n " & Threading.Interlocked.Increment(intServer) & " -s ""-ac -noreset"" sh -c ""until xdotool getdisplaygeometry >/dev/null 2>&1; do sleep 0.2; done; echo $DISPLAY $$ > '" & strInfo & "'; exec mono JalriRix.exe""")
         psi.WorkingDirectory = ProgramFolder
         psi.UseShellExecute = False
         psi.EnvironmentVariables("MONO_IOMAP") = "all"
-        Return Process.Start(psi)
+        Dim p As Process = Process.Start(psi)
+        Assert.True(WaitFor(Function() New FileInfo(strInfo).Length > 0))
+        Dim arrInfo As String() = File.ReadAllText(strInfo).Trim().Split(" "c)
+        strDisplay = arrInfo(0)
+        strProgramID = arrInfo(1)
+        Return p
     End Function
 
-    Private Shared Function Xdotool(ByVal strArgs As String) As String
+    Private Sub StopProgram()
+        Process.Start("kill", strProgramID).WaitForExit()
+    End Sub
+
+    Private Function Xdotool(ByVal strArgs As String) As String
         Dim psi As New ProcessStartInfo("xdotool", strArgs)
         psi.UseShellExecute = False
         psi.RedirectStandardOutput = True
+        psi.EnvironmentVariables("DISPLAY") = strDisplay
         Using p As Process = Process.Start(psi)
             Dim strOut As String = p.StandardOutput.ReadToEnd()
             p.WaitForExit()
@@ -48,8 +65,7 @@ Public Class ProgramTests
                                     strButton = Xdotool("search --onlyvisible --name ^Close$")
                                     Return strButton <> ""
                                 End Function))
-            ' The newest window of that name is this program's button.
-            Xdotool("mousemove --window " & strButton.Split(CChar(vbLf)).Last & " 10 10 click 1")
+            Xdotool("mousemove --window " & strButton & " 10 10 click 1")
             Assert.True(p.WaitForExit(15000))
         End Using
     End Sub
@@ -59,13 +75,17 @@ Public Class ProgramTests
         Using first As Process = StartProgram()
             Try
                 Assert.True(WaitFor(Function() Xdotool("search --onlyvisible --name ^JalriRix$") <> ""))
+                Dim strFirstDisplay As String = strDisplay
+                Dim strFirstID As String = strProgramID
                 Using second As Process = StartProgram()
                     Assert.True(second.WaitForExit(20000))
                 End Using
+                strDisplay = strFirstDisplay
+                strProgramID = strFirstID
                 Assert.True(WaitFor(Function() Xdotool("search --onlyvisible --name ^OK$") <> ""))
                 Assert.False(first.HasExited)
             Finally
-                first.Kill()
+                StopProgram()
             End Try
         End Using
     End Sub
@@ -88,7 +108,7 @@ Public Class ProgramTests
                 Assert.Contains("frmLogin", File.ReadAllText(strLog))
                 Assert.False(p.HasExited)
             Finally
-                p.Kill()
+                StopProgram()
             End Try
         End Using
     End Sub
