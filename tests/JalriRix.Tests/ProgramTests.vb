@@ -1,5 +1,3 @@
-Imports Mono.Data.Sqlite
-
 ''' <summary>
 ''' Jobs that only a whole program run shows: the program started as a user starts it, under the
 ''' tests' X display, from its folder.
@@ -93,12 +91,7 @@ Public Class ProgramTests
     <Fact>
     Public Sub UnhandledExceptionIsLogged()
         ' With no centre row the login screen's Load throws.
-        Using con As New SqliteConnection("Data Source=" & Path.Combine(ProgramFolder, "AGCA_Client_DB.sdf"))
-            con.Open()
-            Using cmd As New SqliteCommand("DELETE FROM Cen_CenterInfo", con)
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        ExecuteOnDatabase("DELETE FROM Cen_CenterInfo")
         Dim strFolder As String = Path.Combine(ProgramFolder, "Bugs Report")
         Dim strLog As String = Path.Combine(strFolder, Now.Day & "-" & Now.Month & "-" & Now.Year & ".xml")
         File.Delete(strLog)

@@ -19,6 +19,54 @@ Module TestSetup
         objGlobalKeys = New AGCAkeys
     End Sub
 
+    ''' <summary>The program's default form instances.</summary>
+    Public ReadOnly Property Forms As JalriRix.My.MyProject.MyForms
+        Get
+            Return JalriRix.My.MyProject.Forms
+        End Get
+    End Property
+
+    ''' <summary>
+    ''' Answers the program's next message boxes, in order, with the given results; returns how
+    ''' many were answered so far.
+    ''' </summary>
+    Public Function AnswerMessageBoxes(ByVal ParamArray arrResults() As DialogResult) As Func(Of Integer)
+        Dim intAnswered As Integer = 0
+        Dim tmr As New Timer With {.Interval = 200}
+        AddHandler tmr.Tick, Sub()
+                                 For Each frm As Form In Application.OpenForms
+                                     If frm.GetType.Name = "MessageBoxForm" AndAlso frm.Visible AndAlso intAnswered < arrResults.Length Then
+                                         frm.DialogResult = arrResults(intAnswered)
+                                         intAnswered += 1
+                                         Exit For
+                                     End If
+                                 Next
+                                 If intAnswered = arrResults.Length Then tmr.Dispose()
+                             End Sub
+        tmr.Start()
+        Return Function() intAnswered
+    End Function
+
+    ''' <summary>Runs the program's message loop until the check holds (at most 20 s).</summary>
+    Public Function PumpUntil(ByVal check As Func(Of Boolean)) As Boolean
+        Dim datEnd As Date = Now.AddSeconds(20)
+        Do Until check() OrElse Now > datEnd
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Loop
+        Return check()
+    End Function
+
+    ''' <summary>Changes the shipped data the way a centre would, straight in the database file.</summary>
+    Public Sub ExecuteOnDatabase(ByVal strSQL As String)
+        Using con As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Path.Combine(ProgramFolder, "AGCA_Client_DB.sdf"))
+            con.Open()
+            Using cmd As New Mono.Data.Sqlite.SqliteCommand(strSQL, con)
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
     ''' <summary>Shows a form and lets its Load and Shown handlers run.</summary>
     Public Function Shown(Of T As Form)(ByVal frm As T) As T
         frm.Show()
