@@ -19,4 +19,22 @@ lang.SetValue("UILanguage", 1033); lang.SetValue("HelpLanguage", 1033);
 var intl = Microsoft.Win32.Registry.CurrentUser.CreateSubKey(@"Control Panel\International");
 intl.SetValue("sLanguage", "ENU"); intl.SetValue("sShortDate", "dd/MM/yyyy");
 ' | (! grep .)
-echo "registry entries written; program folder: $dir"
+echo "registry entries written"
+
+# 2. Drive paths. Under MONO_IOMAP=all, with the program's folder as working folder, Mono opens,
+#    creates and deletes "C:\x\y" as the nested path C:/x/y there, but tests the existence of a
+#    relative path by its literal name "C:\x\y". Each drive folder and file whose existence the
+#    program tests (its own strings in src/) gets a link of that literal name to the nested path.
+src=$(cd "$(dirname "$0")" && pwd)/src
+cd "$dir"
+mkdir -p C:
+link() { [ -L "$1" ] || ln -s "$2" "$1"; }
+for win in $(grep -ohP 'strDirectory( As String)? = "\K[cC]:\\[^"\\]+' "$src"/*.vb | sort -u); do
+    folder=${win#?:\\}
+    link "$win" "C:/$folder"
+    [ "${folder,,}" = "$folder" ] || link "C:/${folder,,}" "$folder"
+done
+grep -ohP 'FileExists\("\K[cC]:\\[^"]+' "$src"/*.vb | sort -u | while read -r win; do
+    link "$win" "C:/$(printf '%s' "${win#?:\\}" | tr '\\' /)"
+done
+echo "drive-path links made in $dir"

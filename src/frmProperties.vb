@@ -215,6 +215,8 @@ Partial Public Class frmProperties
             OutlookDB.GetContact(intContactID, objItem)
             SetFieldsText(objItem)
         Else : tabProperaties.TabPages.Remove(pagSummanry)
+            ' Mono leaves the page that moves into the removed selected page's place hidden.
+            pagName.Show()
         End If
 
     End Sub

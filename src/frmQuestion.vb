@@ -48,7 +48,7 @@ Public Class frmQuestion
 
         Me.Text = IIf(objGlobalCandidate.CAN_Language = Language.English, objGlobalExam.EXAM_ENGLISH_NAME, objGlobalExam.EXAM_ARABIC_NAME)
 
-        txtQuestionText.Rtf = Nothing
+        txtQuestionText.Clear()
 
         ' EXAM_TIME_DURATION is read as minutes after midnight, so it must be 0 to 59 to parse.
         ' For example, 45 gives 12:45:00 AM, and the countdown is the gap to datInitial, which
