@@ -34,10 +34,10 @@ Public Class FrmPropertiesGroup
     Private Sub btnSelectMembers_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSelectMembers.Click
         If objGlobalCandidate.CAN_Language = Language.English Then
             FrmTo.btnTo.Text = "Select->"
-            Me.Label1.Text = "Members"
+            FrmTo.Label1.Text = "Members"
         Else
             FrmTo.btnTo.Text = "اختيار -> "
-            Me.Label1.Text = "لاعضاء"
+            FrmTo.Label1.Text = "لاعضاء"
         End If
         FrmTo.btnCc.Visible = False
         FrmTo.btnBcc.Visible = False

@@ -113,4 +113,8 @@ Partial Public Class frmInternetMain
         NavigateWeb(cmbAddress.Text)
     End Sub
 
+    Private Sub CustomizeToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles CustomizeToolStripMenuItem.Click, cmnCustomize.Click
+        frmCustomizeInternetToolbar.ShowDialog()
+    End Sub
+
 End Class

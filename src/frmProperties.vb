@@ -479,9 +479,9 @@ Partial Public Class frmProperties
         Dim NormalEmail As New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point)
 
         If lstEmails.SelectedItems.Count = 1 Then
-            If lstEmails.SelectedIndices(0) <> 0 Then
-                lstEmails.Items(lstEmails.SelectedIndices(0)).Text = lstEmails.Items(lstEmails.SelectedIndices(0)).Text.Replace(" (Default E-Mail)", "")
-                lstEmails.Items(lstEmails.SelectedIndices(0)).Font = NormalEmail
+            If Not lstEmails.SelectedItems(0).Text.EndsWith(" (Default E-Mail)") Then
+                ' The old default (any row) loses its suffix and bold font.
+                For Each objRow As ListViewItem In lstEmails.Items : objRow.Text = objRow.Text.Replace(" (Default E-Mail)", "") : objRow.Font = NormalEmail : Next
                 If lstEmails.SelectedIndices.Count = 1 Then
                     Dim strEmail As String = lstEmails.Items(lstEmails.SelectedIndices(0)).Text
                     lstEmails.Items(lstEmails.SelectedIndices(0)).Text = strEmail & " (Default E-Mail)"
