@@ -33,7 +33,7 @@ Partial Public Class frmAddressBook
 
 
         'then make it SelectedNode to root node
-        SelectedNode = treeFolders.Nodes(0)
+        treeFolders.SelectedNode = treeFolders.Nodes(0)
 
 
     End Sub

@@ -4,8 +4,10 @@ Public Class frmFind
     Private strinfo As String
     Public intCurrentFolder As Integer
     Public intCurrentGroupe As Integer
-    Public strcolName2 As String
-    Public strcolName3 As String
+    ' The fields under result columns 2 and 3; the address book sets its own, other callers keep
+    ' these, which fit the columns' own headers (Business Phone, Home Phone).
+    Public strcolName2 As String = "cnt_BusinessPhone"
+    Public strcolName3 As String = "cnt_HomePhon"
 #Region " Methods "
     Private Sub SetAddress()
         lblAddress.Visible = True

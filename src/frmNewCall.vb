@@ -32,12 +32,11 @@ Public Class frmNewCall
             tableContcats.Rows.Add(row)
         Next
 
-        ' Setting DataSource can raise SelectedIndexChanged before ValueMember is set, while
-        ' SelectedValue is still a row and not the ID. The handler's Catch absorbs the failed
-        ' conversion.
-        comContacts.DataSource = tableContcats
+        ' ValueMember goes first: setting DataSource raises SelectedIndexChanged, which reads
+        ' SelectedValue as the ID to list the first contact's numbers.
         comContacts.ValueMember = "ID"
         comContacts.DisplayMember = "Name"
+        comContacts.DataSource = tableContcats
     End Sub
 
     Private Sub properties()

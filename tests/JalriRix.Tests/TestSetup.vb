@@ -1,4 +1,6 @@
-Imports System.Runtime.CompilerServices
+Imports System.Reflection
+Imports System.Runtime.InteropServices
+Imports Microsoft.VisualBasic.ApplicationServices
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -12,6 +14,7 @@ Module TestSetup
 
     ''' <summary>Removes the client database so the next use builds it again from its SQL.</summary>
     Public Sub FreshDatabase()
+        RunAsTheProgram()
         objGlobalCandidate = Nothing
         GC.Collect()
         GC.WaitForPendingFinalizers()
@@ -73,5 +76,50 @@ Module TestSetup
         Application.DoEvents()
         Return frm
     End Function
+
+    <DllImport("__Internal")>
+    Private Function mono_runtime_set_main_args(ByVal argc As Integer, <MarshalAs(UnmanagedType.LPArray, ArraySubType:=UnmanagedType.LPStr)> ByVal argv As String()) As Integer
+    End Function
+
+    ''' <summary>
+    ''' The exam strip finds its part classes in the entry assembly and the exam files beside the
+    ''' running program (Application.StartupPath, from the command line); in a test host neither is
+    ''' the program. The program's Main, run once here with its startup cancelled, makes it the entry
+    ''' assembly (Mono sets it as Main starts) without opening a window, and the command line is
+    ''' given the program as its first word.
+    ''' </summary>
+    Private Sub RunAsTheProgram()
+        Dim asmProgram As Assembly = GetType(PartsBase).Assembly
+        If Assembly.GetEntryAssembly() Is asmProgram Then Return
+        Dim app As WindowsFormsApplicationBase = asmProgram.GetType("JalriRix.My.MyProject").GetProperty("Application", BindingFlags.NonPublic Or BindingFlags.Static).GetValue(Nothing)
+        GetType(WindowsFormsApplicationBase).GetProperty("IsSingleInstance", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(app, False)
+        AddHandler app.Startup, Sub(sender As Object, e As StartupEventArgs) e.Cancel = True
+        AppDomain.CurrentDomain.ExecuteAssemblyByName(asmProgram.GetName())
+        Dim arrArgs As String() = Environment.GetCommandLineArgs()
+        arrArgs(0) = asmProgram.Location
+        mono_runtime_set_main_args(arrArgs.Length, arrArgs)
+    End Sub
+
+    ''' <summary>Does the work on the next visible form of type T (a modal dialog too).</summary>
+    Public Sub WhenShown(Of T As Form)(ByVal work As Action(Of T))
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 Dim frm As T = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(f) f.Visible)
+                                 If frm IsNot Nothing Then
+                                     tmr.Stop()
+                                     work(frm)
+                                 End If
+                             End Sub
+        lstWaiting.Add(tmr)
+        tmr.Start()
+    End Sub
+
+    Private ReadOnly lstWaiting As New List(Of Timer)
+
+    ''' <summary>Stops the WhenShown waits a test left.</summary>
+    Public Sub StopWaiting()
+        lstWaiting.ForEach(Sub(tmr) tmr.Dispose())
+        lstWaiting.Clear()
+    End Sub
 
 End Module
