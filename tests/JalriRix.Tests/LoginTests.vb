@@ -69,4 +69,21 @@ Public Class LoginTests
         Assert.Equal("exam-server.local", New Center().CEN_IP)
     End Sub
 
+    <Fact>
+    Public Sub FirstStartWithoutAddressAsksForIt()
+        ExecuteOnDatabase("UPDATE Cen_CenterInfo SET cen_ip = ''")
+        Dim strShown As String = Nothing
+        WhenShown(Of frmNetworkSetting)(Sub(frm)
+                                            strShown = frm.txtAdminName.Text
+                                            frm.txtAdminName.Text = "exam-server.local"
+                                            frm.btnSave.PerformClick()
+                                        End Sub)
+        Using frm = Shown(New frmLogin)
+            Assert.True(PumpUntil(Function() strShown IsNot Nothing))
+        End Using
+        StopWaiting()
+        Assert.Equal("", strShown)
+        Assert.Equal("exam-server.local", objGlobalCenter.CEN_IP)
+    End Sub
+
 End Class
