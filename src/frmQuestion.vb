@@ -822,6 +822,7 @@ Public Class frmQuestion
     ''' </summary>
     Private Sub EndOfficeProcesses()
         For Each poProcess As Process In Process.GetProcesses
+            Try
             If poProcess.ProcessName.ToUpper = "MSACCESS" Or _
             poProcess.ProcessName.ToUpper = "WINWORD" Or _
             poProcess.ProcessName.ToUpper = "EXCEL" Or _
@@ -833,10 +834,13 @@ Public Class frmQuestion
             poProcess.ProcessName.ToUpper = "MSOHELP" Then
                 poProcess.Kill()
             End If
+            Catch ex As InvalidOperationException ' the process ended while the list was read
+            End Try
         Next
     End Sub
     Private Function StillInProcess() As Boolean
         For Each poProcess As Process In Process.GetProcesses
+            Try
             If poProcess.ProcessName.ToUpper = "MSACCESS" Or _
             poProcess.ProcessName.ToUpper = "WINWORD" Or _
             poProcess.ProcessName.ToUpper = "EXCEL" Or _
@@ -848,6 +852,8 @@ Public Class frmQuestion
             poProcess.ProcessName.ToUpper = "MSOHELP" Then
                 Return True
             End If
+            Catch ex As InvalidOperationException ' the process ended while the list was read
+            End Try
         Next
         Return False
     End Function
