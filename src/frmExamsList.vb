@@ -49,11 +49,6 @@ Public Class frmExamsList
         End If
 
         Dim arrParts As ArrayList = GetExamParts()
-        ' frmQuestion cannot run an exam without parts, so the candidate stays on the list.
-        If arrParts.Count = 0 Then
-            TorvatecMessage.Show(objGlobalKeys.GetKey("8"), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-            Exit Sub
-        End If
 
         ' One unfinished history row per part; frmQuestion reads them with GetDataUnfinished.
         Dim adptExamHistory As New dsDataQueriesTableAdapters.Exam_HistoryTableAdapter

@@ -179,21 +179,15 @@ INSERT INTO Exam_Keys (key_id, key_ar, key_en, key_key_word) VALUES (1027, 'لا
 INSERT INTO Exam_Keys (key_id, key_ar, key_en, key_key_word) VALUES (1028, 'الرجاء كتابة اسم للمجموعة.', 'Please type a name for the group.', 'key_empty_groupName');
 INSERT INTO Exam_Keys (key_id, key_ar, key_en, key_key_word) VALUES (1029, 'حدث خطأ في الشبكة. الرجاء الاتصال بالمسؤول.', 'A network error has occurred. Please contact the administrator.', 'key_network_error');
 
--- Exams of the demo (Foundation) level, exam_lvl_id 2. The ids are the ones GlobalSetCurrentExam maps:
--- 1,7 Excel  3,8 Word  4,16 Internet  5,9 Access  6,10 PowerPoint  11,12 Windows  13,15 IT.
+-- Exams of the demo (Foundation) level, exam_lvl_id 2: those that run, each with its parts below (IT
+-- has none). The ids are the ones GlobalSetCurrentExam maps: 1 Excel  3 Word  4 Internet  5 Access
+-- 6 PowerPoint  13,15 IT.
 -- exam_time_duration is in minutes (1-59), exam_pass_mark out of 100.
 INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (1, 'Microsoft Excel 2010 (Form A)', 'مايكروسوفت إكسل 2010 (النموذج أ)', 80, 45, 3, 2);
-INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (7, 'Microsoft Excel 2010 (Form B)', 'مايكروسوفت إكسل 2010 (النموذج ب)', 80, 45, 3, 2);
 INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (3, 'Microsoft Word 2010 (Form A)', 'مايكروسوفت وورد 2010 (النموذج أ)', 80, 45, 3, 2);
-INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (8, 'Microsoft Word 2010 (Form B)', 'مايكروسوفت وورد 2010 (النموذج ب)', 80, 45, 3, 2);
 INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (4, 'Internet and E-mail (Form A)', 'الإنترنت والبريد الإلكتروني (النموذج أ)', 80, 30, 2, 2);
-INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (16, 'Internet and E-mail (Form B)', 'الإنترنت والبريد الإلكتروني (النموذج ب)', 80, 30, 2, 2);
 INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (5, 'Microsoft Access 2010 (Form A)', 'مايكروسوفت أكسس 2010 (النموذج أ)', 80, 45, 3, 2);
-INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (9, 'Microsoft Access 2010 (Form B)', 'مايكروسوفت أكسس 2010 (النموذج ب)', 80, 45, 3, 2);
 INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (6, 'Microsoft PowerPoint 2010 (Form A)', 'مايكروسوفت باوربوينت 2010 (النموذج أ)', 80, 45, 3, 2);
-INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (10, 'Microsoft PowerPoint 2010 (Form B)', 'مايكروسوفت باوربوينت 2010 (النموذج ب)', 80, 45, 3, 2);
-INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (11, 'Microsoft Windows (Form A)', 'مايكروسوفت ويندوز (النموذج أ)', 80, 30, 2, 2);
-INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (12, 'Microsoft Windows (Form B)', 'مايكروسوفت ويندوز (النموذج ب)', 80, 30, 2, 2);
 INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (13, 'IT Concepts (Form A)', 'مفاهيم تقنية المعلومات (النموذج أ)', 80, 30, 1, 2);
 INSERT INTO Exam_Exams_Info (exam_id, exam_english_name, exam_arabic_name, exam_pass_mark, exam_time_duration, exam_parts_no, exam_lvl_id) VALUES (15, 'IT Concepts (Form B)', 'مفاهيم تقنية المعلومات (النموذج ب)', 80, 30, 1, 2);
 

@@ -39,6 +39,11 @@ Public Class ITExamTests
         Assert.Equal("C100", objGlobalCandidate.CAN_Name)
         Assert.True(Forms.frmExamsList.Visible)
         Assert.Equal(New dsDataQueriesTableAdapters.Exam_Exams_InfoTableAdapter().GetDataByLevel(2).Rows.Count, Forms.frmExamsList.lstExams.Items.Count)
+        ' Each listed exam runs: IT from its questions, any other from its parts.
+        For Each rowExam As DataRowView In Forms.frmExamsList.lstExams.Items
+            Dim intExamID As Integer = rowExam("exam_id")
+            Assert.True(intExamID = 13 OrElse intExamID = 15 OrElse New dsDataQueriesTableAdapters.Exam_partsTableAdapter().GetDataByExam(intExamID, 2).Rows.Count > 0, "exam " & intExamID)
+        Next
     End Sub
 
     <Fact>
