@@ -69,7 +69,6 @@ Partial Public Class frmITExam
             timExamTimer.Enabled = False
             AgcaMessage.Show(objGlobalKeys.GetKey(4, AGCALanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterParent, False)
             FinishExam()
-            Me.Close()
         End If
 
         ' Minutes is still 1 at 1:59, so the red colour and blinking start below two minutes

@@ -183,7 +183,7 @@ Partial Class frmITExam
         Me.TableLayoutLegend.Name = "TableLayoutLegend"
         Me.TableLayoutLegend.RowCount = 4
         Me.TableLayoutLegend.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 24.0!))
-        Me.TableLayoutLegend.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 12.0!))
+        Me.TableLayoutLegend.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 17.0!))
         Me.TableLayoutLegend.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 17.0!))
         Me.TableLayoutLegend.RowStyles.Add(New System.Windows.Forms.RowStyle(System.Windows.Forms.SizeType.Absolute, 27.0!))
         Me.TableLayoutLegend.Size = New System.Drawing.Size(127, 55)
@@ -223,7 +223,7 @@ Partial Class frmITExam
         Me.lblAnswered.BackColor = System.Drawing.Color.Transparent
         Me.lblAnswered.Location = New System.Drawing.Point(99, 24)
         Me.lblAnswered.Name = "lblAnswered"
-        Me.lblAnswered.Size = New System.Drawing.Size(25, 12)
+        Me.lblAnswered.Size = New System.Drawing.Size(25, 17)
         Me.lblAnswered.TabIndex = 2
         Me.lblAnswered.Text = "0"
         Me.lblAnswered.TextAlign = System.Drawing.ContentAlignment.MiddleLeft

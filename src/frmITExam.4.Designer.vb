@@ -14,7 +14,7 @@ Partial Class frmITExam
         Me.btnNextQuestion.Cursor = System.Windows.Forms.Cursors.Hand
         Me.btnNextQuestion.ImeMode = System.Windows.Forms.ImeMode.NoControl
         Me.btnNextQuestion.Location = New System.Drawing.Point(116, 348)
-        Me.btnNextQuestion.Name = "btnSaveAnswer"
+        Me.btnNextQuestion.Name = "btnNextQuestion"
         Me.btnNextQuestion.OverrideDefault.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer), CType(CType(238, Byte), Integer))
         Me.btnNextQuestion.OverrideDefault.Back.Color2 = System.Drawing.Color.Silver
         Me.btnNextQuestion.OverrideDefault.Back.ColorStyle = ComponentFactory.Krypton.Toolkit.PaletteColorStyle.Solid

@@ -109,8 +109,10 @@ Public Class ITExamTests
         ' Each tick counts as one exam second; a fast timer runs the minute out.
         frm.timExamTimer.Interval = 1
         Dim answered = AnswerMessageBoxes(DialogResult.OK, DialogResult.No)
-        Assert.True(PumpUntil(Function() answered() = 2))
-        Assert.False(frm.timExamTimer.Enabled)
+        Assert.True(PumpUntil(Function() Not frm.timExamTimer.Enabled))
+        StopWaiting()
+        ' The time-out message only: no finish question over the result.
+        Assert.Equal(1, answered())
         Assert.True(Forms.frmResult.Visible)
         Assert.Equal("0", Forms.frmResult.lblMark.Text)
     End Sub

@@ -36,6 +36,7 @@ Module TestSetup
     Public Function AnswerMessageBoxes(ByVal ParamArray arrResults() As DialogResult) As Func(Of Integer)
         Dim intAnswered As Integer = 0
         Dim tmr As New Timer With {.Interval = 200}
+        lstWaiting.Add(tmr)
         AddHandler tmr.Tick, Sub()
                                  For Each frm As Form In Application.OpenForms
                                      If frm.GetType.Name = "MessageBoxForm" AndAlso frm.Visible AndAlso intAnswered < arrResults.Length Then
@@ -116,7 +117,7 @@ Module TestSetup
 
     Private ReadOnly lstWaiting As New List(Of Timer)
 
-    ''' <summary>Stops the WhenShown waits a test left.</summary>
+    ''' <summary>Stops the WhenShown and AnswerMessageBoxes waits a test left.</summary>
     Public Sub StopWaiting()
         lstWaiting.ForEach(Sub(tmr) tmr.Dispose())
         lstWaiting.Clear()
