@@ -23,8 +23,10 @@ echo "registry entries written"
 
 # 2. Drive paths. Under MONO_IOMAP=all, with the program's folder as working folder, Mono opens,
 #    creates and deletes "C:\x\y" as the nested path C:/x/y there, but tests the existence of a
-#    relative path by its literal name "C:\x\y". Each drive folder and file whose existence the
-#    program tests (its own strings in src/) gets a link of that literal name to the nested path.
+#    relative path by its literal name "C:\x\y". Each drive folder that the program tests (its own
+#    strings in src/) gets a link of that literal name to the nested path. The drive files whose
+#    existence it tests are listed in "drive files.txt": the Office stand-in gives a file it saves
+#    the listed names that are its path but for case (a link made before would exist unsaved).
 src=$(cd "$(dirname "$0")" && pwd)/src
 cd "$dir"
 mkdir -p C:
@@ -34,7 +36,5 @@ for win in $(grep -ohP 'strDirectory( As String)? = "\K[cC]:\\[^"\\]+' "$src"/*.
     link "$win" "C:/$folder"
     [ "${folder,,}" = "$folder" ] || link "C:/${folder,,}" "$folder"
 done
-grep -ohP 'FileExists\("\K[cC]:\\[^"]+' "$src"/*.vb | sort -u | while read -r win; do
-    link "$win" "C:/$(printf '%s' "${win#?:\\}" | tr '\\' /)"
-done
+grep -ohP 'FileExists\("\K[cC]:\\[^"]+' "$src"/*.vb | sort -u > "drive files.txt"
 echo "drive-path links made in $dir"

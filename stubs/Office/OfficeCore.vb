@@ -148,9 +148,19 @@ Namespace Global.Microsoft.Office.Core
             Return lines
         End Function
 
+        ''' <summary>Writes the file; a drive path also gets its literal names (README, Paths): each
+        ''' name in "drive files.txt" (the drive files that the program tests, listed by setup.sh)
+        ''' that is this path but for case, as on Windows, is made a link to the file written.</summary>
         Public Shared Sub WriteLines(ByVal path As String, ByVal lines As IEnumerable(Of String))
             System.IO.File.WriteAllText(path, String.Join(vbCrLf, lines) & vbCrLf, New System.Text.UTF8Encoding(False))
+            For Each literal As String In System.IO.File.ReadAllLines("drive files.txt")
+                If String.Equals(literal, path, StringComparison.OrdinalIgnoreCase) Then symlink(path.Replace("\", "/"), literal)
+            Next
         End Sub
+
+        <System.Runtime.InteropServices.DllImport("libc")>
+        Private Shared Function symlink(ByVal target As String, ByVal linkPath As String) As Integer
+        End Function
 
         ''' <summary>Escapes a value for one tab-separated field: \ tab CR LF.</summary>
         Public Shared Function Escape(ByVal s As String) As String

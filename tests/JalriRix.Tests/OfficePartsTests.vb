@@ -27,6 +27,10 @@ Public Class OfficePartsTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        ' The literal names the stand-in gave saved files (README, Paths) go with them.
+        For Each strName As String In File.ReadAllLines("drive files.txt")
+            File.Delete(strName)
+        Next
         For Each strFolder As String In arrFolders
             Directory.Delete(strFolder, True)
         Next
@@ -132,7 +136,10 @@ Public Class OfficePartsTests
         wsMarketing.Range("A5").Value = "Financial Manager"
         wsMarketing.Range("B5").Value = "R"
         wsMarketing.Columns.Range("A:A").ColumnWidth = 30
+        ' The save check that Part_22 makes is false until the workbook is saved under that name.
+        Assert.False(FileExists("c:\Valtezo\marketing models.xlsx"))
         objExcelApplication.Workbooks("Marketing Application.xlsx").SaveAs("C:\Valtezo\marketing models.xlsx")
+        Assert.True(FileExists("c:\Valtezo\marketing models.xlsx"))
 
         AssertAllRight(CorrectPart(22), 139, 144)
     End Sub
