@@ -76,7 +76,6 @@ Namespace Global.ComponentFactory.Krypton.Toolkit
         Office2007Blue
         Office2007Silver
         Office2010Blue
-        Custom
     End Enum
 
     Public Enum ButtonStyle
@@ -96,7 +95,6 @@ Namespace Global.ComponentFactory.Krypton.Toolkit
     Public Enum InheritBool
         Inherit = -1
         [True]
-        [False]
     End Enum
 
     ' ---- state triples: Back / Border / Content.ShortText ----

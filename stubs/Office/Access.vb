@@ -54,15 +54,6 @@ Namespace Global.Microsoft.Office.Interop.Access
         Public Function CurrentDb() As Global.dao.Database
             Return current
         End Function
-
-        Public Sub Quit(Optional ByVal [Option] As Object = Nothing)
-            CloseCurrentDatabase()
-            Visible = False
-        End Sub
-    End Class
-
-    Public Class ApplicationClass
-        Inherits Application
     End Class
 
     Public Class CurrentProject
@@ -196,14 +187,9 @@ Namespace Global.dao
 
     Public Class Workspaces
         Inherits DaoCollection(Of Workspace)
-
-        Protected Overrides Function KeyOf(ByVal item As Workspace) As String
-            Return item.Name
-        End Function
     End Class
 
     Public Class Workspace
-        Public ReadOnly Property Name As String = "#Default Workspace#"
         Public ReadOnly Property Databases As New Databases
     End Class
 
@@ -284,9 +270,6 @@ Namespace Global.dao
                 Return defs
             End Get
         End Property
-
-        Public Sub Close()
-        End Sub
     End Class
 
     Public Class TableDefs

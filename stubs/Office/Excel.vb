@@ -13,37 +13,28 @@
 '       italic=1, underline (XlUnderlineStyle number), size, color (RGB number), font,
 '       border (XlLineStyle of the cell's edges), fill (Interior.ColorIndex).
 ' A file that does not start with a "sheet" line is read as tab-delimited text (comma-delimited for
-' .csv): one worksheet named after the file, one row per line. Save/SaveAs always write the layout.
+' .csv): one worksheet named after the file, one row per line. SaveAs always writes the layout.
 
 Imports Microsoft.Office.Core
 
 Namespace Global.Microsoft.Office.Interop.Excel
 
     Public Enum XlWindowState
-        xlMaximized = -4137
-        xlMinimized = -4140
         xlNormal = -4143
     End Enum
 
     Public Enum XlLineStyle
         xlLineStyleNone = -4142
         xlContinuous = 1
-        xlDash = -4115
-        xlDot = -4118
-        xlDouble = -4119
     End Enum
 
     Public Enum XlUnderlineStyle
         xlUnderlineStyleNone = -4142
         xlUnderlineStyleSingle = 2
-        xlUnderlineStyleDouble = -4119
-        xlUnderlineStyleSingleAccounting = 4
-        xlUnderlineStyleDoubleAccounting = 5
     End Enum
 
     Public Enum XlColorIndex
         xlColorIndexNone = -4142
-        xlColorIndexAutomatic = -4105
     End Enum
 
     Public Class Application
@@ -53,29 +44,9 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Public Property Top As Double
         Public Property Width As Double
         Public Property Height As Double
-        Public Property DisplayAlerts As Boolean = True
         Public ReadOnly Property CommandBars As New CommandBars
         Public ReadOnly Property Workbooks As New Workbooks
         Public ReadOnly Property ActiveWindow As New Window
-
-        Public ReadOnly Property ActiveWorkbook As Workbook
-            Get
-                Return Workbooks.Active
-            End Get
-        End Property
-
-        Public ReadOnly Property ActiveSheet As Worksheet
-            Get
-                Return If(Workbooks.Active Is Nothing, Nothing, Workbooks.Active.ActiveSheet)
-            End Get
-        End Property
-
-        Public Sub Quit()
-            For Each wb As Workbook In Workbooks
-                wb.Close()
-            Next
-            Visible = False
-        End Sub
     End Class
 
     Public Class ApplicationClass
@@ -90,8 +61,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
     Public Class Workbooks
         Inherits StandInCollection(Of Workbook)
 
-        Friend Active As Workbook
-
         Protected Overrides Function KeyOf(ByVal item As Workbook) As String
             Return item.Name
         End Function
@@ -100,50 +69,27 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Public Function Open(ByVal Filename As String, Optional ByVal UpdateLinks As Object = Nothing,
                              Optional ByVal [ReadOnly] As Object = Nothing) As Workbook
             For Each w As Workbook In Items
-                If String.Equals(w.FullName, Filename, StringComparison.OrdinalIgnoreCase) Then Active = w : Return w
+                If String.Equals(w.FullName, Filename, StringComparison.OrdinalIgnoreCase) Then Return w
             Next
-            Dim wb As New Workbook(Me)
+            Dim wb As New Workbook()
             wb.Load(Filename)
             AddItem(wb)
-            Active = wb
             Return wb
         End Function
-
-        Public Function Add() As Workbook
-            Dim wb As New Workbook(Me)
-            wb.Worksheets.AddSheet("Sheet1")
-            AddItem(wb)
-            Active = wb
-            Return wb
-        End Function
-
-        Friend Sub Closed(ByVal wb As Workbook)
-            RemoveItem(wb)
-            If Active Is wb Then Active = If(Count > 0, Me(Count), Nothing)
-        End Sub
     End Class
 
     Public Class Workbook
         Private Shared newCount As Integer
-        Private ReadOnly owner As Workbooks
         Private savedText As String
-        Friend ActiveSheet As Worksheet
 
         Public ReadOnly Property FullName As String
         Public ReadOnly Property Worksheets As Sheets
 
-        Friend Sub New(ByVal books As Workbooks)
-            owner = books
+        Friend Sub New()
             Worksheets = New Sheets(Me)
             newCount += 1
             FullName = "Book" & newCount
         End Sub
-
-        Public ReadOnly Property Sheets As Sheets
-            Get
-                Return Worksheets
-            End Get
-        End Property
 
         Public ReadOnly Property Name As String
             Get
@@ -151,28 +97,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        Public ReadOnly Property Path As String
-            Get
-                Return StandInFile.Folder(FullName)
-            End Get
-        End Property
-
         Public Sub Activate()
-            If owner IsNot Nothing Then owner.Active = Me
-        End Sub
-
-        ''' <summary>True when the contents equal what was last opened or saved.</summary>
-        Public Property Saved As Boolean
-            Get
-                Return savedText IsNot Nothing AndAlso savedText = String.Join(vbLf, Layout())
-            End Get
-            Set(ByVal value As Boolean)
-                savedText = If(value, String.Join(vbLf, Layout()), Nothing)
-            End Set
-        End Property
-
-        Public Sub Save()
-            SaveAs(FullName)
         End Sub
 
         Public Sub SaveAs(ByVal Filename As Object, Optional ByVal FileFormat As Object = Nothing)
@@ -180,11 +105,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
             StandInFile.WriteLines(CStr(Filename), lines)
             _FullName = CStr(Filename)
             savedText = String.Join(vbLf, lines)
-        End Sub
-
-        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
-            If SaveChanges IsNot Nothing AndAlso CBool(SaveChanges) Then Save()
-            If owner IsNot Nothing Then owner.Closed(Me)
         End Sub
 
         Friend Sub Load(ByVal path As String)
@@ -259,12 +179,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Friend Function AddSheet(ByVal name As String) As Worksheet
             Dim ws As New Worksheet(book, name)
             AddItem(ws)
-            If book.ActiveSheet Is Nothing Then book.ActiveSheet = ws
             Return ws
-        End Function
-
-        Public Function Add() As Worksheet
-            Return AddSheet("Sheet" & (Count + 1))
         End Function
     End Class
 
@@ -281,7 +196,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
         End Sub
 
         Public Sub Activate()
-            book.ActiveSheet = Me
             book.Activate()
         End Sub
 
@@ -292,7 +206,7 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Get
         End Property
 
-        ''' <summary>Every cell of the sheet; Cells(row, column) is one cell.</summary>
+        ''' <summary>Every cell of the sheet.</summary>
         Public ReadOnly Property Cells As Range
             Get
                 Return New Range(Me, 1, 1, SheetLimits.MaxRow, SheetLimits.MaxColumn)
@@ -300,12 +214,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
         End Property
 
         Public ReadOnly Property Columns As Range
-            Get
-                Return Cells
-            End Get
-        End Property
-
-        Public ReadOnly Property Rows As Range
             Get
                 Return Cells
             End Get
@@ -423,33 +331,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
             r1 = Math.Min(row1, row2) : r2 = Math.Max(row1, row2)
             c1 = Math.Min(col1, col2) : c2 = Math.Max(col1, col2)
         End Sub
-
-        Public ReadOnly Property Worksheet As Worksheet
-            Get
-                Return sheet
-            End Get
-        End Property
-
-        Public ReadOnly Property Row As Integer
-            Get
-                Return r1
-            End Get
-        End Property
-
-        Public ReadOnly Property Column As Integer
-            Get
-                Return c1
-            End Get
-        End Property
-
-        ''' <summary>Cells(row, column), counted from this range's top-left cell.</summary>
-        Default Public ReadOnly Property Item(ByVal RowIndex As Object, Optional ByVal ColumnIndex As Object = Nothing) As Range
-            Get
-                Dim r As Integer = r1 + CInt(RowIndex) - 1
-                Dim c As Integer = c1 + If(ColumnIndex Is Nothing, 0, CInt(ColumnIndex) - 1)
-                Return New Range(sheet, r, c, r, c)
-            End Get
-        End Property
 
         ''' <summary>A range by address or between two cells, relative to this range's top-left cell.</summary>
         Public ReadOnly Property Range(ByVal Cell1 As Object, Optional ByVal Cell2 As Object = Nothing) As Range
@@ -605,12 +486,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Friend Function Read(ByVal pick As Func(Of Cell, Object)) As Object
             Return Common(pick)
         End Function
-
-        Public Sub [Select]()
-        End Sub
-
-        Public Sub Activate()
-        End Sub
     End Class
 
     Public Class Font
@@ -626,15 +501,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Get
             Set(ByVal v As Object)
                 rng.ForEachCell(Sub(c) c.Bold = CBool(v))
-            End Set
-        End Property
-
-        Public Property Italic As Object
-            Get
-                Return rng.Read(Function(c) c.Italic)
-            End Get
-            Set(ByVal v As Object)
-                rng.ForEachCell(Sub(c) c.Italic = CBool(v))
             End Set
         End Property
 
@@ -664,15 +530,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End Get
             Set(ByVal v As Object)
                 rng.ForEachCell(Sub(c) c.Color = CDbl(v))
-            End Set
-        End Property
-
-        Public Property Name As Object
-            Get
-                Return rng.Read(Function(c) c.FontName)
-            End Get
-            Set(ByVal v As Object)
-                rng.ForEachCell(Sub(c) c.FontName = CStr(v))
             End Set
         End Property
     End Class

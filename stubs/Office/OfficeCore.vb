@@ -9,45 +9,24 @@ Namespace Global.Microsoft.Office.Core
     Public Enum MsoTriState
         msoTrue = -1
         msoFalse = 0
-        msoCTrue = 1
-        msoTriStateMixed = -2
-        msoTriStateToggle = -3
     End Enum
 
     Public Enum MsoOrientation
-        msoOrientationMixed = -2
         msoOrientationHorizontal = 1
-        msoOrientationVertical = 2
     End Enum
 
-    ''' <summary>Application.CommandBars: the program's menus. The stand-in has no menus of its own;
-    ''' the collection holds whatever bars are added to it.</summary>
+    ''' <summary>Application.CommandBars: the program's menus. The stand-in has no menus, so the
+    ''' collection stays empty.</summary>
     Public Class CommandBars
         Inherits StandInCollection(Of CommandBar)
-        Public Function Add(Optional ByVal Name As String = "") As CommandBar
-            Dim bar As New CommandBar With {.Name = Name}
-            Items.Add(bar)
-            Return bar
-        End Function
-        Protected Overrides Function KeyOf(ByVal item As CommandBar) As String
-            Return item.Name
-        End Function
     End Class
 
     Public Class CommandBar
-        Public Property Name As String = ""
-        Public Property Enabled As Boolean = True
-        Public Property Visible As Boolean = True
         Public ReadOnly Property Controls As New CommandBarControls
     End Class
 
     Public Class CommandBarControls
         Inherits StandInCollection(Of CommandBarControl)
-        Public Function Add(Optional ByVal Id As Integer = 1, Optional ByVal Caption As String = "") As CommandBarControl
-            Dim ctl As New CommandBarControl With {.Id = Id, .Caption = Caption}
-            Items.Add(ctl)
-            Return ctl
-        End Function
         Protected Overrides Function KeyOf(ByVal item As CommandBarControl) As String
             Return item.Caption
         End Function
@@ -57,7 +36,6 @@ Namespace Global.Microsoft.Office.Core
         Public Property Id As Integer
         Public Property Caption As String = ""
         Public Property Enabled As Boolean = True
-        Public Property Visible As Boolean = True
         Public ReadOnly Property Controls As New CommandBarControls
     End Class
 
@@ -132,13 +110,6 @@ Namespace Global.Microsoft.Office.Core
             If fullName Is Nothing Then Return ""
             Dim i As Integer = Math.Max(fullName.LastIndexOf("\"c), fullName.LastIndexOf("/"c))
             Return fullName.Substring(i + 1)
-        End Function
-
-        Public Shared Function Folder(ByVal fullName As String) As String
-            If fullName Is Nothing Then Return ""
-            Dim i As Integer = Math.Max(fullName.LastIndexOf("\"c), fullName.LastIndexOf("/"c))
-            If i < 0 Then Return ""
-            Return fullName.Substring(0, i)
         End Function
 
         Public Shared Function ReadLines(ByVal path As String) As List(Of String)

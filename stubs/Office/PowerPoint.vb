@@ -12,7 +12,7 @@
 '   footer <n> <text>           the slide's HeadersFooters.Footer Visible and Text
 '   shape <name> [text]         a shape on the slide; with a text field it has a text frame
 ' A file that does not start with one of these keywords is read as plain text: one slide per line,
-' holding one text shape "Title 1". Save/SaveAs write the layout.
+' holding one text shape "Title 1". SaveAs writes the layout.
 
 Imports Microsoft.Office.Core
 
@@ -20,8 +20,6 @@ Namespace Global.Microsoft.Office.Interop.PowerPoint
 
     Public Enum PpWindowState
         ppWindowNormal = 1
-        ppWindowMinimized = 2
-        ppWindowMaximized = 3
     End Enum
 
     Public Class Application
@@ -34,20 +32,7 @@ Namespace Global.Microsoft.Office.Interop.PowerPoint
         Public ReadOnly Property CommandBars As New CommandBars
         Public ReadOnly Property Presentations As New Presentations
 
-        Public ReadOnly Property ActivePresentation As Presentation
-            Get
-                Return Presentations.Active
-            End Get
-        End Property
-
         Public Sub Activate()
-        End Sub
-
-        Public Sub Quit()
-            For Each p As Presentation In Presentations
-                p.Close()
-            Next
-            Visible = MsoTriState.msoFalse
         End Sub
     End Class
 
@@ -58,8 +43,6 @@ Namespace Global.Microsoft.Office.Interop.PowerPoint
     Public Class Presentations
         Inherits StandInCollection(Of Presentation)
 
-        Friend Active As Presentation
-
         Protected Overrides Function KeyOf(ByVal item As Presentation) As String
             Return item.Name
         End Function
@@ -68,29 +51,15 @@ Namespace Global.Microsoft.Office.Interop.PowerPoint
         Public Function Open(ByVal FileName As String, Optional ByVal [ReadOnly] As MsoTriState = MsoTriState.msoFalse,
                              Optional ByVal Untitled As MsoTriState = MsoTriState.msoFalse,
                              Optional ByVal WithWindow As MsoTriState = MsoTriState.msoTrue) As Presentation
-            Dim p As New Presentation(Me)
+            Dim p As New Presentation()
             p.Load(FileName, Untitled <> MsoTriState.msoFalse)
             AddItem(p)
-            Active = p
             Return p
         End Function
-
-        Public Function Add(Optional ByVal WithWindow As MsoTriState = MsoTriState.msoTrue) As Presentation
-            Dim p As New Presentation(Me)
-            AddItem(p)
-            Active = p
-            Return p
-        End Function
-
-        Friend Sub Closed(ByVal p As Presentation)
-            RemoveItem(p)
-            If Active Is p Then Active = If(Count > 0, Me(Count), Nothing)
-        End Sub
     End Class
 
     Public Class Presentation
         Private Shared newCount As Integer
-        Private ReadOnly owner As Presentations
         Private savedText As String
         Friend NextSlideId As Integer = 256
 
@@ -100,8 +69,7 @@ Namespace Global.Microsoft.Office.Interop.PowerPoint
         Public ReadOnly Property PageSetup As New PageSetup
         Public ReadOnly Property SlideMaster As New Master
 
-        Friend Sub New(ByVal list As Presentations)
-            owner = list
+        Friend Sub New()
             Slides = New Slides(Me)
             newCount += 1
             FullName = "Presentation" & newCount
@@ -110,12 +78,6 @@ Namespace Global.Microsoft.Office.Interop.PowerPoint
         Public ReadOnly Property Name As String
             Get
                 Return StandInFile.FileName(FullName)
-            End Get
-        End Property
-
-        Public ReadOnly Property Path As String
-            Get
-                Return StandInFile.Folder(FullName)
             End Get
         End Property
 
@@ -136,19 +98,11 @@ Namespace Global.Microsoft.Office.Interop.PowerPoint
             _TemplateName = n
         End Sub
 
-        Public Sub Save()
-            SaveAs(FullName)
-        End Sub
-
         Public Sub SaveAs(ByVal FileName As String, Optional ByVal FileFormat As Object = Nothing, Optional ByVal EmbedTrueTypeFonts As Object = Nothing)
             Dim lines As List(Of String) = Layout()
             StandInFile.WriteLines(FileName, lines)
             _FullName = FileName
             savedText = String.Join(vbLf, lines)
-        End Sub
-
-        Public Sub Close()
-            If owner IsNot Nothing Then owner.Closed(Me)
         End Sub
 
         Friend Sub Load(ByVal path As String, ByVal untitled As Boolean)

@@ -3,7 +3,7 @@
 ' with only the members the program uses.
 '
 ' Document file form: plain text, one paragraph per line (UTF-8; CR, LF or CRLF line ends).
-' Documents.Open reads it; Save/SaveAs write the paragraph texts back the same way. Formatting
+' Documents.Open reads it; SaveAs writes the paragraph texts back the same way. Formatting
 ' (alignment, indents, line spacing, font) is held in memory only, as a plain-text file cannot
 ' carry it. The stand-in has no spelling checker, so SpellingErrors is always empty, and a plain
 ' text file has no tables, so Tables is empty.
@@ -15,37 +15,21 @@ Namespace Global.Microsoft.Office.Interop.Word
     Public Enum WdParagraphAlignment
         wdAlignParagraphLeft = 0
         wdAlignParagraphCenter = 1
-        wdAlignParagraphRight = 2
         wdAlignParagraphJustify = 3
-        wdAlignParagraphDistribute = 4
-        wdAlignParagraphJustifyMed = 5
-        wdAlignParagraphJustifyHi = 7
-        wdAlignParagraphJustifyLow = 8
-        wdAlignParagraphThaiJustify = 9
     End Enum
 
     Public Enum WdUnderline
         wdUnderlineNone = 0
         wdUnderlineSingle = 1
-        wdUnderlineWords = 2
-        wdUnderlineDouble = 3
-        wdUnderlineDotted = 4
-        wdUnderlineThick = 6
     End Enum
 
     Public Enum WdLineSpacing
         wdLineSpaceSingle = 0
-        wdLineSpace1pt5 = 1
         wdLineSpaceDouble = 2
-        wdLineSpaceAtLeast = 3
-        wdLineSpaceExactly = 4
-        wdLineSpaceMultiple = 5
     End Enum
 
     Public Enum WdWindowState
         wdWindowStateNormal = 0
-        wdWindowStateMaximize = 1
-        wdWindowStateMinimize = 2
     End Enum
 
     Public Enum WdConstants
@@ -66,33 +50,14 @@ Namespace Global.Microsoft.Office.Interop.Word
             Documents = New Documents(Me)
         End Sub
 
-        ''' <summary>The document last opened, added or activated; Nothing when none is open.</summary>
-        Public ReadOnly Property ActiveDocument As Document
-            Get
-                Return Documents.Active
-            End Get
-        End Property
-
         Public Sub Activate()
         End Sub
-
-        Public Sub Quit(Optional ByVal SaveChanges As Object = Nothing)
-            For Each doc As Document In Documents
-                doc.Close()
-            Next
-            Visible = False
-        End Sub
-    End Class
-
-    Public Class ApplicationClass
-        Inherits Application
     End Class
 
     Public Class Documents
         Inherits StandInCollection(Of Document)
 
         Private ReadOnly app As Application
-        Friend Active As Document
 
         Friend Sub New(ByVal owner As Application)
             app = owner
@@ -107,34 +72,18 @@ Namespace Global.Microsoft.Office.Interop.Word
                              Optional ByVal [ReadOnly] As Object = Nothing) As Document
             Dim path As String = CStr(FileName)
             For Each d As Document In Items
-                If String.Equals(d.FullName, path, StringComparison.OrdinalIgnoreCase) Then Active = d : Return d
+                If String.Equals(d.FullName, path, StringComparison.OrdinalIgnoreCase) Then Return d
             Next
             Dim doc As New Document()
             doc.Load(path)
-            doc.Owner = Me
             AddItem(doc)
-            Active = doc
             Return doc
         End Function
-
-        Public Function Add() As Document
-            Dim doc As New Document()
-            doc.Owner = Me
-            AddItem(doc)
-            Active = doc
-            Return doc
-        End Function
-
-        Friend Sub Closed(ByVal doc As Document)
-            RemoveItem(doc)
-            If Active Is doc Then Active = If(Count > 0, Me(Count), Nothing)
-        End Sub
     End Class
 
     Public Class Document
         Private Shared newCount As Integer
         Private savedText As String
-        Friend Owner As Documents
 
         Public ReadOnly Property Paragraphs As Paragraphs
         Public ReadOnly Property FullName As String
@@ -169,12 +118,6 @@ Namespace Global.Microsoft.Office.Interop.Word
             End Get
         End Property
 
-        Public ReadOnly Property Path As String
-            Get
-                Return StandInFile.Folder(FullName)
-            End Get
-        End Property
-
         ''' <summary>The whole text of the document.</summary>
         Public ReadOnly Property Content As Range
             Get
@@ -188,49 +131,19 @@ Namespace Global.Microsoft.Office.Interop.Word
             End Get
         End Property
 
-        ''' <summary>True when the text equals what was last opened or saved.</summary>
-        Public Property Saved As Boolean
-            Get
-                Return savedText IsNot Nothing AndAlso savedText = PlainText()
-            End Get
-            Set(ByVal value As Boolean)
-                savedText = If(value, PlainText(), Nothing)
-            End Set
-        End Property
-
-        Public Sub Save()
-            SaveAs(FullName)
-        End Sub
-
         Public Sub SaveAs(ByVal FileName As Object, Optional ByVal FileFormat As Object = Nothing)
             Dim path As String = CStr(FileName)
             StandInFile.WriteLines(path, Paragraphs.Cast(Of Paragraph)().Select(Function(p) p.PlainText))
             _FullName = path
             savedText = PlainText()
         End Sub
-
-        Public Sub SaveAs2(ByVal FileName As Object, Optional ByVal FileFormat As Object = Nothing)
-            SaveAs(FileName, FileFormat)
-        End Sub
-
-        Public Sub Activate()
-            If Owner IsNot Nothing Then Owner.Active = Me
-        End Sub
-
-        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
-            If SaveChanges IsNot Nothing AndAlso CBool(SaveChanges) Then Save()
-            If Owner IsNot Nothing Then Owner.Closed(Me)
-            Owner = Nothing
-        End Sub
     End Class
 
-    ''' <summary>Paragraph formatting; a Paragraph is its own Format.</summary>
+    ''' <summary>Paragraph formatting, which a Paragraph inherits.</summary>
     Public Class ParagraphFormat
         Public Property Alignment As WdParagraphAlignment = WdParagraphAlignment.wdAlignParagraphLeft
         ''' <summary>In points.</summary>
         Public Property LeftIndent As Single
-        Public Property RightIndent As Single
-        Public Property FirstLineIndent As Single
         Public Property LineSpacingRule As WdLineSpacing = WdLineSpacing.wdLineSpaceSingle
     End Class
 
@@ -253,17 +166,10 @@ Namespace Global.Microsoft.Office.Interop.Word
             End Get
         End Property
 
-        Public ReadOnly Property Format As ParagraphFormat
-            Get
-                Return Me
-            End Get
-        End Property
-
         ''' <summary>A new paragraph with the same formatting and the given text.</summary>
         Friend Function CloneWith(ByVal text As String) As Paragraph
             Dim p As New Paragraph(doc, text)
-            p.Alignment = Alignment : p.LeftIndent = LeftIndent : p.RightIndent = RightIndent
-            p.FirstLineIndent = FirstLineIndent : p.LineSpacingRule = LineSpacingRule
+            p.Alignment = Alignment : p.LeftIndent = LeftIndent : p.LineSpacingRule = LineSpacingRule
             p.CharFormat.CopyFrom(CharFormat)
             Return p
         End Function
@@ -371,10 +277,8 @@ Namespace Global.Microsoft.Office.Interop.Word
 
     Public Class Font
         Private ReadOnly targets As List(Of Font)
-        Private mBold, mItalic, mShadow As Integer
+        Private mShadow As Integer
         Private mUnderline As WdUnderline = WdUnderline.wdUnderlineNone
-        Private mSize As Single = 11
-        Private mName As String = "Calibri"
 
         Public Sub New()
         End Sub
@@ -384,8 +288,7 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Sub
 
         Friend Sub CopyFrom(ByVal f As Font)
-            mBold = f.mBold : mItalic = f.mItalic : mShadow = f.mShadow
-            mUnderline = f.mUnderline : mSize = f.mSize : mName = f.mName
+            mShadow = f.mShadow : mUnderline = f.mUnderline
         End Sub
 
         Private Function Read(ByVal pick As Func(Of Font, Object)) As Object
@@ -400,24 +303,6 @@ Namespace Global.Microsoft.Office.Interop.Word
         End Sub
 
         ''' <summary>-1 (True) or 0.</summary>
-        Public Property Bold As Integer
-            Get
-                Return CInt(Read(Function(f) f.mBold))
-            End Get
-            Set(ByVal value As Integer)
-                Write(Sub(f) f.mBold = If(value <> 0, -1, 0))
-            End Set
-        End Property
-
-        Public Property Italic As Integer
-            Get
-                Return CInt(Read(Function(f) f.mItalic))
-            End Get
-            Set(ByVal value As Integer)
-                Write(Sub(f) f.mItalic = If(value <> 0, -1, 0))
-            End Set
-        End Property
-
         Public Property Shadow As Integer
             Get
                 Return CInt(Read(Function(f) f.mShadow))
@@ -435,25 +320,6 @@ Namespace Global.Microsoft.Office.Interop.Word
                 Write(Sub(f) f.mUnderline = value)
             End Set
         End Property
-
-        Public Property Size As Single
-            Get
-                Return CSng(Read(Function(f) f.mSize))
-            End Get
-            Set(ByVal value As Single)
-                Write(Sub(f) f.mSize = value)
-            End Set
-        End Property
-
-        Public Property Name As String
-            Get
-                Dim v As Object = Read(Function(f) f.mName)
-                Return If(TypeOf v Is String, CStr(v), "")
-            End Get
-            Set(ByVal value As String)
-                Write(Sub(f) f.mName = value)
-            End Set
-        End Property
     End Class
 
     ''' <summary>Searches the text of the range it came from; each Execute moves past the last match.</summary>
@@ -467,15 +333,13 @@ Namespace Global.Microsoft.Office.Interop.Word
 
         Public Property Text As String = ""
         Public Property Forward As Boolean = True
-        Public Property MatchCase As Boolean
         Public Property Found As Boolean
 
         Public Function Execute(Optional ByVal FindText As Object = Nothing) As Boolean
             If FindText IsNot Nothing Then Text = CStr(FindText)
             Found = False
             If Text <> "" AndAlso position <= source.Length Then
-                Dim i As Integer = source.IndexOf(Text, position,
-                    If(MatchCase, StringComparison.Ordinal, StringComparison.OrdinalIgnoreCase))
+                Dim i As Integer = source.IndexOf(Text, position, StringComparison.OrdinalIgnoreCase)
                 If i >= 0 Then
                     Found = True
                     position = i + Text.Length

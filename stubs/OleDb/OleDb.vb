@@ -9,9 +9,6 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbConnection
         Inherits Global.JalriRix.SqliteBridgeConnection
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(connectionString As String)
             Me.ConnectionString = connectionString
         End Sub
@@ -31,9 +28,6 @@ Namespace Global.System.Data.OleDb
     Public Class OleDbCommand
         Inherits Global.JalriRix.SqliteBridgeCommand
 
-        Public Sub New()
-        End Sub
-
         Public Sub New(commandText As String)
             Me.CommandText = commandText
         End Sub
@@ -50,14 +44,6 @@ Namespace Global.System.Data.OleDb
 
     Public Class OleDbParameter
         Inherits Global.JalriRix.SqliteBridgeParameter
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(parameterName As String, value As Object)
-            Me.ParameterName = parameterName
-            Me.Value = value
-        End Sub
     End Class
 
     Public Class OleDbDataAdapter
@@ -79,8 +65,8 @@ Namespace Global.System.Data.OleDb
         End Sub
     End Class
 
-    ''' <summary>Builds the INSERT, UPDATE and DELETE for a one-table SELECT with a key column, through
-    ''' Mono.Data.Sqlite's command builder.</summary>
+    ''' <summary>Builds the UPDATE for a one-table SELECT with a key column, through Mono.Data.Sqlite's
+    ''' command builder.</summary>
     Public Class OleDbCommandBuilder
         Private ReadOnly _adapter As OleDbDataAdapter
 
@@ -88,16 +74,8 @@ Namespace Global.System.Data.OleDb
             _adapter = adapter
         End Sub
 
-        Public Function GetInsertCommand() As OleDbCommand
-            Return Build(Function(b) b.GetInsertCommand())
-        End Function
-
         Public Function GetUpdateCommand() As OleDbCommand
             Return Build(Function(b) b.GetUpdateCommand())
-        End Function
-
-        Public Function GetDeleteCommand() As OleDbCommand
-            Return Build(Function(b) b.GetDeleteCommand())
         End Function
 
         Private Function Build(make As Func(Of Global.Mono.Data.Sqlite.SqliteCommandBuilder, Global.Mono.Data.Sqlite.SqliteCommand)) As OleDbCommand

@@ -7,13 +7,6 @@ Namespace Global.System.Data.SqlServerCe
     Public Class SqlCeConnection
         Inherits Global.JalriRix.SqliteBridgeConnection
 
-        Public Sub New()
-        End Sub
-
-        Public Sub New(connectionString As String)
-            Me.ConnectionString = connectionString
-        End Sub
-
         Protected Friend Overrides ReadOnly Property AccessDialect As Boolean
             Get
                 Return False
@@ -29,14 +22,6 @@ Namespace Global.System.Data.SqlServerCe
         Inherits Global.JalriRix.SqliteBridgeCommand
 
         Public Property Transaction As SqlCeTransaction
-
-        Public Sub New()
-        End Sub
-
-        Public Sub New(commandText As String, connection As SqlCeConnection)
-            Me.CommandText = commandText
-            Me.Connection = connection
-        End Sub
 
         Protected Friend Overrides Function NewParameter() As Global.JalriRix.SqliteBridgeParameter
             Return New SqlCeParameter()

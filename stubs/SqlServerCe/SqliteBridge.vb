@@ -309,14 +309,6 @@ Public MustInherit Class SqliteBridgeCommand
         Return Run(Function(c) c.ExecuteNonQuery())
     End Function
 
-    Public Function ExecuteScalar() As Object
-        Return Run(Function(c) c.ExecuteScalar())
-    End Function
-
-    Public Function ExecuteReader() As DbDataReader
-        Return Run(Function(c) CType(c.ExecuteReader(), DbDataReader))
-    End Function
-
     Private Function Run(Of T)(work As Func(Of SqliteCommand, T)) As T
         Try
             Return work(ToNative())

@@ -2,9 +2,9 @@
 ' program does not have here: Mono's WebBrowser has no engine, shows nothing and raises no events.
 ' This plain control reads the local page file it is sent to and shows the page's text (tags
 ' stripped, pictures as their alt text) in a read-only text box, with the page's links listed
-' below it; a click on a link navigates. It raises Navigating, Navigated and DocumentCompleted
-' (the last one after the call returns, as the real control does) and keeps its own back and
-' forward list. It runs no scripts and fetches nothing from the network.
+' below it; a click on a link navigates. It raises Navigating and DocumentCompleted (the latter
+' after the call returns, as the real control does). It runs no scripts and fetches nothing from
+' the network.
 Imports System.IO
 Imports System.Text.RegularExpressions
 
@@ -14,17 +14,12 @@ Namespace Global.System.Windows.Forms
         Inherits Control
 
         Public Event Navigating As WebBrowserNavigatingEventHandler
-        Public Event Navigated As WebBrowserNavigatedEventHandler
         Public Event DocumentCompleted As WebBrowserDocumentCompletedEventHandler
-        Public Event DocumentTitleChanged As EventHandler
 
         Private ReadOnly txtPage As New TextBox()
         Private ReadOnly pnlLinks As New FlowLayoutPanel()
-        Private ReadOnly lstBack As New List(Of Uri)
-        Private ReadOnly lstForward As New List(Of Uri)
         Private uriCurrent As Uri
         Private strSource As String = ""
-        Private strTitle As String = ""
         ' Raised completions carry this number; a newer navigation or Stop makes older ones stale.
         Private intLoad As Integer
 
@@ -58,32 +53,6 @@ Namespace Global.System.Windows.Forms
             End Set
         End Property
 
-        ''' <summary>The text of the page's &lt;title&gt; element.</summary>
-        Public ReadOnly Property DocumentTitle As String
-            Get
-                Return strTitle
-            End Get
-        End Property
-
-        ''' <summary>The HTML source of the page shown.</summary>
-        Public ReadOnly Property DocumentText As String
-            Get
-                Return strSource
-            End Get
-        End Property
-
-        Public ReadOnly Property CanGoBack As Boolean
-            Get
-                Return lstBack.Count > 0
-            End Get
-        End Property
-
-        Public ReadOnly Property CanGoForward As Boolean
-            Get
-                Return lstForward.Count > 0
-            End Get
-        End Property
-
         Public Sub Navigate(ByVal urlString As String)
             Dim uriTarget As Uri = MakeUri(urlString)
             If uriTarget IsNot Nothing Then Navigate(uriTarget)
@@ -91,38 +60,8 @@ Namespace Global.System.Windows.Forms
 
         Public Sub Navigate(ByVal url As Uri)
             If LoadPage(url) Then
-                If uriCurrent IsNot Nothing Then lstBack.Add(uriCurrent)
-                lstForward.Clear()
                 ShowPage(url)
             End If
-        End Sub
-
-        Public Function GoBack() As Boolean
-            If lstBack.Count = 0 Then Return False
-            Dim uriTarget As Uri = lstBack(lstBack.Count - 1)
-            If Not LoadPage(uriTarget) Then Return False
-            lstBack.RemoveAt(lstBack.Count - 1)
-            lstForward.Insert(0, uriCurrent)
-            ShowPage(uriTarget)
-            Return True
-        End Function
-
-        Public Function GoForward() As Boolean
-            If lstForward.Count = 0 Then Return False
-            Dim uriTarget As Uri = lstForward(0)
-            If Not LoadPage(uriTarget) Then Return False
-            lstForward.RemoveAt(0)
-            lstBack.Add(uriCurrent)
-            ShowPage(uriTarget)
-            Return True
-        End Function
-
-        ''' <summary>
-        ''' Reads the page shown again. Shadows, not Overrides: Windows Forms itself calls
-        ''' Control.Refresh (a repaint) when dialogs open and close, which must not reload the page.
-        ''' </summary>
-        Public Shadows Sub Refresh()
-            If uriCurrent IsNot Nothing AndAlso LoadPage(uriCurrent) Then ShowPage(uriCurrent)
         End Sub
 
         ''' <summary>Drops a page load whose DocumentCompleted has not been raised yet.</summary>
@@ -143,27 +82,6 @@ Namespace Global.System.Windows.Forms
                         File.WriteAllText(dlg.FileName, strSource)
                     End If
                 End If
-            End Using
-        End Sub
-
-        ''' <summary>Prints the page's text on the printer the user picks.</summary>
-        Public Sub ShowPrintDialog()
-            Using doc As New Drawing.Printing.PrintDocument(), dlg As New PrintDialog()
-                Dim strRest As String = txtPage.Text
-                AddHandler doc.PrintPage,
-                    Sub(sender As Object, e As Drawing.Printing.PrintPageEventArgs)
-                        Dim intChars, intLines As Integer
-                        e.Graphics.MeasureString(strRest, Font, e.MarginBounds.Size, Drawing.StringFormat.GenericTypographic, intChars, intLines)
-                        e.Graphics.DrawString(strRest, Font, Drawing.Brushes.Black, e.MarginBounds, Drawing.StringFormat.GenericTypographic)
-                        strRest = strRest.Substring(Math.Min(intChars, strRest.Length))
-                        e.HasMorePages = strRest.Length > 0
-                    End Sub
-                dlg.Document = doc
-                Try
-                    If dlg.ShowDialog(Me) = DialogResult.OK Then doc.Print()
-                Catch ex As Exception
-                    MessageBox.Show(ex.Message, "Print", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
-                End Try
             End Using
         End Sub
 
@@ -211,21 +129,17 @@ Namespace Global.System.Windows.Forms
         End Function
 
         ''' <summary>
-        ''' Shows strSource as the page at url, raises Navigated, and raises DocumentCompleted once
-        ''' the caller's code has run (at once when the control has no window yet).
+        ''' Shows strSource as the page at url and raises DocumentCompleted once the caller's code
+        ''' has run (at once when the control has no window yet).
         ''' </summary>
         Private Sub ShowPage(ByVal url As Uri)
             uriCurrent = url
-            Dim m As Match = Regex.Match(strSource, "<title[^>]*>(.*?)</title>", RegexOptions.IgnoreCase Or RegexOptions.Singleline)
-            strTitle = If(m.Success, Net.WebUtility.HtmlDecode(m.Groups(1).Value).Trim(), "")
             Dim bolRtl As Boolean = Regex.IsMatch(strSource, "<html[^>]*\bdir\s*=\s*[""']?rtl", RegexOptions.IgnoreCase)
             txtPage.RightToLeft = If(bolRtl, RightToLeft.Yes, RightToLeft.No)
             pnlLinks.RightToLeft = txtPage.RightToLeft
             pnlLinks.FlowDirection = If(bolRtl, FlowDirection.RightToLeft, FlowDirection.LeftToRight)
             txtPage.Text = PageText(strSource)
             ShowLinks()
-            RaiseEvent DocumentTitleChanged(Me, EventArgs.Empty)
-            RaiseEvent Navigated(Me, New WebBrowserNavigatedEventArgs(url))
 
             intLoad += 1
             Dim intThisLoad As Integer = intLoad
