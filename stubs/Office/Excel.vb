@@ -80,7 +80,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
 
     Public Class Workbook
         Private Shared newCount As Integer
-        Private savedText As String
 
         Public ReadOnly Property FullName As String
         Public ReadOnly Property Worksheets As Sheets
@@ -104,7 +103,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
             Dim lines As List(Of String) = Layout()
             StandInFile.WriteLines(CStr(Filename), lines)
             _FullName = CStr(Filename)
-            savedText = String.Join(vbLf, lines)
         End Sub
 
         Friend Sub Load(ByVal path As String)
@@ -143,7 +141,6 @@ Namespace Global.Microsoft.Office.Interop.Excel
             End If
             If Worksheets.Count = 0 Then Worksheets.AddSheet("Sheet1")
             _FullName = path
-            savedText = String.Join(vbLf, Layout())
         End Sub
 
         Private Function Layout() As List(Of String)

@@ -83,7 +83,6 @@ Namespace Global.Microsoft.Office.Interop.Word
 
     Public Class Document
         Private Shared newCount As Integer
-        Private savedText As String
 
         Public ReadOnly Property Paragraphs As Paragraphs
         Public ReadOnly Property FullName As String
@@ -105,12 +104,7 @@ Namespace Global.Microsoft.Office.Interop.Word
             Next
             If Paragraphs.Count = 0 Then Paragraphs.AddItem(New Paragraph(Me, ""))
             _FullName = path
-            savedText = PlainText()
         End Sub
-
-        Private Function PlainText() As String
-            Return String.Join(vbCrLf, Paragraphs.Cast(Of Paragraph)().Select(Function(p) p.PlainText))
-        End Function
 
         Public ReadOnly Property Name As String
             Get
@@ -135,7 +129,6 @@ Namespace Global.Microsoft.Office.Interop.Word
             Dim path As String = CStr(FileName)
             StandInFile.WriteLines(path, Paragraphs.Cast(Of Paragraph)().Select(Function(p) p.PlainText))
             _FullName = path
-            savedText = PlainText()
         End Sub
     End Class
 
