@@ -36,8 +36,9 @@ Public Class Shell32
         Dim shfio As New SHFILEINFO()
         SHGetFileInfo(extension, FILE_ATTRIBUTE_NORMAL, shfio, _
                       Convert.ToUInt32(Marshal.SizeOf(shfio)), Convert.ToUInt32(SHGFI_ICON Or SHGFI_USEFILEATTRIBUTES Or SHGFI_SMALLICON))
-        ' If the lookup fails, hIcon is zero and FromHandle throws. The returned Icon does not own
-        ' the native handle.
+        ' If the lookup fails, hIcon is zero and a plain icon stands in. The returned Icon does not
+        ' own the native handle.
+        If shfio.hIcon = IntPtr.Zero Then Return SystemIcons.Application
         Dim fileIcon As Icon = Icon.FromHandle(shfio.hIcon)
 
         Return fileIcon

@@ -152,7 +152,7 @@ Partial Public Class frmAddressBook
             intCurrentGroupe = Math.Abs(CInt(e.Node.Tag))
         End If
 
-        fillAddresses(lstViewContacts)
+        If bolActiveSelect Then fillAddresses(lstViewContacts)
         bolActiveSelect = True
 
     End Sub
@@ -213,10 +213,19 @@ Partial Public Class frmAddressBook
                 End If
                 lstViewContacts.Focus()
                 LoadFolders()
-                fillAddresses(lstViewContacts)
+                AddHandler Application.Idle, AddressOf FillAfterDrop
             End If
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' The drop arrives while the list is still handling the press that began the drag, which
+    ''' breaks on a refilled list; so the list is refilled once the program is idle again.
+    ''' </summary>
+    Private Sub FillAfterDrop(ByVal sender As Object, ByVal e As EventArgs)
+        RemoveHandler Application.Idle, AddressOf FillAfterDrop
+        fillAddresses(lstViewContacts)
     End Sub
 
     Private Sub treeFolders_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles treeFolders.DragEnter
@@ -238,9 +247,10 @@ Partial Public Class frmAddressBook
         oleNode = treeFolders.GetNodeAt(ptClick)
 
         bolActiveSelect = False
-        ' Setting SelectedNode fires AfterSelect when the node changes, so hovering a drag over
-        ' the tree reloads the contact list for each node passed.
+        ' Setting SelectedNode fires AfterSelect when the node changes; with bolActiveSelect False
+        ' it takes the node but leaves the list, which the drop refills.
         treeFolders.SelectedNode = oleNode
+        bolActiveSelect = True
         If Not oleNode Is Nothing Then oleNode.Expand()
 
         If e.Data.GetDataPresent(DataFormats.StringFormat) And e.AllowedEffect = DragDropEffects.Move Then e.Effect = DragDropEffects.Move

@@ -19,7 +19,7 @@ Public Class frmEdit
             ' conversion.
             strTo = "" & dt.Rows(0)("msgTo")
             strAttachment = "" & dt.Rows(0)("msgAttachment")
-            intMessageFolder = dt.Rows(0)("msgFolder")
+            intMessageFolder = CInt(treeFolders.SelectedNode.Tag)
             Dim strBodyText As String = "" & dt.Rows(0)("msgBody")
             Dim strsub As String = "" & dt.Rows(0)("msgSubject")
             OutlookDB.CopyMsg(strTo, strAttachment, intMessageFolder, strBodyText, strsub)

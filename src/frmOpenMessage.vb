@@ -64,6 +64,7 @@ Public Class frmOpenMessage
 
     Private Sub FillMessage()
         OutlookDB.ReadMsg(intCurrentMessageID)
+        intMessageID = intCurrentMessageID
         frmOutlookExpress.FillMessages(intFolderID, 0)
         ' Fields are cleared first so nothing from the previously shown message remains.
         txtFrom.Text = ""

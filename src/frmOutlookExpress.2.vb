@@ -57,7 +57,7 @@ Partial Public Class frmOutlookExpress
 #Region "Menu"
 #Region "new"
     Private Sub miNewMailMessage_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles miNewMailMessage.Click
-        Dim frm As New frmCreateMessage(eMessageState.Forwared)
+        Dim frm As New frmCreateMessage(eMessageState.New)
         frm.Show()
     End Sub
     Private Sub mnuItemNewsMessage_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemNewsMessage.Click

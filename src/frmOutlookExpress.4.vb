@@ -327,13 +327,22 @@ Partial Public Class frmOutlookExpress
                         ' Populate the Messages
                         intMessageFolder = treeFolders.SelectedNode.Tag
                         lstViewMessages.Focus()
-                        FillMessages(treeFolders.SelectedNode.Tag, 0)
+                        AddHandler Application.Idle, AddressOf FillAfterDrop
                     End If
                 End If
             End If
         Catch ex As Exception
 
         End Try
+    End Sub
+
+    ''' <summary>
+    ''' The drop arrives while the list is still handling the press that began the drag, which
+    ''' breaks on a refilled list; so the list is refilled once the program is idle again.
+    ''' </summary>
+    Private Sub FillAfterDrop(ByVal sender As Object, ByVal e As EventArgs)
+        RemoveHandler Application.Idle, AddressOf FillAfterDrop
+        FillMessages(intMessageFolder, 0)
     End Sub
 
     Private Sub lstViewMessages_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstViewMessages.KeyDown

@@ -96,15 +96,16 @@ Public Class AddressBookTests
     End Sub
 
     ''' <summary>
-    ''' Drops the list's drag text ("id;" per contact, "-id;" per group, as the list's MouseDown
-    ''' builds it) on the node through the tree's own DragDrop handler: a real drag through Mono's
-    ''' ListView ends in an error once the list reloads.
+    ''' Drags the list's drag text ("id;" per contact, "-id;" per group, as the list's MouseDown
+    ''' builds it) over the node and drops it there, through the tree's own handlers.
     ''' </summary>
     Private Shared Sub Drop(ByVal book As frmAddressBook, ByVal strDrag As String, ByVal strNode As String)
         Dim rctNode As Rectangle = Node(book, strNode).Bounds
         Dim ptScreen As Point = book.treeFolders.PointToScreen(New Point(rctNode.X + 5, rctNode.Y + rctNode.Height \ 2))
         Dim e As New DragEventArgs(New DataObject(strDrag), 0, ptScreen.X, ptScreen.Y, DragDropEffects.Move, DragDropEffects.Move)
-        GetType(Control).GetMethod("OnDragDrop", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(book.treeFolders, {e})
+        For Each strEvent As String In {"OnDragOver", "OnDragDrop"}
+            GetType(Control).GetMethod(strEvent, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(book.treeFolders, {e})
+        Next
     End Sub
 
     Private Shared Function Nodes(ByVal col As TreeNodeCollection) As IEnumerable(Of TreeNode)
@@ -239,9 +240,16 @@ Public Class AddressBookTests
 
         ' Linda (folder 2) onto Training Team: she joins it, in its folder 1. John with the whole
         ' group onto folder 2: he leaves the group, and the group moves.
+        Dim arrListed As Integer() = Tags(book.lstViewContacts)
         Drop(book, "58;", "Training Team")
         Assert.Equal({1, 1}, {CInt(Contact(58).FolderID), CInt(Contact(58).GroupID)})
+        ' The list is left alone until the drag has ended, then shows the group dropped on.
+        Assert.Equal(arrListed, Tags(book.lstViewContacts))
+        Application.RaiseIdle(EventArgs.Empty)
+        Assert.Equal(Ids(OutlookDB.GetByGroup(1), "cnt_id"), Tags(book.lstViewContacts))
         Drop(book, "33;-1;", "Main Identity's Contacts")
+        Application.RaiseIdle(EventArgs.Empty)
+        Assert.Contains(33, Tags(book.lstViewContacts))
         Assert.Equal({2, 0}, {CInt(Contact(33).FolderID), CInt(Contact(33).GroupID)})
         Assert.Equal("Main Identity's Contacts", Node(book, "Training Team").Parent.Text)
     End Sub

@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' The mail exam part (Part_30, English): StartPart opens the simulated Outlook Express on the
 ''' part's mail database (%TEMP%\04000203.accdb, copied from AGCA Files as the exam strip does), the
@@ -96,6 +94,20 @@ Public Class OutlookMailTests
         Assert.True(frm.IsDisposed)
     End Sub
 
+    ''' <summary>Insert > File Attachment, with the file's path typed into the file dialog.</summary>
+    Private Shared Sub Attach(ByVal frm As frmCreateMessage, ByVal strFile As String)
+        Dim tmr As New Timer With {.Interval = 100}
+        AddHandler tmr.Tick, Sub()
+                                 Dim dlg As Form = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.Visible AndAlso f.Text.StartsWith("This Dialog"))
+                                 If dlg Is Nothing Then Return
+                                 tmr.Dispose()
+                                 dlg.Controls.OfType(Of ComboBox)().Single(Function(c) c.TabIndex = 1).Text = strFile
+                                 dlg.AcceptButton.PerformClick()
+                             End Sub
+        tmr.Start()
+        frm.mnuItemAttach.PerformClick()
+    End Sub
+
     Private Shared Sub MoveMessage(ByVal ol As frmOutlookExpress, ByVal intID As Integer, ByVal strFolder As String)
         ClickMessage(ol, intID)
         ol.cmnuItemMoveToFolder.PerformClick()
@@ -146,16 +158,19 @@ Public Class OutlookMailTests
         Assert.True(CBool(Message(33)("msgRead")))
         frm.btnNext.PerformClick()
         Assert.Equal("Appointment of Mr. Taylor", frm.txtSubject.Text.Trim)
-        frm.btnPrevious.PerformClick()
-        Assert.Equal("Proposal for the new training plan", frm.txtSubject.Text.Trim)
 
         Dim frmReply As frmCreateMessage = Composed(AddressOf frm.btnReply.PerformClick)
-        Assert.Equal("consultation-education@training.example", frmReply.txtTo.Text)
-        Assert.Equal("Re: Proposal for the new training plan", frmReply.txtSubject.Text)
-        Assert.Contains("We look forward to your reply.", frmReply.rtbMessageBody.Text)
+        Assert.Equal("director@training.example", frmReply.txtTo.Text)
+        Assert.Equal("Re: Appointment of Mr. Taylor", frmReply.txtSubject.Text)
+        Assert.Contains("Mr. Taylor has been interviewed", frmReply.rtbMessageBody.Text)
+        Send(frmReply, Nothing, "Noted.")
+        Assert.Equal({False, True}, {CBool(Message(33)("msgIsReplayed")), CBool(Message(34)("msgIsReplayed"))})
+        frm.btnPrevious.PerformClick()
+        Assert.Equal("Proposal for the new training plan", frm.txtSubject.Text.Trim)
         Dim frmForward As frmCreateMessage = Composed(AddressOf frm.btnForward.PerformClick)
         Assert.Equal("", frmForward.txtTo.Text)
         Assert.Equal("Fw: Proposal for the new training plan", frmForward.txtSubject.Text)
+        Assert.Contains("We look forward to your reply.", frmForward.rtbMessageBody.Text)
 
         Dim answered = AnswerMessageBoxes(DialogResult.Yes)
         frm.btnDelete.PerformClick()
@@ -176,6 +191,9 @@ Public Class OutlookMailTests
 
         ClickMessage(ol, 33)
         Send(Composed(AddressOf ol.tlbButtonReply.PerformClick), Nothing, "Agreed.")
+        Dim frmBlank As frmCreateMessage = Composed(AddressOf ol.miNewMailMessage.PerformClick)
+        Assert.Equal("", frmBlank.rtbMessageBody.Text)
+        Send(frmBlank, "jsmith@training.example", "Minutes.")
         ClickMessage(ol, 34)
         Send(Composed(AddressOf ol.tlbButtonForward.PerformClick), "jsmith@training.example", "For your action.")
 
@@ -183,13 +201,14 @@ Public Class OutlookMailTests
         Assert.False(CBool(Message(33)("msgIsForwarded")))
         Assert.True(CBool(Message(34)("msgIsForwarded")))
         Dim sent = OutlookDB.getMessages(6).Rows.Cast(Of DataRow)().Where(Function(r) CInt(r("msgID")) <> 32).ToList()
-        Assert.Equal({"mjones@training.example", "consultation-education@training.example", "jsmith@training.example"},
+        Assert.Equal({"mjones@training.example", "consultation-education@training.example", "jsmith@training.example", "jsmith@training.example"},
                      sent.Select(Function(r) CStr(r("msgTo"))))
-        Assert.Equal({"Accreditation", "Re: Proposal for the new training plan", "Fw: Appointment of Mr. Taylor"},
+        Assert.Equal({"Accreditation", "Re: Proposal for the new training plan", "", "Fw: Appointment of Mr. Taylor"},
                      sent.Select(Function(r) CStr(r("msgSubject"))))
         Assert.All(sent, Sub(r) Assert.Equal("candidate@training.example", r("msgFrom")))
-        Assert.StartsWith("For your action.", CStr(sent(2)("msgBody")))
-        Assert.Contains("Mr. Taylor has been interviewed", CStr(sent(2)("msgBody")))
+        Assert.Equal("Minutes.", sent(2)("msgBody"))
+        Assert.StartsWith("For your action.", CStr(sent(3)("msgBody")))
+        Assert.Contains("Mr. Taylor has been interviewed", CStr(sent(3)("msgBody")))
     End Sub
 
     <Fact>
@@ -220,6 +239,7 @@ Public Class OutlookMailTests
         Dim copies = OutlookDB.GetOneMessageByTo("candidate@training.example").Select("msgSubject = 'Password change reminder'")
         Assert.Equal(2, copies.Length)
         Assert.Equal(copies(0)("msgBody"), copies(1)("msgBody"))
+        Assert.Equal({4, 9}, copies.Select(Function(r) CInt(r("msgFolder"))).OrderBy(Function(i) i))
         Assert.Equal(4, CInt(Message(31)("msgFolder")))
     End Sub
 
@@ -281,9 +301,15 @@ Public Class OutlookMailTests
         MoveMessage(ol, 37, "Drafts")
         ol.lstViewContacts.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text.StartsWith("Mary")).Selected = True
         Dim frmNew As frmCreateMessage = Composed(AddressOf ol.cmnuItemSendMail.PerformClick)
-        ' What Attach stores on Windows; here the shell stand-in ends Attach in the bug report (README).
-        GetType(frmCreateMessage).GetField("strAttachment", BindingFlags.NonPublic Or BindingFlags.Instance).SetValue(frmNew, "C:\Valtezo\Societies.xlsx;")
+        ' The exam strip puts the part's file there; Attach's file dialog is given its path.
+        Directory.CreateDirectory(Path.Combine(ProgramFolder, "C:", "Valtezo"))
+        File.Copy(Path.Combine(ProgramFolder, "AGCA Files", "Societies.dat"), Path.Combine(ProgramFolder, "C:", "Valtezo", "Societies.xlsx"), True)
+        Attach(frmNew, Path.Combine(ProgramFolder, "C:\Valtezo\Societies.xlsx"))
+        Assert.Equal("Societies.xlsx", frmNew.lstViewAttach.Items.Cast(Of ListViewItem)().Single().Text)
+        Assert.Equal(1, frmNew.imgListIcons.Images.Count)
         Send(frmNew, Nothing, "Enclosed herewith the Ministers approval for the accreditation of center.")
+        ol.btnSentItems.PerformClick()
+        Assert.Equal("Societies.xlsx", OpenMessage(ol, Listed(ol).Max()).lstViewAttachments.Items(0).Text)
 
         Dim dicResult = CorrectPart()
         Assert.Equal(Enumerable.Range(200, 6), dicResult.Keys.OrderBy(Function(k) k))
