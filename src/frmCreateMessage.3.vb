@@ -238,11 +238,12 @@ Partial Public Class frmCreateMessage
 
         If dlgResult = DialogResult.OK Then
             ' The path is appended only on OK, so a cancelled dialog leaves the list unchanged.
-            ' Concatenating onto Nothing starts from an empty string.
-            strAttachment &= dlgFile.FileName() & ";"
+            ' Concatenating onto Nothing starts from an empty string. A path the dialog gives with
+            ' / (Mono's, when the folders are browsed) is taken with \ as on Windows.
+            strAttachment &= dlgFile.FileName().Replace("/", "\") & ";"
 
             ' Example: "C:\docs\report.pdf" splits into 3 parts, and index 2 gives "report.pdf".
-            x = dlgFile.FileName().Split("\") ' new variable ...That split the user file dialog
+            x = dlgFile.FileName().Replace("/", "\").Split("\") ' new variable ...That split the user file dialog
             'name into parts and it separate the file name from its path
             fileNameString = x(x.Length - 1) 'and store it in fileNameString ...we take length-1 
             'becuase length index from 1...while subscript index from 0

@@ -47,6 +47,10 @@ Namespace Global.Microsoft.Office.Interop.Excel
         Public ReadOnly Property CommandBars As New CommandBars
         Public ReadOnly Property Workbooks As New Workbooks
         Public ReadOnly Property ActiveWindow As New Window
+
+        Public Sub New()
+            StandInFile.DropStaleLinks()
+        End Sub
     End Class
 
     Public Class ApplicationClass

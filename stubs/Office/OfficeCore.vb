@@ -129,8 +129,21 @@ Namespace Global.Microsoft.Office.Core
             Next
         End Sub
 
+        ''' <summary>Drops each of those names whose file is gone: an Office application starts
+        ''' after the part's folder was cleared, so a save from an earlier run no longer counts.</summary>
+        Friend Shared Sub DropStaleLinks()
+            For Each literal As String In System.IO.File.ReadAllLines("drive files.txt")
+                If access(literal, 0) <> 0 Then System.IO.File.Delete(literal)
+            Next
+        End Sub
+
         <System.Runtime.InteropServices.DllImport("libc")>
         Private Shared Function symlink(ByVal target As String, ByVal linkPath As String) As Integer
+        End Function
+
+        ''' <summary>0 when the path, followed through links, exists (mode 0).</summary>
+        <System.Runtime.InteropServices.DllImport("libc")>
+        Private Shared Function access(ByVal path As String, ByVal mode As Integer) As Integer
         End Function
 
         ''' <summary>Escapes a value for one tab-separated field: \ tab CR LF.</summary>

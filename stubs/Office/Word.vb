@@ -48,6 +48,7 @@ Namespace Global.Microsoft.Office.Interop.Word
 
         Public Sub New()
             Documents = New Documents(Me)
+            StandInFile.DropStaleLinks()
         End Sub
 
         Public Sub Activate()

@@ -13,24 +13,17 @@ Public Class OfficePartsTests
     Implements IDisposable
 
     Private ReadOnly strOldFolder As String = Directory.GetCurrentDirectory()
-    Private ReadOnly arrFolders As String() = {"C:/Valtezo", "C:/كامبردج"}
+    Private Shared ReadOnly arrFolders As String() = {"C:/Valtezo", "C:/كامبردج"}
 
     Public Sub New()
         FreshDatabase()
         Directory.SetCurrentDirectory(ProgramFolder)
-        For Each strFolder As String In arrFolders
-            Directory.CreateDirectory(strFolder)
-        Next
         objGlobalCandidate = New Candidate
         objGlobalExam = New Exam With {.EXAM_PARTS_NO = 3}
         tblGlobalQuestionReport = New dsDataQueries.QuestionReportDataTable
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' The literal names the stand-in gave saved files (README, Paths) go with them.
-        For Each strName As String In File.ReadAllLines("drive files.txt")
-            File.Delete(strName)
-        Next
         For Each strFolder As String In arrFolders
             Directory.Delete(strFolder, True)
         Next
@@ -42,8 +35,13 @@ Public Class OfficePartsTests
         Return DirectCast(GetType(PartsBase).Assembly.CreateInstance("JalriRix.Part_" & intPartID), PartsBase)
     End Function
 
-    ''' <summary>Copies AGCA Files\name.dat to each file row's path (as CopyExamFiles), then StartPart.</summary>
+    ''' <summary>Clears the drive folders and copies AGCA Files\name.dat to each file row's path (as
+    ''' CopyExamFiles), then StartPart.</summary>
     Private Shared Sub StartPart(ByVal intPartID As Integer)
+        For Each strFolder As String In arrFolders
+            If Directory.Exists(strFolder) Then Directory.Delete(strFolder, True)
+            Directory.CreateDirectory(strFolder)
+        Next
         For Each row As DataRow In New dsDataQueriesTableAdapters.Que_FilesTableAdapter().GetDataByPartID(intPartID).Rows
             Dim strName As String = CStr(row("file_name")).Split("."c)(0)
             File.Copy(Path.Combine(ProgramFolder, "AGCA Files", strName & ".dat"), CStr(row("file_path")).Replace("\", "/"))
@@ -142,6 +140,10 @@ Public Class OfficePartsTests
         Assert.True(FileExists("c:\Valtezo\marketing models.xlsx"))
 
         AssertAllRight(CorrectPart(22), 139, 144)
+
+        ' A new start of the part, its folder cleared, no longer counts the earlier save.
+        StartPart(22)
+        Assert.False(FileExists("c:\Valtezo\marketing models.xlsx"))
     End Sub
 
     <Fact>

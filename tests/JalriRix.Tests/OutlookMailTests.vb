@@ -301,10 +301,12 @@ Public Class OutlookMailTests
         MoveMessage(ol, 37, "Drafts")
         ol.lstViewContacts.Items.Cast(Of ListViewItem)().Single(Function(i) i.Text.StartsWith("Mary")).Selected = True
         Dim frmNew As frmCreateMessage = Composed(AddressOf ol.cmnuItemSendMail.PerformClick)
-        ' The exam strip puts the part's file there; Attach's file dialog is given its path.
-        Directory.CreateDirectory(Path.Combine(ProgramFolder, "C:", "Valtezo"))
-        File.Copy(Path.Combine(ProgramFolder, "AGCA Files", "Societies.dat"), Path.Combine(ProgramFolder, "C:", "Valtezo", "Societies.xlsx"), True)
-        Attach(frmNew, Path.Combine(ProgramFolder, "C:\Valtezo\Societies.xlsx"))
+        ' The exam strip puts the part's file there; Attach's file dialog is given its path with /,
+        ' as browsing to it gives.
+        Dim strFile As String = Path.Combine(ProgramFolder, "C:", "Valtezo", "Societies.xlsx")
+        Directory.CreateDirectory(Path.GetDirectoryName(strFile))
+        File.Copy(Path.Combine(ProgramFolder, "AGCA Files", "Societies.dat"), strFile, True)
+        Attach(frmNew, strFile)
         Assert.Equal("Societies.xlsx", frmNew.lstViewAttach.Items.Cast(Of ListViewItem)().Single().Text)
         Assert.Equal(1, frmNew.imgListIcons.Images.Count)
         Send(frmNew, Nothing, "Enclosed herewith the Ministers approval for the accreditation of center.")
