@@ -6,7 +6,7 @@ Imports System.Runtime.InteropServices
 ''' </summary>
 Public Class ExamForms
 
-    Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Long) As Integer
+    Declare Function GetAsyncKeyState Lib "user32" (ByVal vKey As Integer) As Integer
 
     Private Declare Function GetSystemMenu Lib "user32" ( _
              ByVal hwnd As Integer, _
@@ -294,7 +294,8 @@ Public Class ExamForms
                     ' Keys.PrintScreen is 44, so any lower key held at the same time ends the scan
                     ' before it is reached.
                     Dim tmpImgInsert As Bitmap = System.Drawing.Image.FromFile(AppDomain.CurrentDomain.BaseDirectory & "images\logo.jpg", True)
-                    Clipboard.SetDataObject(tmpImgInsert)
+                    Clipboard.SetDataObject(tmpImgInsert, True)
+                    tmpImgInsert.Dispose()
                 End If
                 Exit While
             End If
