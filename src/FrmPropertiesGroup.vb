@@ -11,7 +11,7 @@ Public Class FrmPropertiesGroup
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        If txtGroupName.Text = "" Then
+        If txtGroupName.Text.Trim = "" Then
             MessageBox.Show(objGlobalKeys.GetKey("key_empty_groupName", AGCALanguage.[Nothing]), "Address Book", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         Else
             ' The group must be inserted before the loop, since each member is assigned whatever
@@ -127,7 +127,7 @@ Public Class FrmPropertiesGroup
             End If
         End If
         ' Splitting on single spaces fills first, middle and last in order. For "Ann Lee", Lee
-        ' becomes the middle name, and the missing third part throws, which the empty Catch
+        ' becomes the last name. A missing part throws, which the empty Catch
         ' swallows. Fields not reached keep the "" set above.
         Dim arrName() As String = (txtName.Text.Trim).Split(" ")
         If blnIsEmail Then
@@ -141,8 +141,12 @@ Public Class FrmPropertiesGroup
             objContact.LastName = ""
             Try
                 objContact.FirstName = arrName(0)
-                objContact.MiddleName = arrName(1)
-                objContact.LastName = arrName(2)
+                If arrName.Length = 2 Then
+                    objContact.LastName = arrName(1)
+                Else
+                    objContact.MiddleName = arrName(1)
+                    objContact.LastName = arrName(2)
+                End If
             Catch ex As Exception
 
             End Try
