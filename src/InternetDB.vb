@@ -109,7 +109,7 @@ Public Class InternetDB
                                     ByVal datLastDate As Date, ByVal intVisited As Integer)
         Dim strquery As String
         strquery = "INSERT INTO History ( hisHeader, hisURL, hisLastDate, hisVisited)" & _
-                                "VALUES ('" & SqlText(strHeader) & "','" & SqlText(strURL) & "'," & datLastDate & "," & intVisited & ")"
+                                "VALUES ('" & SqlText(strHeader) & "','" & SqlText(strURL) & "','" & datLastDate & "'," & intVisited & ")"
         DBClass.ExecuteNoneQuery(strquery, strGlobalInternetDNS)
     End Sub
     Public Shared Sub VisitHistory(ByVal strURL As String)
