@@ -73,10 +73,14 @@ Public Class Part_10
         Try
             If objAccessApplication.DBEngine.Workspaces.Item(0).Databases.Count > 0 Then
                 ' Paths are compared case-insensitively. If another database is open, this returns
-                ' False without reporting any sub-question.
+                ' False and reports sub-questions 56 to 62 as wrong.
                 If objAccessApplication.CurrentDb.Name.ToLower = LCase(strDBPath) Then
                     Return True
                 End If
+                For i As Integer = 56 To 62
+                    ReportQuestion(i, False)
+                Next
+                Return False
             Else
                 For i As Integer = 56 To 62
                     ReportQuestion(i, False)
