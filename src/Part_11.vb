@@ -78,6 +78,11 @@ Public Class Part_11
             If objAccessApplication.DBEngine.Workspaces(0).Databases.Count > 0 Then
                 If objAccessApplication.CurrentDb.Name.ToLower = LCase(strDBPath) Then
                     Return True
+                Else
+                    For i = 63 To 69
+                        ReportQuestion(i, False)
+                    Next
+                    Return False
                 End If
             Else
                 For i = 63 To 69
@@ -179,10 +184,9 @@ Public Class Part_11
 
                                 For Each CodeAdatarow As DataRow In daCodeANewsPublic.Rows
                                     If Not IsDBNull(CodeAdatarow(0)) Then
-                                        ' Any first-column value that occurs inside "004;005;"
-                                        ' fails 65. Besides "004" and "005", this also catches
-                                        ' partial codes such as "05".
-                                        If InStr(sqlCodeA, CodeAdatarow(0)) > 0 Then
+                                        ' Any first-column value that equals one of the codes
+                                        ' in "004;005;" fails 65.
+                                        If InStr(";" & sqlCodeA, ";" & CodeAdatarow(0) & ";") > 0 Then
                                             blnFlag1 = False
                                             Exit For
                                         End If
