@@ -107,6 +107,11 @@ Public Class Part_12
                 If objAccessApplication.CurrentDb.Name.ToLower = strDBPath.ToLower Then
                     Return True
                 End If
+
+                For j As Integer = 70 To 74
+                    ReportQuestion(j)
+                Next
+                Return False
             Else
 
                 For j As Integer = 70 To 74
