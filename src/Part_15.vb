@@ -143,7 +143,7 @@ Public Class Part_15
                 ' The body is passed to InStr without the "" prefix, so both fields are checked
                 ' for DBNull first.
                 If dt.Rows(0).Item("msgTo") IsNot DBNull.Value And dt.Rows(0).Item("msgbody") IsNot DBNull.Value Then
-                    If InStr("" & dt.Rows(0).Item("msgTo"), strText1) > 0 And InStr(dt.Rows(0).Item("msgbody"), strText2) <> 0 Then
+                    If Not String.IsNullOrEmpty(strText1) And InStr("" & dt.Rows(0).Item("msgTo"), strText1) > 0 And InStr(dt.Rows(0).Item("msgbody"), strText2) <> 0 Then
                         objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(99))
                     Else
                         ReportQuestion(99)
