@@ -56,7 +56,17 @@ Public Class Part_19
             If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 bolErr = True
-                CheckOpen()
+                objGlobalCandidate.Can_Part_Mark = 0
+                If CheckOpen() Then
+                    objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(121))
+                    Question1()
+                    Question2()
+                    Question3()
+                    Question4()
+                    Question5()
+                End If
+                objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
+                Dispose()
             ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", GlobalDeclarations.intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 ' PowerPoint is no longer reachable, so all six sub-questions are reported failed
@@ -85,8 +95,9 @@ Public Class Part_19
         Catch ex As Exception
             If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
+                Dim bolRetry As Boolean = Not bolErr
                 bolErr = True
-                CheckOpen()
+                If bolRetry Then Return CheckOpen()
             ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", GlobalDeclarations.intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 For intQustID As Integer = 121 To 126
@@ -107,7 +118,7 @@ Public Class Part_19
                 If IntUserDoc = -1 Then
                     Try
                         If objPowerApplication.Presentations(intDoc).Slides(1).Shapes.Count > 2 Then
-                            If objPowerApplication.Presentations(intDoc).Slides(1).Shapes(3).TextFrame.TextRange.Text = "***" Or objPowerApplication.Presentations(intDoc).Name = "Northwind Institute.pptx" Or objPowerApplication.Presentations(intDoc).Name = "regional office.pptx" Then
+                            If objPowerApplication.Presentations(intDoc).Name = "Northwind Institute.pptx" OrElse objPowerApplication.Presentations(intDoc).Name = "regional office.pptx" OrElse objPowerApplication.Presentations(intDoc).Slides(1).Shapes(3).TextFrame.TextRange.Text = "***" Then
                                 IntUserDoc = intDoc
                             End If
                         End If
