@@ -59,7 +59,16 @@ Public Class Part_20
                                  MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                                  FormStartPosition.CenterScreen, False)
                 bolErr = True
-                CheckOpen()
+                objGlobalCandidate.Can_Part_Mark = 0
+                If CheckOpen() Then
+                    objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(127))
+                    Question1()
+                    Question2()
+                    Question3()
+                    Question4()
+                    Question5()
+                End If
+                objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
             ElseIf objException.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.Nothing).Replace("@@@", intPartNumber), _
                                                        MessageBoxButtons.OK, _
@@ -99,9 +108,11 @@ Public Class Part_20
                                  MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                                  FormStartPosition.CenterScreen, False)
                 bolErr = True
-                ' The retried result is discarded; execution then falls through and rescans the
-                ' presentations below.
-                CheckOpen()
+                ' The retried result becomes this call's result, so the caller need not retry
+                ' again.
+                CheckOpen = CheckOpen()
+                bolErr = False
+                Exit Function
             ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.Nothing).Replace("@@@", intPartNumber), _
                                                     MessageBoxButtons.OK, _
@@ -127,7 +138,7 @@ Public Class Part_20
                         If objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Count > 0 Then
                             ' A presentation counts as the candidate's if any one of these title,
                             ' shape or file-name tests holds.
-                            If objPowerApplication.Presentations.Item(i).Slides(1).Shapes(1).TextFrame.TextRange.Text.Trim().StartsWith("Northwind Digital Ltd.") Or objPowerApplication.Presentations.Item(i).Slides(1).Shapes(3).TextFrame.TextRange.Text = "***" Or objPowerApplication.Presentations.Item(i).Name = "Harbor Crest Real Estate Management and development.pptx" Or objPowerApplication.Presentations.Item(i).Name = "real estate development.ppsx" Then
+                            If objPowerApplication.Presentations.Item(i).Name = "Harbor Crest Real Estate Management and development.pptx" OrElse objPowerApplication.Presentations.Item(i).Name = "real estate development.ppsx" OrElse objPowerApplication.Presentations.Item(i).Slides(1).Shapes(1).TextFrame.TextRange.Text.Trim().StartsWith("Northwind Digital Ltd.") OrElse objPowerApplication.Presentations.Item(i).Slides(1).Shapes(3).TextFrame.TextRange.Text = "***" Then
                                 IntUserDoc = i
                             End If
                         End If
