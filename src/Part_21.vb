@@ -64,7 +64,17 @@ Public Class Part_21
             If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen)
                 bolErr = True
-                CheckOpen()
+                objGlobalCandidate.Can_Part_Mark = 0
+                If CheckOpen() Then
+                    objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(133))
+                    Question1()
+                    Question2()
+                    Question3()
+                    Question4()
+                    Question5()
+                End If
+                objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
+                Me.Dispose()
             ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", CStr(intPartNumber)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen)
                 ' When the presentation program is gone, the opening mark 133 and all five
@@ -124,8 +134,8 @@ Public Class Part_21
                         ' more than two shapes, so Shapes(3) below exists. An error while probing
                         ' leaves the index unset.
                         If objPowerApplication.Presentations(i).Slides(1).Shapes.Count > 2 Then
-                            If objPowerApplication.Presentations(i).Name = "Valtezo International Center.pptx" Or _
-                             objPowerApplication.Presentations(i).Slides(1).Shapes(3).TextFrame.TextRange.Text = "***" Or _
+                            If objPowerApplication.Presentations(i).Name = "Valtezo International Center.pptx" OrElse _
+                             objPowerApplication.Presentations(i).Slides(1).Shapes(3).TextFrame.TextRange.Text = "***" OrElse _
                              objPowerApplication.Presentations(i).Slides(1).Shapes(1).TextFrame.TextRange.Text.Trim.StartsWith("Fabrikam Trading Ltd.") Then IntUserDoc = i
                         End If
                     Catch ex As Exception
@@ -134,7 +144,7 @@ Public Class Part_21
                 End If
                 If IntSysDoc = -1 Then
                     Try
-                        If objPowerApplication.Presentations(i).Name = "About the Exam.pptx" Or objPowerApplication.Presentations(i).Name = "Valtezo International Diploma in Business.pptx" Or Trim(objPowerApplication.Presentations(i).Slides(1).Shapes("Rectangle 2").TextFrame.TextRange.Text.Trim.StartsWith("Please complete the below data to provide additional information")) Then
+                        If objPowerApplication.Presentations(i).Name = "About the Exam.pptx" OrElse objPowerApplication.Presentations(i).Name = "Valtezo International Diploma in Business.pptx" OrElse Trim(objPowerApplication.Presentations(i).Slides(1).Shapes("Rectangle 2").TextFrame.TextRange.Text.Trim.StartsWith("Please complete the below data to provide additional information")) Then
                             IntSysDoc = i
                         End If
                     Catch ex As Exception
