@@ -185,7 +185,7 @@ Public Class Part_22
             If InStr(objWorkbookTowSheetOne.Range("A7").Value.ToString.ToLower, "manager") > 0 Then
                 ReportQuestion(140, False)
                 Exit Sub
-            ElseIf InStr(CStr(objWorkbookTowSheetOne.Range("A7").Value), "officer") > 0 Then
+            ElseIf InStr(CStr(objWorkbookTowSheetOne.Range("A7").Value).ToLower, "officer") > 0 Then
                 objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(140))
             Else
                 ReportQuestion(140, False)
