@@ -65,6 +65,10 @@ Public Class Part_24
                     Question4()
                     Question5()
 
+                Else
+                    For i = 151 To 158
+                        ReportQuestion(i, False)
+                    Next
                 End If
 
             Else
