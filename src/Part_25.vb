@@ -74,6 +74,11 @@ Public Class Part_25
                 Select Case objAccessApplication.CurrentDb.Name.ToLower = LCase(strDBPath)
                     Case True
                         Return True
+                    Case Else
+                        For i As Integer = 159 To 165
+                            ReportQuestion(i, False)
+                        Next
+                        Return False
                 End Select
             Else
                 For i As Integer = 159 To 165
