@@ -61,6 +61,10 @@ Public Class Part_26
                 If objAccessApplication.CurrentDb.Name.ToLower = LCase(strDBPath) Then
                     Return True
                 End If
+                For i As Integer = 166 To 172
+                    ReportQuestion(i)
+                Next
+                Return False
             Else
                 For i As Integer = 166 To 172
                     ReportQuestion(i)
