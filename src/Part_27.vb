@@ -180,7 +180,7 @@ Public Class Part_27
                         End If
                     Next
                     For iRow As Integer = 0 To DtTab.Rows.Count - 1
-                        If DtTab.Rows(iRow).Item(0) <> DtInq.Rows(iRow).Item(0) And DtTab.Rows(iRow).Item(1) <> DtInq.Rows(iRow).Item(1) Then
+                        If DtTab.Rows(iRow).Item(0) <> DtInq.Rows(iRow).Item(0) Or DtTab.Rows(iRow).Item(1) <> DtInq.Rows(iRow).Item(1) Then
                             ReportQuestion(175, False)
                             Exit Sub
                         End If
