@@ -45,10 +45,18 @@ Public Class Part_4
             ' through to the rethrow below.
             If (ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
-                ' This is set so the next CorrectPart call retries the search through the ElseIf
-                ' branch. This call exits without adding to Can_Mark.
                 bolErr = True
-                CheckOpen()
+                objGlobalCandidate.Can_Part_Mark = 0
+                If CheckOpen() Then
+                    objGlobalCandidate.Can_Part_Mark += CInt(MyBase.GetSubQuestionMark(19))
+                    Question1()
+                    Question2()
+                    Question3()
+                    Question4()
+                    Question5()
+                End If
+                objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
+                Dispose()
                 Exit Sub
             ElseIf (ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)") Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
@@ -77,8 +85,12 @@ Public Class Part_4
         Catch ex As Exception
             If (ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
-                bolErr = True
-                CheckOpen()
+                ' The first rejection returns without reporting so CorrectPart retries once
+                ' through its ElseIf branch. A later rejection falls through and is reported.
+                If Not bolErr Then
+                    bolErr = True
+                    Return False
+                End If
             ElseIf (ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)") Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 For i As Int32 = 19 To 24
