@@ -61,13 +61,13 @@ Public Class Part_5
 
             Dispose()
         Catch ex As Exception
-            ' The exception is matched by its exact message text. Any other wording is rethrown.
-            If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            ' The exception is matched by its HRESULT. Any other error is rethrown.
+            If ex.HResult = &H80010001 Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
                 bolErr = True
 
-                CheckOpen()
-            ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+                CorrectPart(intPartID)
+            ElseIf ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
                 ' With the server gone, sub-questions 25 to 30 are all reported wrong.
                 For intCount As Integer = 25 To 30
@@ -92,13 +92,13 @@ Public Class Part_5
             ' This call only checks that the application still answers.
             Dim intCount As Integer = objPowerApplication.Presentations.Count
         Catch ex As Exception
-            If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            If ex.HResult = &H80010001 Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
                 bolErr = True
                 ' The recursive result is discarded, and execution then falls through to the
                 ' search below.
                 CheckOpen()
-            ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ElseIf ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
                 For intCount As Integer = 25 To 30
                     ReportQuestion(intCount, False)
@@ -117,11 +117,10 @@ Public Class Part_5
                 If IntUserDoc = -1 Then
                     Try
                         If objPowerApplication.Presentations(intCount).Slides(1).Shapes.Count > 0 Then
-                            ' Or evaluates every operand, so Shapes(3) is read even when an
-                            ' earlier test already matched. If slide 1 has fewer than three
-                            ' shapes, or the presentation has no slides, the catch below runs and
-                            ' this presentation is skipped.
-                            If (objPowerApplication.Presentations(intCount).Slides(1).Shapes(1).TextFrame.TextRange.Text.Trim.StartsWith("تاج- العقارات") Or objPowerApplication.Presentations(intCount).Slides(1).Shapes(3).TextFrame.TextRange.Text = "***" Or objPowerApplication.Presentations(intCount).Name = "شركة النخبة لإدارة وتطوير العقارات.pptx" Or objPowerApplication.Presentations(intCount).Name = "التطوير العقاري.ppsx") Then
+                            ' OrElse stops at the first match, so Shapes(3) is read only when no
+                            ' other test matched. If it is then missing, or the presentation has
+                            ' no slides, the catch below runs and this presentation is skipped.
+                            If (objPowerApplication.Presentations(intCount).Slides(1).Shapes(1).TextFrame.TextRange.Text.Trim.StartsWith("تاج- العقارات") OrElse objPowerApplication.Presentations(intCount).Name = "شركة النخبة لإدارة وتطوير العقارات.pptx" OrElse objPowerApplication.Presentations(intCount).Name = "التطوير العقاري.ppsx" OrElse objPowerApplication.Presentations(intCount).Slides(1).Shapes(3).TextFrame.TextRange.Text = "***") Then
                                 IntUserDoc = intCount
                             End If
                         End If
