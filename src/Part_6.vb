@@ -71,7 +71,17 @@ Public Class Part_6
             If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 bolErr = True
-                CheckOpen()
+                objGlobalCandidate.Can_Part_Mark = 0
+                If CheckOpen() Then
+                    objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(31))
+                    Question1()
+                    Question2()
+                    Question3()
+                    Question4()
+                    Question5()
+                End If
+                objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
+                Dispose()
             ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 ' When PowerPoint is unreachable, every subquestion of this part, 31 to 36, is
@@ -135,7 +145,7 @@ Public Class Part_6
                         ' shapes. A presentation with no slides throws, and the catch leaves it
                         ' unmatched.
                         If objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Count > 2 Then
-                            If objPowerApplication.Presentations.Item(i).Name = "مركز كامبردج الدولي.pptx" Or objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item(3).TextFrame.TextRange.Text = "***" Or objPowerApplication.Presentations.Item(i).Slides(1).Shapes(1).TextFrame.TextRange.Text.Trim().StartsWith("مركز كامبردج الدولي") Then
+                            If objPowerApplication.Presentations.Item(i).Name = "مركز كامبردج الدولي.pptx" OrElse objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item(3).TextFrame.TextRange.Text = "***" OrElse objPowerApplication.Presentations.Item(i).Slides(1).Shapes(1).TextFrame.TextRange.Text.Trim().StartsWith("مركز كامبردج الدولي") Then
                                 IntUserDoc = i
                             End If
                         End If
@@ -148,7 +158,7 @@ Public Class Part_6
                     Try
                         ' A lookup by shape name throws when no "Rectangle 2" exists. The catch
                         ' treats that as "not the system presentation".
-                        If objPowerApplication.Presentations.Item(i).Name = "معلومات حول الامتحان.pptx" Or objPowerApplication.Presentations.Item(i).Name = "دبلوم كامبردج الدولي في إدارة الأعمال.pptx" Or CBool(Trim(objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item("Rectangle 2").TextFrame.TextRange.Text.Trim().StartsWith("الرجاء تعبئة البيانات أدناه للحصول على معلومات إضافية"))) Then
+                        If objPowerApplication.Presentations.Item(i).Name = "معلومات حول الامتحان.pptx" OrElse objPowerApplication.Presentations.Item(i).Name = "دبلوم كامبردج الدولي في إدارة الأعمال.pptx" OrElse CBool(Trim(objPowerApplication.Presentations.Item(i).Slides(1).Shapes.Item("Rectangle 2").TextFrame.TextRange.Text.Trim().StartsWith("الرجاء تعبئة البيانات أدناه للحصول على معلومات إضافية"))) Then
                             IntSysDoc = i
                         End If
                     Catch ex As Exception
