@@ -59,6 +59,10 @@ Public Class Part_7
                     Question3()
                     Question4()
                     Question5()
+                Else
+                    For intQuestion As Integer = 37 To 41
+                        ReportQuestion(intQuestion, False)
+                    Next
                 End If
             Else
                 For intQuestion As Integer = 37 To 41
