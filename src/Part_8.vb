@@ -56,6 +56,10 @@ Public Class Part_8
                 Question3()
                 Question4()
                 Question5()
+            Else
+                For i As Integer = 42 To 47
+                    ReportQuestion(i)
+                Next
             End If
         Else
             ' The workbook could not be read, so every sub-question of this part (42 to 47) gets
@@ -221,7 +225,7 @@ Public Class Part_8
                 If Not (objWorkbookOneSheetOne.Range(Chr(i) & "2").Interior.ColorIndex = 23) Then bolTrue = False
                 If Not (objWorkbookOneSheetOne.Range(Chr(i) & "2").Font.Bold = True) Then bolBold = False
             Next
-            If bolTrue Then
+            If bolTrue And bolBold Then
                 objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(46))
             Else
                 ReportQuestion(46)
