@@ -53,6 +53,10 @@ Public Class Part_9
                 Question3()
                 Question4()
                 Question5()
+            Else
+                For i As Integer = 48 To 55
+                    ReportQuestion(i)
+                Next
             End If
         Else
             ' The workbook could not be read, so every sub-question of this part (48 to 55) gets
@@ -95,14 +99,14 @@ Public Class Part_9
 
         Catch ex As Exception
 
-            ' Excel exceptions are recognised by their exact message text. This one means the
+            ' Excel exceptions are recognised by their HRESULT. This one means the
             ' Excel process is gone.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.Nothing).Replace("@@@", CStr(intPartNumber)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation, Windows.Forms.FormStartPosition.CenterScreen)
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                 Return False
 
-            ElseIf ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            ElseIf ex.HResult = &H80010001 Then
                 ' The call was rejected because Excel was busy, for example while a cell is being
                 ' edited.
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.Nothing), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation, Windows.Forms.FormStartPosition.CenterScreen)
@@ -125,6 +129,7 @@ Public Class Part_9
     '• ضع العنوان "السنة 2008" في الخلية E1، ونسقه ليكون بحجم 14 وبصيغة underline، ويمتد على الخليتين E1 و F1 (دمج الخلايا F1 و E1). 
     Private Sub Question1()
 
+        Dim intFirst As Integer = 48
         Try
             ' All four marks of this question depend on the sheet.
             If objWorkbookOneSheetOne Is Nothing Then
@@ -140,12 +145,14 @@ Public Class Part_9
             Else
                 ReportQuestion(48)
             End If
+            intFirst = 49
 
             If Trim(CStr(objWorkbookOneSheetOne.Range("E1").Value)) = "السنة 2008" Then
                 objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(49))
             Else
                 ReportQuestion(49)
             End If
+            intFirst = 50
 
             '''''''''''''''''''''''''''''''''''''''''''''''''''''''''''''
             If objWorkbookOneSheetOne.Range("A1").Font.Size = 14 And objWorkbookOneSheetOne.Range("A1").Font.Underline = 2 Then
@@ -153,6 +160,7 @@ Public Class Part_9
             Else
                 ReportQuestion(50)
             End If
+            intFirst = 51
 
             If objWorkbookOneSheetOne.Range("E1").Font.Size = 14 And objWorkbookOneSheetOne.Range("E1").Font.Underline = 2 Then
                 objGlobalCandidate.Can_Part_Mark += CInt(GetSubQuestionMark(51))
@@ -161,7 +169,7 @@ Public Class Part_9
             End If
 
         Catch ex As Exception
-            For i As Integer = 48 To 51
+            For i As Integer = intFirst To 51
                 ReportQuestion(i)
             Next
         End Try
