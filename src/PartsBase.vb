@@ -67,9 +67,10 @@ Public Class PartsBase
             ' A wrong answer carries its explanation. The stored description is decompressed to
             ' RTF, and the RichTextBox turns it into plain text.
             If QuestionValue = False Then
-                Dim rtbAcrobatSelection As New RichTextBox()
-                rtbAcrobatSelection.Rtf = objCompressor.DecompressText(drSubQuestion(0)("subq_error_description"), drSubQuestion(0)("subq_meta_question"))
-                drGlobalQuestionReport("rep_ques_report") = rtbAcrobatSelection.Text
+                Using rtbAcrobatSelection As New RichTextBox()
+                    rtbAcrobatSelection.Rtf = objCompressor.DecompressText(drSubQuestion(0)("subq_error_description"), drSubQuestion(0)("subq_meta_question"))
+                    drGlobalQuestionReport("rep_ques_report") = rtbAcrobatSelection.Text
+                End Using
             Else
                 drGlobalQuestionReport("rep_ques_report") = " "
             End If
