@@ -7,11 +7,12 @@ Public Class DBClass
     Public Shared Function ExecuteNoneQuery(ByVal strSQL As String, ByVal DSN As String) As Boolean
 
         Try
-            Dim oConn As New OleDb.OleDbConnection(DSN)
+            Using oConn As New OleDb.OleDbConnection(DSN)
             Dim oCmd As New OleDb.OleDbCommand(strSQL, oConn)
             oConn.Open()
             oCmd.ExecuteNonQuery()
             oConn.Close()
+            End Using
 
         Catch ex As Exception
             Return False
