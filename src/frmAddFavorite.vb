@@ -58,6 +58,12 @@ Public Class frmAddFavorite
         frm.ShowDialog()
         Dim dt As DataTable = InternetDB.GetFavFolders()
         InternetDB.Procedurs.LoadFolders(treeFolders, dt)
+        Dim tn As New TreeNode
+        tn.Text = "Favorites"
+        tn.Tag = 0
+        tn.ImageIndex = 0
+        treeFolders.Nodes.Insert(0, tn)
+        treeFolders.SelectedNode = treeFolders.Nodes(0)
     End Sub
 
     Private Sub treeFolders_AfterSelect(ByVal sender As System.Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles treeFolders.AfterSelect
