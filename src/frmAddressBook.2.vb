@@ -87,7 +87,7 @@ Partial Public Class frmAddressBook
 
     End Sub
     Private Sub mnuItemNewFolder_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemNewFolder.Click
-        ' Any exception ends this handler without a message.
+        ' Any exception ends this handler with a message.
         Try
 
             'bolflag is bool determine wither im adding new folder or group
@@ -101,12 +101,11 @@ Partial Public Class frmAddressBook
             Dim objTreeNode As New TreeNode
             'And aelect it
             objTreeNode = treeFolders.SelectedNode
-            objTreeNode.Nodes.Add(newFolder)
-            'save in DB
-            objTreeNode.Expand()
             ' The parent node's Tag is stored as the new folder's parent ID. LoadFolders then
             ' rebuilds the tree from the database.
             OutlookDB.insertFolder(newFolder, objTreeNode.Tag)
+            objTreeNode.Nodes.Add(newFolder)
+            objTreeNode.Expand()
 
             'get all folder from DB
             LoadFolders()
@@ -114,7 +113,7 @@ Partial Public Class frmAddressBook
 
 
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
     End Sub
     Private Sub mnuItemProperties_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemProperties.Click
@@ -365,6 +364,7 @@ Partial Public Class frmAddressBook
         Try
             Dim mnuItem As System.Windows.Forms.ToolStripMenuItem
             For Each mnuItem In Me.conMnuUserInfo.Items
+                RemoveHandler mnuItem.Click, AddressOf mnuColumns
                 AddHandler mnuItem.Click, AddressOf mnuColumns
             Next
 
@@ -400,7 +400,11 @@ Partial Public Class frmAddressBook
                 For Each objItem As Object In mnuItemSortBy.DropDownItems
                     If TypeOf objItem Is System.Windows.Forms.ToolStripMenuItem Then
                         If objItem.text = strtext Then
-                            mnuItemInfo1.Text = objNewColHader.Text
+                            If intIndexCurrentCol = 2 Then
+                                mnuItemInfo1.Text = objNewColHader.Text
+                            Else
+                                mnuItemInfo2.Text = objNewColHader.Text
+                            End If
                         End If
                     End If
 
