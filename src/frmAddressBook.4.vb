@@ -90,7 +90,7 @@ Partial Public Class frmAddressBook
                 lblStatus.Text = lstView.Items.Count & " عنصر "
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
@@ -212,7 +212,7 @@ Partial Public Class frmAddressBook
                 End If
             End If
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
         End Try
 
     End Sub
