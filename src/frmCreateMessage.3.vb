@@ -6,6 +6,7 @@ Partial Public Class frmCreateMessage
                                 Handles btnItalic.Click
 
         Dim strdfItalic As System.Drawing.Font = rtbMessageBody.SelectionFont
+        If strdfItalic Is Nothing Then Exit Sub
         Dim intfstLocateItalic As System.Drawing.FontStyle
 
         ' A Boolean True is -1 in Visual Basic, so "0 - flag * style" gives the style value when
@@ -27,6 +28,7 @@ Partial Public Class frmCreateMessage
                                     Handles btnUnderLine.Click
 
         Dim strdfUnderLine As System.Drawing.Font = rtbMessageBody.SelectionFont
+        If strdfUnderLine Is Nothing Then Exit Sub
         Dim intfstLocateUnderLine As System.Drawing.FontStyle
 
         With strdfUnderLine
@@ -207,7 +209,7 @@ Partial Public Class frmCreateMessage
         Dim dlgInserImage As New OpenFileDialog
 
         dlgInserImage.AddExtension = True
-        dlgInserImage.Filter = "Image Files(*.bmp*.jpg*.gif*.png)|*.bmp*.jpg*.gif*.png"
+        dlgInserImage.Filter = "Image Files(*.bmp;*.jpg;*.gif;*.png)|*.bmp;*.jpg;*.gif;*.png"
         dlgInserImage.ShowDialog(Me)
         dlgInserImage.Dispose()
         MsgBox(dlgInserImage.FileName)
@@ -253,7 +255,7 @@ Partial Public Class frmCreateMessage
 
             item = lstViewAttach.Items.Add(fileNameString) 'we declare item string to hold the filename
 
-            item.ImageIndex = 0
+            item.ImageKey = fileNameString
             attachIcon = Shell32.GetIcon(fileNameString) 'call GetIcon Function and store it in attachIcon 
             ' variable when you invoke GetIcon you take the parameter fileNameString ... 
             'and return the icon
