@@ -198,7 +198,7 @@ Partial Class frmCustomizeInternetToolbar
         'btnClose
         '
         Me.btnClose.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
-        Me.btnClose.Location = New System.Drawing.Point(464, 120)
+        Me.btnClose.Location = New System.Drawing.Point(464, 204)
         Me.btnClose.Name = "btnClose"
         Me.btnClose.Size = New System.Drawing.Size(64, 22)
         Me.btnClose.TabIndex = 3
@@ -207,7 +207,7 @@ Partial Class frmCustomizeInternetToolbar
         'Button3
         '
         Me.Button3.Font = New System.Drawing.Font("Microsoft Sans Serif", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(177, Byte))
-        Me.Button3.Location = New System.Drawing.Point(464, 120)
+        Me.Button3.Location = New System.Drawing.Point(464, 232)
         Me.Button3.Name = "Button3"
         Me.Button3.Size = New System.Drawing.Size(64, 22)
         Me.Button3.TabIndex = 3
