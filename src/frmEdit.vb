@@ -47,7 +47,12 @@ Public Class frmEdit
             myTempNode.Expand()
 
             ' The selected node's Tag becomes the new folder's parent ID.
+            Dim intParentID As Integer = CInt(treeFolders.SelectedNode.Tag)
             OutlookDB.InsertOutlookFolder(strName, treeFolders.SelectedNode.Tag)
+            ' Reload so the new node carries its fld_ID in Tag, then reselect the parent.
+            LoadFolders()
+            treeFolders.SelectedNode = getParentNode(intParentID, treeFolders)
+            treeFolders.SelectedNode.Expand()
 
             ' The main window reloads its tree before the selection is copied over.
             frmOutlookExpress.LoadFolders()
