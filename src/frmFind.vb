@@ -136,7 +136,7 @@ Public Class frmFind
         ClearText()
     End Sub
     Private Sub lstSearchCriteria_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles lstSearchCriteria.KeyDown
-        If e.KeyCode = Keys.Delete Then
+        If e.KeyCode = Keys.Delete AndAlso lstSearchCriteria.SelectedItem IsNot Nothing Then
             lstSearchCriteria.Items.Remove(lstSearchCriteria.SelectedItem)
             intCount -= 1
         End If
