@@ -30,6 +30,7 @@ Public Class frmFolder
         Else
             ' Saves only a non-blank name unused among the parent's direct children.
             InsertOutlookFolder(strFolderName, intParentFolder)
+            blnInitialSelectDone = False
             Me.Close()
         End If
     End Sub
@@ -104,10 +105,15 @@ Public Class frmFolder
         Return blnCheck
     End Function
 
+    Private blnInitialSelectDone As Boolean = False
+
     ''' <summary>
-    ''' Runs on every activation, so returning here reselects intNodeID and drops another choice.
+    ''' Selects intNodeID on the first activation of each showing, so returning here keeps another
+    ''' choice.
     ''' </summary>
     Private Sub frmFolder_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Activated
+        If blnInitialSelectDone Then Return
+        blnInitialSelectDone = True
         Dim m_Node As New TreeNode
         m_Node = GetParentNode(intNodeID, trFolderSelect)
         trFolderSelect.SelectedNode = m_Node
