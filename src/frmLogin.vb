@@ -326,8 +326,8 @@ Public Class frmLogin
 
     Private Sub SetCandidateLanguage()
         'Set Folders language depending on Candidate language
-        Dim regUser As RegistryKey
-        Dim regUserCPLI As RegistryKey
+        Dim regUser As RegistryKey = Nothing
+        Dim regUserCPLI As RegistryKey = Nothing
         Try
 
             regUser = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Office\" + GetOfficeVersion() + ".0\Common\LanguageResources", True)
@@ -357,6 +357,9 @@ Public Class frmLogin
             If GetOfficeVersion() <> 14 Then
                 MsgBox(ex.Message)
             End If
+        Finally
+            If Not regUser Is Nothing Then regUser.Close()
+            If Not regUserCPLI Is Nothing Then regUserCPLI.Close()
         End Try
     End Sub
 #End Region
