@@ -1389,15 +1389,7 @@ Partial Class frmNewInternetOptions
         Me.pnlInternetOption.BackColor = System.Drawing.SystemColors.ControlLightLight
         Me.pnlInternetOption.BackgroundImage = Nothing
         Me.pnlInternetOption.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.pnlInternetOption.Controls.Add(Me.rbTurnOn)
-        Me.pnlInternetOption.Controls.Add(Me.rbJustDisplay)
-        Me.pnlInternetOption.Controls.Add(Me.rbDisableFilter)
-        Me.pnlInternetOption.Controls.Add(Me.rbTurnOff)
-        Me.pnlInternetOption.Controls.Add(Me.rbDoNotSearch)
-        Me.pnlInternetOption.Controls.Add(Me.rbNever)
         Me.pnlInternetOption.Controls.Add(Me.lblUnderlinelinks)
-        Me.pnlInternetOption.Controls.Add(Me.rbHover)
-        Me.pnlInternetOption.Controls.Add(Me.rbAlways)
         Me.pnlInternetOption.Controls.Add(Me.chlBrowsing)
         Me.pnlInternetOption.Controls.Add(Me.lblInternational)
         Me.pnlInternetOption.Controls.Add(Me.chlPhishingFilter)
@@ -1466,6 +1458,9 @@ Partial Class frmNewInternetOptions
         Me.Panel3.AccessibleName = Nothing
         resources.ApplyResources(Me.Panel3, "Panel3")
         Me.Panel3.BackgroundImage = Nothing
+        Me.Panel3.Controls.Add(Me.rbNever)
+        Me.Panel3.Controls.Add(Me.rbHover)
+        Me.Panel3.Controls.Add(Me.rbAlways)
         Me.Panel3.Font = Nothing
         Me.Panel3.Name = "Panel3"
         '
@@ -1502,6 +1497,8 @@ Partial Class frmNewInternetOptions
         Me.Panel2.AccessibleName = Nothing
         resources.ApplyResources(Me.Panel2, "Panel2")
         Me.Panel2.BackgroundImage = Nothing
+        Me.Panel2.Controls.Add(Me.rbJustDisplay)
+        Me.Panel2.Controls.Add(Me.rbDoNotSearch)
         Me.Panel2.Font = Nothing
         Me.Panel2.Name = "Panel2"
         '
@@ -1529,6 +1526,9 @@ Partial Class frmNewInternetOptions
         Me.Panel1.AccessibleName = Nothing
         resources.ApplyResources(Me.Panel1, "Panel1")
         Me.Panel1.BackgroundImage = Nothing
+        Me.Panel1.Controls.Add(Me.rbTurnOn)
+        Me.Panel1.Controls.Add(Me.rbTurnOff)
+        Me.Panel1.Controls.Add(Me.rbDisableFilter)
         Me.Panel1.Font = Nothing
         Me.Panel1.Name = "Panel1"
         '
