@@ -42,9 +42,10 @@ Public Class frmNewInternetOptions
     End Sub
 
     Private Sub btnApply_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnApply.Click
-        ' Runs the same save as OK, which also closes the form.
+        ' Runs the same save as OK but keeps the form open.
+        GetFields()
+        InternetDB.SetInternetOptions()
         btnApply.Enabled = False
-        btnOK_Click(sender, e)
     End Sub
 
     Private Sub frmOptions_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -144,7 +145,7 @@ Public Class frmNewInternetOptions
         If txtAddress.Text.Trim <> "" Then
             Dim strLang As String
             value = txtAddress.Text.Trim
-            If value.StartsWith("http://") = False Then
+            If value.StartsWith("http://") = False AndAlso value.StartsWith("https://") = False Then
                 value = "http://" & value
             End If
             ' Any language other than English uses the "ar" marker.
