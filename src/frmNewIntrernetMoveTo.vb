@@ -33,7 +33,8 @@ Public Class frmNewIntrernetMoveTo
 
         Dim folderID As Integer = targeNode.Tag
         Dim folderName As String = e.Label
-        Dim parentFodlderID As Integer = targeNode.Parent.Tag
+        Dim parentFodlderID As Integer = 0
+        If targeNode.Parent IsNot Nothing Then parentFodlderID = targeNode.Parent.Tag
         UpdateFolder(folderID, folderName, parentFodlderID)
         ' Label editing is turned on only for a newly created folder and turned off again here.
         treeFolders.LabelEdit = False
@@ -47,6 +48,11 @@ Public Class frmNewIntrernetMoveTo
 
         Dim tableFolders As DataTable = GetFavFolders()
         Procedurs.LoadFolders(treeFolders, tableFolders)
+        Dim root As New TreeNode
+        root.Text = "Favorites"
+        root.Tag = 0
+        root.ImageIndex = 0
+        treeFolders.Nodes.Insert(0, root)
 
         ' Expanding first lets the new folder be shown for in-place editing.
         treeFolders.ExpandAll()
