@@ -162,6 +162,7 @@ Public Class frmOpenMessage
         End If
         intPosition -= 1
         intCurrentMessageID = CInt(DTALlMessages.Rows(intPosition)("msgID"))
+        Me.Tag = intCurrentMessageID
         FillMessage()
     End Sub
 
@@ -171,6 +172,7 @@ Public Class frmOpenMessage
         End If
         intPosition += 1
         intCurrentMessageID = CInt(DTALlMessages.Rows(intPosition)("msgID"))
+        Me.Tag = intCurrentMessageID
         FillMessage()
     End Sub
 
