@@ -1103,7 +1103,7 @@ Partial Class frmOptions
         resources.ApplyResources(Me.btnAdvanced, "btnAdvanced")
         Me.btnAdvanced.BackColor = System.Drawing.SystemColors.Control
         Me.btnAdvanced.BackgroundImage = Nothing
-        Me.btnAdvanced.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.btnAdvanced.DialogResult = System.Windows.Forms.DialogResult.None
         Me.btnAdvanced.Font = Nothing
         Me.btnAdvanced.Name = "btnAdvanced"
         Me.btnAdvanced.UseVisualStyleBackColor = False
