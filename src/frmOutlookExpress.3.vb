@@ -111,7 +111,6 @@ Partial Public Class frmOutlookExpress
             lblPrevious.Location = New Point(lblPrevious.Location.X - 10, lblPrevious.Location.Y)
         Else
             tmrPreviousDecrease.Enabled = False
-            tmrPreviousDecrease.Enabled = True
         End If
     End Sub
 
@@ -142,7 +141,7 @@ Partial Public Class frmOutlookExpress
 
             ' Tags 2 and 3 are account nodes. They get the account items instead of the folder
             ' rename and delete items.
-            If selectedNode.Tag = 2 Or selectedNode.Tag = 3 Then
+            If selectedNode IsNot Nothing AndAlso (selectedNode.Tag = 2 Or selectedNode.Tag = 3) Then
                 cmnuItemRenameFolder.Visible = False
                 cmnuItemDeleteFolder.Visible = False
 
@@ -169,6 +168,9 @@ Partial Public Class frmOutlookExpress
                     cmnuItemRenameFolder.Enabled = True
                     cmnuItemDeleteFolder.Enabled = True
                 End If
+            Else
+                cmnuItemRenameFolder.Enabled = False
+                cmnuItemDeleteFolder.Enabled = False
             End If
         Catch ex As Exception
 
@@ -236,11 +238,11 @@ Partial Public Class frmOutlookExpress
             ' The column menu items are shown only when the pointer is within the top 15 pixels of
             ' the list, treated as the header row.
             If rcHeader.Contains(mousePoint) Then
-                For Each item As MenuItem In cmnuItemMessagesColumns.Items
+                For Each item As ToolStripItem In cmnuItemMessagesColumns.Items
                     item.Visible = True
                 Next
             Else
-                For Each item As MenuItem In cmnuItemMessagesColumns.Items
+                For Each item As ToolStripItem In cmnuItemMessagesColumns.Items
                     item.Visible = False
                 Next
             End If
