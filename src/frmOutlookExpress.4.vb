@@ -188,6 +188,7 @@ Partial Public Class frmOutlookExpress
             TorvatecMessage.Show(objGlobalKeys.GetKey(35, TORVATECLanguage.[Nothing]).Replace("###", vbCr), "Outlook Express", MessageBoxIcon.None, 48, False)
             Return True
         End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
     End Function
 #End Region
 #Region " Functions For Treeview "
@@ -265,6 +266,7 @@ Partial Public Class frmOutlookExpress
             End If
             bolActiveSelect = True
         Catch ex As Exception
+            bolActiveSelect = True
         End Try
     End Sub
     Private Sub treeFolders_DragEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DragEventArgs) Handles treeFolders.DragEnter
