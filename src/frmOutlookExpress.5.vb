@@ -29,10 +29,10 @@ Partial Class frmOutlookExpress
         If System.Windows.Forms.MessageBox.Show(objGlobalKeys.GetKey(38, AGCALanguage.[Nothing]).Replace("###", vbCr), "Outlook Express", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = MsgBoxResult.Yes Then
             For intIndex As Integer = lstViewContacts.Items.Count - 1 To 0 Step -1
                 If lstViewContacts.Items.Item(intIndex).Selected = True Then
-                    DeleteData(lstViewContacts.SelectedItems(0).Tag)
-                    LoadContacts()
+                    DeleteData(lstViewContacts.Items.Item(intIndex).Tag)
                 End If
             Next
+            LoadContacts()
         End If
     End Sub
 
@@ -206,9 +206,12 @@ Partial Class frmOutlookExpress
                     lstViewMessages.Columns.Add(getColHeder(allcolumns(i))(0))
                 Next
                 ' Rows are refilled for the selected folder so they match the new columns; with no
-                ' folder selected this throws after the columns were already replaced, and the
-                ' catch ends the handler.
-                FillMessages(treeFolders.SelectedNode.Tag, 0)
+                ' folder selected the rows are cleared instead.
+                If treeFolders.SelectedNode IsNot Nothing Then
+                    FillMessages(treeFolders.SelectedNode.Tag, 0)
+                Else
+                    lstViewMessages.Items.Clear()
+                End If
             End If
         Catch ex As Exception
 
