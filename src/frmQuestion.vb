@@ -135,6 +135,7 @@ Public Class frmQuestion
         End If
 
         Me.Controls.Remove(WaiteControl)
+        WaiteControl.Dispose()
         Me.BackgroundImage = My.Resources.QuestionsBGLine
         Me.ControlBox = True
     End Sub
