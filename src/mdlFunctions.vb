@@ -259,10 +259,10 @@ Module mdlFunctions
         Return arrSheets
     End Function
     Public Function ReadDateFromText(ByVal strFile As String, Optional ByVal bolIsAloneInFile As Boolean = True) As Boolean
+        Dim CurrentCulture As CultureInfo = My.Application.Culture
         Try
             ' The culture is switched to en-us so CDate reads month/day order the same way on
             ' every machine. Each normal return puts the previous culture back.
-            Dim CurrentCulture As CultureInfo = My.Application.Culture
             My.Application.ChangeCulture("en-us")
             My.Application.ChangeUICulture("en-us")
             Dim bol As Boolean = My.Computer.FileSystem.FileExists(strFile)
@@ -301,12 +301,14 @@ Module mdlFunctions
 
             Return False
         Catch ex As Exception
+            My.Application.ChangeCulture(CurrentCulture.Name)
+            My.Application.ChangeUICulture(CurrentCulture.Name)
             Return False
         End Try
     End Function
     Public Function CheckModifiedDate(ByVal fileName As String, ByVal txtFile As String) As Boolean
+        Dim CurrentCulture As CultureInfo = My.Application.Culture
         Try
-            Dim CurrentCulture As CultureInfo = My.Application.Culture
             My.Application.ChangeCulture("en-us")
             My.Application.ChangeUICulture("en-us")
             Dim date1, date2 As Date
@@ -343,6 +345,8 @@ Module mdlFunctions
                 Return False
             End If
         Catch ex As Exception
+            My.Application.ChangeCulture(CurrentCulture.Name)
+            My.Application.ChangeUICulture(CurrentCulture.Name)
             Return False
         End Try
     End Function
