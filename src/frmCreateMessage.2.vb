@@ -358,6 +358,7 @@ Partial Public Class frmCreateMessage
 
     Private Sub btnBold_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnBold.Click
         Dim oldFont As Font = rtbMessageBody.SelectionFont
+        If oldFont Is Nothing Then Exit Sub
         Dim newFont As FontStyle
 
         With oldFont
