@@ -73,15 +73,15 @@ Friend NotInheritable Class WordPartCheck
             Return True
 
         Catch ex As Exception
-            ' As in the other Office parts, COM failures are told apart by their exact text.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ' As in the other Office parts, COM failures are told apart by their HRESULT.
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", CStr(intPartNumber)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
                 For intID As Integer = intFirstID To intLastID
                     objPart.ReportQuestion(intID, False)
                 Next
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                 Return False
-            ElseIf ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            ElseIf ex.HResult = &H80010001 Then
                 ' The caller tries once more when bolErr is set.
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
                 bolErr = True

@@ -81,9 +81,9 @@ Partial Public Class Part_1
             Me.Dispose()
             '====================
         Catch ex As Exception
-            ' Matched on the exact message text, which is raised when the Word process no longer
-            ' answers. Any other wording is rethrown below.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ' Matched on the HRESULT, which is raised when the Word process no longer answers. Any
+            ' other error is rethrown below.
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
 
                 ' Items have incorrect formatting

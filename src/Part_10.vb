@@ -52,9 +52,9 @@ Public Class Part_10
 
         Catch ex As Exception
             ' This message means the candidate closed Access mid-correction. It is matched by its
-            ' exact text, so a message in another language is rethrown. Sub-questions 56 to 62 are
+            ' HRESULT, so any other error is rethrown. Sub-questions 56 to 62 are
             ' then all marked wrong.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
 
                 For i As Integer = 56 To 62
@@ -88,7 +88,7 @@ Public Class Part_10
                 Return False
             End If
         Catch ex As Exception
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
 
                 For i As Integer = 56 To 62

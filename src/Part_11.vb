@@ -52,11 +52,11 @@ Public Class Part_11
             objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
 
         Catch ex As Exception
-            ' This is the exact message text for HRESULT 0x800706BA, which is raised when the
+            ' This is HRESULT 0x800706BA, which is raised when the
             ' Access process can no longer be reached. In that case all sub-questions 63 to 69 are
             ' reported failed, a warning is shown and the error is logged. Any other exception is
             ' rethrown unchanged.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen)
                 For j As Integer = 63 To 69
                     ReportQuestion(j, False)
@@ -93,7 +93,7 @@ Public Class Part_11
         Catch ex As Exception
             ' This handles the same unreachable-Access case as CorrectPart, so the questions are
             ' skipped and 63 to 69 are marked failed.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen)
                 For i = 63 To 69
                     ReportQuestion(i, False)

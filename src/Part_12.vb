@@ -78,7 +78,7 @@ Public Class Part_12
 
             ' This message means the Access process can no longer be reached, so sub-questions 70
             ' to 74 are all reported instead of marked.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
 
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", CStr(intPartNumber)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
 
@@ -124,7 +124,7 @@ Public Class Part_12
 
         Catch ex As Exception
 
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
 
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", CStr(intPartNumber)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
 

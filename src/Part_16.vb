@@ -78,7 +78,7 @@ Partial Public Class Part_16
         Catch ex As Exception
             ' Exact-text match on the error raised when Word stops answering. Every other message
             ' is rethrown.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
 
                 ' Items have incorrect formatting

@@ -73,8 +73,8 @@ Partial Public Class Part_17
             Me.Dispose()
             '====================
         Catch ex As Exception
-            ' The exact message for an unreachable Word process. Anything else is rethrown.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ' The HRESULT of an unreachable Word process. Anything else is rethrown.
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen, False)
 
                 ' Items have incorrect formatting

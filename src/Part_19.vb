@@ -51,9 +51,8 @@ Public Class Part_19
             ' The slide list is cleared only after the mark has been added.
             Dispose()
         Catch ex As Exception
-            ' COM errors are told apart by their exact message text. Any other message is
-            ' rethrown.
-            If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            ' COM errors are told apart by their HRESULT. Any other error is rethrown.
+            If ex.HResult = &H80010001 Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 bolErr = True
                 objGlobalCandidate.Can_Part_Mark = 0
@@ -67,7 +66,7 @@ Public Class Part_19
                 End If
                 objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
                 Dispose()
-            ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ElseIf ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", GlobalDeclarations.intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 ' PowerPoint is no longer reachable, so all six sub-questions are reported failed
                 ' and the exception is logged.
@@ -93,12 +92,12 @@ Public Class Part_19
             ' This is the first call into PowerPoint, so a busy or closed instance fails here.
             intPptCount = objPowerApplication.Presentations.Count
         Catch ex As Exception
-            If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            If ex.HResult = &H80010001 Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 Dim bolRetry As Boolean = Not bolErr
                 bolErr = True
                 If bolRetry Then Return CheckOpen()
-            ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ElseIf ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", GlobalDeclarations.intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 For intQustID As Integer = 121 To 126
                     ReportQuestion(intQustID, False)

@@ -61,7 +61,7 @@ Partial Public Class Part_2
 
             ' Only this exact COM message is handled. Sub-questions 7 to 12 are all reported and
             ' nothing is added to Can_Mark; other exceptions are passed on.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 ' ---------------
                 For n = 7 To 12

@@ -54,7 +54,7 @@ Public Class Part_20
             ' Dispose is skipped when an exception is caught, so arrSlide keeps its slides.
             Dispose()
         Catch objException As Exception
-            If objException.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            If objException.HResult = &H80010001 Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.Nothing), _
                                  MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                                  FormStartPosition.CenterScreen, False)
@@ -69,7 +69,7 @@ Public Class Part_20
                     Question5()
                 End If
                 objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
-            ElseIf objException.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ElseIf objException.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.Nothing).Replace("@@@", intPartNumber), _
                                                        MessageBoxButtons.OK, _
                                                        MessageBoxIcon.Exclamation, _
@@ -102,8 +102,8 @@ Public Class Part_20
         Try
             intPresentationsNo = objPowerApplication.Presentations.Count
         Catch ex As Exception
-            ' Errors are told apart by exact message text, so any other wording is rethrown.
-            If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            ' Errors are told apart by their HRESULT, so any other error is rethrown.
+            If ex.HResult = &H80010001 Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.Nothing), _
                                  MessageBoxButtons.OK, MessageBoxIcon.Exclamation, _
                                  FormStartPosition.CenterScreen, False)
@@ -113,7 +113,7 @@ Public Class Part_20
                 CheckOpen = CheckOpen()
                 bolErr = False
                 Exit Function
-            ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ElseIf ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.Nothing).Replace("@@@", intPartNumber), _
                                                     MessageBoxButtons.OK, _
                                                     MessageBoxIcon.Exclamation, _

@@ -58,10 +58,10 @@ Public Class Part_21
             objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
             Me.Dispose()
         Catch ex As Exception
-            ' The exceptions are recognised by their English message text. A rejected call means
+            ' The exceptions are recognised by their HRESULT. A rejected call means
             ' the presentation program is busy, so the candidate is told, bolErr is set and the
             ' check runs again. Any other error is thrown on.
-            If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            If ex.HResult = &H80010001 Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen)
                 bolErr = True
                 objGlobalCandidate.Can_Part_Mark = 0
@@ -75,7 +75,7 @@ Public Class Part_21
                 End If
                 objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
                 Me.Dispose()
-            ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ElseIf ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", CStr(intPartNumber)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen)
                 ' When the presentation program is gone, the opening mark 133 and all five
                 ' questions 134 to 138 are reported as missed.
@@ -105,11 +105,11 @@ Public Class Part_21
             ' read.
             i = objPowerApplication.Presentations.Count
         Catch ex As Exception
-            If ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            If ex.HResult = &H80010001 Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen)
                 bolErr = True
                 CheckOpen()
-            ElseIf ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ElseIf ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", CStr(intPartNumber)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation, FormStartPosition.CenterScreen)
                 For i = 133 To 138
                     ReportQuestion(i)

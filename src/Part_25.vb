@@ -44,11 +44,11 @@ Public Class Part_25
             ' parts adds 2 to the candidate mark.
             objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
         Catch ex As Exception
-            Select Case ex.Message
-                ' The match is on the exact message text, so any other wording goes to Case Else
+            Select Case ex.HResult
+                ' The match is on the HRESULT, so any other error goes to Case Else
                 ' and is rethrown. This case means the Access instance can no longer be reached,
                 ' so all seven sub-questions, 159 to 165, are reported failed.
-                Case "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)"
+                Case &H800706BA
                     TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
                     For i As Integer = 159 To 165
@@ -87,8 +87,8 @@ Public Class Part_25
                 Return False
             End If
         Catch ex As Exception
-            Select Case ex.Message
-                Case "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)"
+            Select Case ex.HResult
+                Case &H800706BA
                     TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
 
                     For i As Integer = 159 To 165

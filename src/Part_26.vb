@@ -37,9 +37,9 @@ Public Class Part_26
             ' past this line, so the part adds nothing.
             objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
         Catch ex As Exception
-            ' Only this exact message text is treated as Access having stopped responding. Any
+            ' Only this HRESULT is treated as Access having stopped responding. Any
             ' other exception is rethrown to the caller.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 ' Sub-questions 166 to 172 are all of this part's sub-questions, so every one is
                 ' reported as wrong.
@@ -72,7 +72,7 @@ Public Class Part_26
                 Return False
             End If
         Catch ex As Exception
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning)
                 For i As Integer = 166 To 172
                     ReportQuestion(i)

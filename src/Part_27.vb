@@ -61,7 +61,7 @@ Public Class Part_27
         Catch ex As Exception
             ' Only a lost Access process is absorbed here. Sub-questions 173 to 177 are all
             ' reported wrong and the error is logged; any other exception propagates.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 AgcaMessage.Show(objGlobalKeys.GetKey(81, AGCALanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
 
                 For i As Integer = 173 To 177
@@ -92,7 +92,7 @@ Public Class Part_27
                 Return False
             End If
         Catch ex As Exception
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 AgcaMessage.Show(objGlobalKeys.GetKey(81, AGCALanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
 
                 For i As Integer = 173 To 177

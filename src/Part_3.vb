@@ -63,7 +63,7 @@ Partial Public Class Part_3
             ' Only this exact COM message is handled here. All six sub-questions 13 to 18 are
             ' reported, and nothing is added to Can_Mark for this part. Any other exception is
             ' passed on to the caller.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 ' ---------------
                 For n = 13 To 18

@@ -41,9 +41,9 @@ Public Class Part_4
             objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
             Dispose()
         Catch ex As Exception
-            ' The COM error is recognised only by its exact message text. Any other wording falls
+            ' The COM error is recognised only by its HRESULT. Any other error falls
             ' through to the rethrow below.
-            If (ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Then
+            If (ex.HResult = &H80010001) Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 bolErr = True
                 objGlobalCandidate.Can_Part_Mark = 0
@@ -58,7 +58,7 @@ Public Class Part_4
                 objGlobalCandidate.Can_Mark += objGlobalCandidate.Can_Part_Mark / objGlobalExam.EXAM_PARTS_NO
                 Dispose()
                 Exit Sub
-            ElseIf (ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)") Then
+            ElseIf (ex.HResult = &H800706BA) Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 For i As Int32 = 19 To 24
                     MyBase.ReportQuestion(i, False)
@@ -83,7 +83,7 @@ Public Class Part_4
         Try
             intDocCount = objPowerApplication.Presentations.Count
         Catch ex As Exception
-            If (ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))") Then
+            If (ex.HResult = &H80010001) Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.[Nothing]), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 ' The first rejection returns without reporting so CorrectPart retries once
                 ' through its ElseIf branch. A later rejection falls through and is reported.
@@ -91,7 +91,7 @@ Public Class Part_4
                     bolErr = True
                     Return False
                 End If
-            ElseIf (ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)") Then
+            ElseIf (ex.HResult = &H800706BA) Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.[Nothing]).Replace("@@@", intPartNumber), MessageBoxButtons.OK, MessageBoxIcon.Warning, FormStartPosition.CenterScreen, False)
                 For i As Int32 = 19 To 24
                     MyBase.ReportQuestion(i, False)

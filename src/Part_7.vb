@@ -111,14 +111,14 @@ Public Class Part_7
             Return False
         Catch ex As Exception
 
-            ' Errors are told apart by their exact message text. Any other message is rethrown.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            ' Errors are told apart by their HRESULT. Any other error is rethrown.
+            If ex.HResult = &H800706BA Then
 
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81).Replace("@@@", CStr(intPartNumber)), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                 Return False
 
-            ElseIf ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            ElseIf ex.HResult = &H80010001 Then
 
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 bolErr = True

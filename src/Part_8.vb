@@ -103,14 +103,14 @@ Public Class Part_8
 
         Catch ex As Exception
 
-            ' Excel exceptions are recognised by their exact message text. This one means the
+            ' Excel exceptions are recognised by their HRESULT. This one means the
             ' Excel process is gone.
-            If ex.Message = "The RPC server is unavailable. (Exception from HRESULT: 0x800706BA)" Then
+            If ex.HResult = &H800706BA Then
                 TorvatecMessage.Show(objGlobalKeys.GetKey(81, TORVATECLanguage.Nothing).Replace("@@@", CStr(intPartNumber)), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation, Windows.Forms.FormStartPosition.CenterScreen)
                 objUnhandledExceptionRegister.UnhandledExceptionWrite(ex)
                 Return False
 
-            ElseIf ex.Message = "Call was rejected by callee. (Exception from HRESULT: 0x80010001 (RPC_E_CALL_REJECTED))" Then
+            ElseIf ex.HResult = &H80010001 Then
                 ' The call was rejected because Excel was busy. Excel can only be checked again
                 ' once the candidate has dismissed the message.
                 TorvatecMessage.Show(objGlobalKeys.GetKey(82, TORVATECLanguage.Nothing), Windows.Forms.MessageBoxButtons.OK, Windows.Forms.MessageBoxIcon.Exclamation, Windows.Forms.FormStartPosition.CenterScreen)
