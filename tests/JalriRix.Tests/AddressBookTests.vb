@@ -348,6 +348,11 @@ Public Class AddressBookTests
         Dim frmToMary As frmCreateMessage = Application.OpenForms.OfType(Of frmCreateMessage)().Single(Function(f) f IsNot frmMessage)
         Assert.True(frmToMary.Visible)
         Assert.Equal("mjones@training.example", frmToMary.txtTo.Text)
+
+        AnswerMessages(DialogResult.Yes)
+        SelectOnly(main.lstViewContacts, 33, 54)
+        main.cmnuItemDeleteContact.PerformClick()
+        Assert.Equal({31, 40, 47, 58}, Ids(OutlookDB.GetAllContacts(), "cnt_id").OrderBy(Function(i) i))
     End Sub
 
     <Fact>
@@ -382,6 +387,7 @@ Public Class AddressBookTests
                                    End Sub)
         book.mnuItemNewContact.PerformClick()
         OnDialog(Of FrmPropertiesGroup)(Sub(frm)
+                                            frm.txtGroupName.Text = " "
                                             frm.btnOK.PerformClick()
                                             frm.btnCancel.PerformClick()
                                         End Sub)

@@ -133,7 +133,16 @@ Public Class InternetTests
         InternetDB.GetOptions()
         Assert.False(objOptions.ShowStatusBar)
 
-        InternetOptions(ie, Sub(frm) frm.txtAddress.Text = "www.prinoza.example")
+        Dim bolOpenAfterApply As Boolean
+        Dim arrDefaults As Boolean() = Nothing
+        InternetOptions(ie, Sub(frm)
+                                arrDefaults = {frm.rbAlways.Checked, frm.rbJustDisplay.Checked, frm.rbTurnOff.Checked}
+                                frm.txtAddress.Text = "www.prinoza.example"
+                                frm.btnApply.PerformClick()
+                                bolOpenAfterApply = frm.Visible
+                            End Sub)
+        Assert.Equal({True, True, True}, arrDefaults)
+        Assert.True(bolOpenAfterApply)
         Assert.Equal("http://www.prinoza.example/", objOptions.HomePage)
         ie.tlbMainPage.PerformClick()
         Application.DoEvents()

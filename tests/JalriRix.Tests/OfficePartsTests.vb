@@ -140,6 +140,8 @@ Public Class OfficePartsTests
         Assert.True(FileExists("c:\Valtezo\marketing models.xlsx"))
 
         AssertAllRight(CorrectPart(22), 139, 144)
+        wsJobs.Range("A7").Value = "Sales Officer"
+        Assert.True(CorrectPart(22)(140))
 
         ' A new start of the part, its folder cleared, no longer counts the earlier save.
         StartPart(22)
