@@ -1,5 +1,5 @@
 ' The rest of Part_3: CheckOpen, which finds the candidate's Word document (see WordPartCheck in
-' Part_1.2.vb).
+' Part_1.WordPartCheck.vb).
 
 Partial Public Class Part_3
 

@@ -1,7 +1,7 @@
 Imports System.Text.RegularExpressions
 
 ''' <summary>
-''' The browser's navigation helpers that the event code in frmInternetMain.2.vb calls.
+''' The browser's navigation helpers that the event code in frmInternetMain.EventHandlers.vb calls.
 ''' </summary>
 Partial Public Class frmInternetMain
 

@@ -1,7 +1,7 @@
 Partial Class frmProperties
     Inherits System.Windows.Forms.Form
 
-    ' The controls that InitializeComponent (frmProperties.3.Designer.vb) creates and no other piece declares.
+    ' The controls that InitializeComponent (frmProperties.InitializeComponent.Designer.vb) creates and no other piece declares.
     Friend WithEvents tabProperaties As System.Windows.Forms.TabControl
     Friend WithEvents pagName As System.Windows.Forms.TabPage
     Friend WithEvents chkPlanText As System.Windows.Forms.CheckBox

@@ -3,7 +3,7 @@ Partial Class frmnewsMessage
 
     Private components As System.ComponentModel.IContainer
 
-    ' The menu items that InitializeComponent (frmnewsMessage.3.vb) creates and no other piece declares.
+    ' The menu items that InitializeComponent (frmnewsMessage.InitializeComponent.vb) creates and no other piece declares.
     Friend WithEvents MenuItem1 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem2 As System.Windows.Forms.MenuItem
     Friend WithEvents MenuItem3 As System.Windows.Forms.MenuItem

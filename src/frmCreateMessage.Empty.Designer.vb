@@ -1,4 +1,0 @@
-Partial Class frmCreateMessage
-    Inherits System.Windows.Forms.Form
-
-End Class
