@@ -185,7 +185,7 @@ Partial Public Class frmOutlookExpress
         ' Alt+F4 is handled here and returns True, so it shows a message instead of closing the
         ' form.
         If (keyData = (Keys.F4 Or Keys.Alt)) Then
-            TorvatecMessage.Show(objGlobalKeys.GetKey(35, TORVATECLanguage.[Nothing]).Replace("###", vbCr), "Outlook Express", MessageBoxIcon.None, 48, False)
+            TorvatecMessage.Show(objGlobalKeys.GetKey(35, TORVATECLanguage.[Nothing]).Replace("###", vbCr), "Outlook Express", MessageBoxIcon.None, MsgBoxStyle.Exclamation, False)
             Return True
         End If
         Return MyBase.ProcessCmdKey(msg, keyData)
