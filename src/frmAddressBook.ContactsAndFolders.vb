@@ -82,9 +82,6 @@ Partial Public Class frmAddressBook
                     ' this handler returns.
                     lstViewContacts.DoDragDrop(strDrag, DragDropEffects.Move)
                 End If
-            ElseIf e.Clicks = 2 Then
-                ' A second click in the same press is sent to the double-click handler directly.
-                lstViewContacts_DoubleClick(sender, e)
             End If
 
         End If
@@ -109,8 +106,9 @@ Partial Public Class frmAddressBook
         Dim i As Integer
 
         ' Both sides are lowered, so the match is case-insensitive and on prefix only. "jo"
-        ' becomes "jo*". Like treats ?, # and [ typed in the box as pattern characters.
-        strFormat = txtSearch.Text.ToLower & "*"
+        ' becomes "jo*". Like treats ? and # typed in the box as pattern characters; a [ is
+        ' matched as itself ("[[]"), since alone it makes the pattern invalid.
+        strFormat = txtSearch.Text.ToLower.Replace("[", "[[]") & "*"
         ' With MultiSelect off, selecting the first match clears the other selections. It is
         ' switched back on afterwards.
         lstViewContacts.MultiSelect = False

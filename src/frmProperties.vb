@@ -495,8 +495,8 @@ Partial Public Class frmProperties
     End Sub
 
     Private Sub btnDRemov_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDRemov.Click
-        For i As Integer = lstvNserverAddress.Items.Count - 1 To 0 Step -1
-            If lstvNserverAddress.Items.Item(i).Selected = True Then lstvNserverAddress.Items.Remove(lstvNserverAddress.Items.Item(i))
+        For i As Integer = lstDDigitalIDs.Items.Count - 1 To 0 Step -1
+            If lstDDigitalIDs.GetSelected(i) = True Then lstDDigitalIDs.Items.RemoveAt(i)
         Next
 
     End Sub

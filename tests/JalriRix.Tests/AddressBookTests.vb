@@ -154,6 +154,9 @@ Public Class AddressBookTests
         Assert.Equal({"Mary  Jones ", "mjones@training.example", "", "Valtezo Training Centre", "54"},
                      book.lstViewContacts.Items(2).SubItems.Cast(Of ListViewItem.ListViewSubItem)().Select(Function(s) s.Text))
         Assert.Equal("6 Items", book.lblStatus.Text)
+        book.txtSearch.Text = "ma"
+        Assert.Equal({54}, book.lstViewContacts.SelectedItems.Cast(Of ListViewItem)().Select(Function(i) CInt(i.Tag)))
+        book.txtSearch.Text = "["
 
         Dim arrItems As ToolStripMenuItem() = {book.mnuItemLargeIcon, book.mnuItemSmallIcon, book.mnuItemList, book.mnuItemDetails}
         Dim arrViews As View() = {View.LargeIcon, View.SmallIcon, View.List, View.Details}
@@ -179,6 +182,8 @@ Public Class AddressBookTests
                                        frm.btnSetAsDefault.PerformClick()
                                        frm.txtWebPage.Text = "http://anna.home.example"
                                        frm.txtBWebPage.Text = "http://www.training.example"
+                                       ' A digital ID, as a stored contact brings one (Import adds none).
+                                       frm.lstDDigitalIDs.Items.Add("Anna Lee")
                                        frm.btnOK.PerformClick()
                                    End Sub)
         book.mnuItemNewContact.PerformClick()
@@ -194,6 +199,9 @@ Public Class AddressBookTests
                                        arrShown = {frm.txtFirst.Text, frm.txtLast.Text, frm.lstEmails.Items(0).Text, frm.lstEmails.Items(1).Text, frm.txtWebPage.Text, frm.txtBWebPage.Text}
                                        frm.txtLast.Text = "Lee-Smith"
                                        frm.txtBWebPage.Text = "http://www.lee.example"
+                                       frm.tabProperaties.SelectedTab = frm.pagDigitalIDs
+                                       frm.lstDDigitalIDs.SelectedIndex = 0
+                                       frm.btnDRemov.PerformClick()
                                        frm.btnOK.PerformClick()
                                    End Sub)
         SelectOnly(book.lstViewContacts, intID)
@@ -203,6 +211,7 @@ Public Class AddressBookTests
         Assert.Equal(intID, OutlookDB.getLastContact())
         objSaved = Contact(intID)
         Assert.Equal({"Lee-Smith", "http://www.lee.example"}, {objSaved.LastName, objSaved.BusinessWebPage})
+        Assert.Empty(objSaved.DigitalIDs)
         Assert.Equal({"anna@home.example", "alee@training.example (default)"}, Emails(objSaved))
         Assert.Equal("Anna  Lee-Smith ", book.lstViewContacts.Items.Cast(Of ListViewItem)().Single(Function(i) CInt(i.Tag) = intID).Text)
     End Sub
