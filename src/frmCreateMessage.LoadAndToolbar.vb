@@ -170,7 +170,11 @@ Partial Public Class frmCreateMessage
         If e.KeyData = Keys.Delete Then
             Dim strItem As ListViewItem
             For Each strItem In lstViewAttach.SelectedItems()
-                strAttachment = strAttachment.Replace(strItem.Text, "")
+                ' strAttachment holds each item's full path and a ";", in the list's order, so
+                ' the item's own entry goes: item 0 of "C:\a\x.pdf;D:\y.doc;" leaves "D:\y.doc;".
+                Dim lstPaths As New List(Of String)(strAttachment.Split(chrSemicolon))
+                lstPaths.RemoveAt(strItem.Index)
+                strAttachment = String.Join(";", lstPaths)
                 lstViewAttach.Items.Remove(strItem)
             Next
 
@@ -192,6 +196,7 @@ Partial Public Class frmCreateMessage
 
     Private Sub cmbFontSize_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbFontSize.SelectedIndexChanged
         Dim tempFont As Font = rtbMessageBody.SelectionFont
+        If tempFont Is Nothing Then Exit Sub
         Dim change As New Font(tempFont.FontFamily, CType(cmbFontSize.SelectedItem, Single), tempFont.Style, GraphicsUnit.Point)
         ' With no selection the control font changes, restyling all text; otherwise only the
         ' selection changes.
@@ -247,13 +252,13 @@ Partial Public Class frmCreateMessage
 
     Private Sub cmnuItemIncreaseI_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuItemIncreaseI.Click
 
-        Me.btnDecreaseIdentatation_Click(sender, e)
+        Me.btnIncreaseIdentatation_Click(sender, e)
 
     End Sub
 
     Private Sub cmnuItemDecrease_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmnuItemDecrease.Click
 
-        Me.btnIncreaseIdentatation_Click(sender, e)
+        Me.btnDecreaseIdentatation_Click(sender, e)
 
     End Sub
 
@@ -318,19 +323,19 @@ Partial Public Class frmCreateMessage
 
     Private Sub btnLTRparagraph_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnLTRparagraph.Click
 
-        Me.rtbMessageBody.RightToLeft = Windows.Forms.RightToLeft.Yes
+        Me.rtbMessageBody.RightToLeft = Windows.Forms.RightToLeft.No
 
     End Sub
     Private Sub btnRTLparagraph_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRTLparagraph.Click
-        Me.rtbMessageBody.RightToLeft = Windows.Forms.RightToLeft.No
+        Me.rtbMessageBody.RightToLeft = Windows.Forms.RightToLeft.Yes
     End Sub
 
     Private Sub btnDecreaseIdentatation_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnDecreaseIdentatation.Click
-        Me.rtbMessageBody.SelectionIndent += 9
+        Me.rtbMessageBody.SelectionIndent -= 9
     End Sub
 
     Private Sub btnIncreaseIdentatation_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnIncreaseIdentatation.Click
-        Me.rtbMessageBody.SelectionIndent -= 9
+        Me.rtbMessageBody.SelectionIndent += 9
     End Sub
 
     Private Sub btnInsertHorizantalLine_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnInsertHorizantalLine.Click

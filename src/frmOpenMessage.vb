@@ -118,6 +118,9 @@ Public Class frmOpenMessage
     End Sub
 
     Private Sub mnuItemReplayToSender_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemReplayToSender.Click
+        ' The compose form quotes the message intMessageID names, which another window may have
+        ' changed since this one was filled.
+        intMessageID = intCurrentMessageID
         Dim Frm As New frmCreateMessage(eMessageState.Reply)
         Frm.txtTo.Text += "" & DTmsg.Rows(0)("msgFrom")
         Frm.txtSubject.Text = "Re: " & DTmsg.Rows(0)("msgSubject")
@@ -126,6 +129,7 @@ Public Class frmOpenMessage
     End Sub
 
     Private Sub mnuItemReplayToAll_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemReplayToAll.Click
+        intMessageID = intCurrentMessageID
         Dim Frm As New frmCreateMessage(eMessageState.Reply)
         Frm.txtTo.Text += "" & DTmsg.Rows(0)("msgFrom")
         Frm.txtSubject.Text = "Re: " & DTmsg.Rows(0)("msgSubject")
@@ -134,6 +138,7 @@ Public Class frmOpenMessage
     End Sub
 
     Private Sub mnuItemForward_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuItemForward.Click
+        intMessageID = intCurrentMessageID
         Dim Frm As New frmCreateMessage(eMessageState.Forwared)
         Frm.txtSubject.Text = "Fw: " & DTmsg.Rows(0)("msgSubject")
         bolIsHide = True
