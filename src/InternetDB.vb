@@ -322,7 +322,7 @@ Public Class InternetDB
         Next
         ' Any address without a mapping gets the access-denied page for the current language and
         ' image setting.
-        Return "AccessDenied_" & objGlobalCandidate.CAN_Language & "_" & objOptions.ShowImages & ".htm"
+        Return "AccessDenied_" & If(objGlobalCandidate.CAN_Language = Language.Arabic, "ar", "en") & "_" & objOptions.ShowImages.ToString.ToLower & ".htm"
 
     End Function
     Public Shared Function GetURL(ByVal strLocationName As String) As String

@@ -33,6 +33,9 @@ Public Class frmNewIntrernetMoveTo
 
         Dim folderID As Integer = targeNode.Tag
         Dim folderName As String = e.Label
+        ' e.Label is Nothing when the edit is cancelled or left unchanged, so the current text is
+        ' kept.
+        If folderName = Nothing Then folderName = targeNode.Text
         Dim parentFodlderID As Integer = 0
         If targeNode.Parent IsNot Nothing Then parentFodlderID = targeNode.Parent.Tag
         UpdateFolder(folderID, folderName, parentFodlderID)

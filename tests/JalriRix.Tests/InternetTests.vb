@@ -89,6 +89,7 @@ Public Class InternetTests
         Assert.Equal("http://www.prinoza.example/", ie.cmbAddress.Text)
         Visit(ie, "www.nowhere.example")
         Assert.Equal(strPages & "AccessDenied_en_true.htm", ie.WebBrowser1.Url.AbsoluteUri)
+        Assert.Equal("AccessDenied_en_true.htm", InternetDB.GetUrlPath("http://www.nowhere.example/"))
 
         ie.tlbBack.PerformClick()
         Application.DoEvents()
@@ -122,6 +123,13 @@ Public Class InternetTests
         Application.DoEvents()
         Assert.Equal(strPages & "default_en_true.htm", ie.WebBrowser1.Url.AbsoluteUri)
         Assert.Equal(New eURLAction() {eURLAction.Favorites, eURLAction.Favorites}, Actions())
+
+        ' Move to > Create Folder, and the new folder's name edit ended with Escape.
+        Dim frmMove As frmNewIntrernetMoveTo = Shown(New frmNewIntrernetMoveTo)
+        frmMove.btnCreateFolder.PerformClick()
+        GetType(TreeView).GetMethod("OnAfterLabelEdit", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmMove.treeFolders, {New NodeLabelEditEventArgs(frmMove.treeFolders.SelectedNode)})
+        Assert.Equal("New Folder", InternetDB.GetFavFolders().Select("fldID = " & InternetDB.GetLastFolders())(0)("fldName"))
+        frmMove.Close()
     End Sub
 
     <Fact>
