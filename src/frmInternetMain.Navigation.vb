@@ -27,7 +27,7 @@ Partial Public Class frmInternetMain
         Dim strPage As String = InternetDB.GetUrlPath(strURL)
         If strPage.StartsWith("AccessDenied_") AndAlso Not strURL.EndsWith("/") Then strPage = InternetDB.GetUrlPath(strURL & "/")
         ' The page is taken in the candidate's language and with the pictures setting.
-        strPage = Regex.Replace(strPage, "_([a-z]{2}|\d)_(true|false)\.htm$", "_" & strLang & "_" & objOptions.ShowImages.ToString.ToLower & ".htm", RegexOptions.IgnoreCase)
+        strPage = Regex.Replace(strPage, "_([a-z]{2})_(true|false)\.htm$", "_" & strLang & "_" & objOptions.ShowImages.ToString.ToLower & ".htm", RegexOptions.IgnoreCase)
         WebBrowser1.Navigate("file:///C:/htmlpages_" & strLang & "/" & strPage)
     End Sub
 
