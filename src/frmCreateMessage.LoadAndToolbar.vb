@@ -49,6 +49,8 @@ Partial Public Class frmCreateMessage
                 Next
                 ' The trailing semicolon is put back so the stored string keeps its loaded format.
                 strAttachment = strAttachment & ";"
+                Me.lblAttachments.Visible = True
+                Me.lstViewAttach.Visible = True
 
             End If
 
@@ -64,8 +66,9 @@ Partial Public Class frmCreateMessage
             End If
         End If
 
-        ' The collapsed height, also restored when the last attachment is deleted.
-        Me.grpFields.Height = 100
+        ' 100 is the collapsed height, also restored when the last attachment is deleted; a loaded
+        ' attachment needs the 27 pixels more that show its row.
+        If Me.lstViewAttach.Items.Count = 0 Then Me.grpFields.Height = 100 Else Me.grpFields.Height = 127
 
         Me.cmbFont.DropDownStyle = ComboBoxStyle.DropDownList
         For Each font As System.Drawing.FontFamily In System.Drawing.FontFamily.Families

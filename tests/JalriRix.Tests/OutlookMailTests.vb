@@ -319,7 +319,13 @@ Public Class OutlookMailTests
         GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(frmNew.lstViewAttach, {New KeyEventArgs(Keys.Delete)})
         Send(frmNew, Nothing, "Enclosed herewith the Ministers approval for the accreditation of center.")
         ol.btnSentItems.PerformClick()
-        Assert.Equal({"Societies.xlsx"}, OpenMessage(ol, Listed(ol).Max()).lstViewAttachments.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+        Dim frmSent As frmOpenMessage = OpenMessage(ol, Listed(ol).Max())
+        Assert.Equal({"Societies.xlsx"}, frmSent.lstViewAttachments.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+        ' Forwarding it shows the attachment row with the file in it.
+        Dim frmForward As frmCreateMessage = Composed(AddressOf frmSent.btnForward.PerformClick)
+        Assert.Equal({"Societies.xlsx"}, frmForward.lstViewAttach.Items.Cast(Of ListViewItem)().Select(Function(i) i.Text))
+        Assert.Equal({True, True}, {frmForward.lblAttachments.Visible, frmForward.lstViewAttach.Visible})
+        Assert.Equal(127, frmForward.grpFields.Height)
 
         Dim dicResult = CorrectPart()
         Assert.Equal(Enumerable.Range(200, 6), dicResult.Keys.OrderBy(Function(k) k))
