@@ -148,8 +148,8 @@ Partial Public Class frmProperties
     End Sub
 
     Private Sub btnNRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnNRemove.Click
-        ' This requires a selected server row. SelectedItems(0) fails when nothing is selected.
-        lstvNserverAddress.Items.Remove(lstvNserverAddress.SelectedItems(0))
+        ' With no server row selected, nothing is removed.
+        If lstvNserverAddress.SelectedItems.Count > 0 Then lstvNserverAddress.Items.Remove(lstvNserverAddress.SelectedItems(0))
         If lstvNserverAddress.Items.Count = 0 Then btnNRemove.Enabled = False : btnNEdit.Enabled = False
     End Sub
 
@@ -181,8 +181,8 @@ Partial Public Class frmProperties
     End Sub
 
     Private Sub btnBGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBGo.Click
-        If txtBWebPage.Text <> "http://" Then
-            Process.Start(txtBWebPage.Text.Trim)
+        If txtBWebPage.Text <> "http://" AndAlso txtBWebPage.Text <> "" Then
+            If txtBWebPage.Text.Contains("://") = False Then Process.Start("http://" & txtBWebPage.Text.Trim) Else Process.Start(txtBWebPage.Text.Trim)
         End If
     End Sub
     Private Sub btnBViewMap_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBViewMap.Click
@@ -543,7 +543,9 @@ Partial Public Class frmProperties
     End Sub
 
     Private Sub btnSBgo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSBgo.Click
-        Process.Start(txtS_BusinessWP.Text)
+        If txtS_BusinessWP.Text <> "" Then
+            If txtS_BusinessWP.Text.Contains("://") = False Then Process.Start("http://" & txtS_BusinessWP.Text) Else Process.Start(txtS_BusinessWP.Text)
+        End If
 
     End Sub
     ''' <summary>

@@ -180,6 +180,17 @@ Public Class AddressBookTests
                                        frm.lstEmails.Items(0).Selected = False
                                        frm.lstEmails.Items(1).Selected = True
                                        frm.btnSetAsDefault.PerformClick()
+                                       ' With no business page, Go on the Summary and on Business opens nothing.
+                                       frm.btnSBgo.PerformClick()
+                                       frm.tabProperaties.SelectedTab = frm.pagBusiness
+                                       frm.txtBWebPage.Text = ""
+                                       frm.btnBGo.PerformClick()
+                                       ' Remove with no server row selected (a click on empty list space) keeps the row.
+                                       frm.tabProperaties.SelectedTab = frm.pagNetMeeting
+                                       frm.txtNCServer.Text = "ils.training.example"
+                                       frm.btnNAdd.PerformClick()
+                                       frm.lstvNserverAddress.Items(0).Selected = False
+                                       frm.btnNRemove.PerformClick()
                                        frm.txtWebPage.Text = "http://anna.home.example"
                                        frm.txtBWebPage.Text = "http://www.training.example"
                                        ' A digital ID, as a stored contact brings one (Import adds none).
@@ -192,6 +203,7 @@ Public Class AddressBookTests
         Assert.Equal({"Anna", "Lee", "http://anna.home.example", "http://www.training.example"}, {objSaved.FirstName, objSaved.LastName, objSaved.HomeWebPage, objSaved.BusinessWebPage})
         Assert.Equal({"anna@home.example", "alee@training.example (default)"}, Emails(objSaved))
         Assert.Equal({1, 0}, {CInt(objSaved.FolderID), CInt(objSaved.GroupID)})
+        Assert.Equal({"ils.training.example"}, objSaved.NetMeetings.Cast(Of OutlookNetMeeting)().Select(Function(n) n.ConfranceName))
         Assert.Equal("alee@training.example", book.lstViewContacts.Items.Cast(Of ListViewItem)().Single(Function(i) CInt(i.Tag) = intID).SubItems(1).Text)
 
         Dim arrShown As String() = Nothing
