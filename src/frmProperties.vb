@@ -118,7 +118,7 @@ Partial Public Class frmProperties
 
     Private Sub btnGo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnGo.Click
         If txtWebPage.Text <> "http://" Then
-            If txtWebPage.Text.StartsWith("http://") = False Then Process.Start("http://" & txtWebPage.Text.Trim) Else Process.Start(txtWebPage.Text.Trim)
+            If txtWebPage.Text.Contains("://") = False Then Process.Start("http://" & txtWebPage.Text.Trim) Else Process.Start(txtWebPage.Text.Trim)
         End If
     End Sub
     Private Sub btnPRemove_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPRemove.Click
@@ -534,7 +534,7 @@ Partial Public Class frmProperties
 
     Private Sub btnSHgo_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSHgo.Click
         If txtS_PersonalWP.Text = "" Then
-        ElseIf txtS_PersonalWP.Text.StartsWith("http://") Then
+        ElseIf txtS_PersonalWP.Text.Contains("://") Then
             Process.Start(txtS_PersonalWP.Text)
         Else
             Process.Start("http://" & txtS_PersonalWP.Text)
